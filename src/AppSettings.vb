@@ -6,4 +6,12 @@ Module AppSettings
     Public IsEnabled As Boolean '' global variable for 3D forms
     Public ProfileName As String   '' global variable for 3D forms
 #End Region
+    ''' <summary>
+    ''' True when the character may stand just before an opening bracket without an implied
+    ''' multiplication: an operator or another opening bracket.
+    ''' </summary>
+    Public Function wi(ByVal c As String) As Boolean
+        Return c <> "" AndAlso InStr("+-*/^(", c) > 0
+    End Function
+
 End Module

@@ -1,17 +1,6 @@
 Partial Module Calculator
 
     ''' <summary>
-    ''' Declare Ansi marshals helpFile as an ANSI string passed by reference; the handle and numeric
-    ''' arguments go as 32-bit Integers.
-    ''' </summary>
-    Public Declare Ansi Function WinHelpA Lib "user32" (ByVal hwnd As Integer, ByRef helpFile As String, ByVal command As Integer, ByVal data As Integer) As Integer
-
-    ''' <summary>
-    ''' Declared with 32-bit Integer arguments like WinHelpA; nothing in ComputeResult calls it.
-    ''' </summary>
-    Public Declare Ansi Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
-    ''' <summary>
     ''' code picks one formula from 160 to 172; any other code skips the Select and goes straight to
     ''' ErrorBsy. Each formula is written as if value1 is InputBox10's quantity, value2
     ''' InputBox01's, value3 InputBox02's, value4 InputBox03's and value5 InputBox04's. The result

@@ -3,17 +3,6 @@ Partial Module Calculator
 #End Region
 
 #Region "Declarations"
-    ''' <summary>
-    ''' The declaration names no Ansi or Unicode, so VB marshals the help-file string as ANSI, which
-    ''' matches the A-suffixed export. The window handle, command and data go across as 32-bit
-    ''' Integer values.
-    ''' </summary>
-    Public Declare Function WinHelpA Lib "user32" (ByVal hwnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-    ''' <summary>
-    ''' Draws from the device context's current position to (x, y) and returns nonzero on success.
-    ''' The hdc is taken as a 32-bit Integer.
-    ''' </summary>
-    Public Declare Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
 #End Region
 
 #Region "Methods"

@@ -3,14 +3,6 @@ Option Explicit On
 
 Partial Module Calculator
 
-	'讀取說明檔用的自訂函式
-    Public Declare Function WinHelpA Lib "user32" Alias "WinHelpA" (ByVal hWnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-    ''' <summary>
-    ''' Win32 GDI LineTo draws from the device context's current position to (x, y) and returns
-    ''' nonzero on success.
-    ''' </summary>
-    Public Declare Function LineTo Lib "GDI32" (ByVal hDC As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
 	''' <summary>
 	''' Solves SM·√(2·RSG·RB) = Spring_Constant for the quantity whose box holds "√". InputBox10
 	''' selects Spring_Constant, InputBox01 SM, InputBox02 RSG and InputBox03 RB. Boxes are tested

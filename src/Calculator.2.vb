@@ -1,17 +1,5 @@
 Partial Module Calculator
 	''' <summary>
-	''' Declared without a character set, so VB passes lpHelpFile to the WinHelpA export of user32
-	''' as an ANSI string; the wCommand value selects what the help viewer does with dwData.
-	''' </summary>
-	Declare Function WinHelpA Lib "user32" (ByVal hWnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-
-	''' <summary>
-	''' GDI LineTo draws from the device context's current position to (X, Y) and then moves the
-	''' current position to that point, so a series of calls draws a connected polyline.
-	''' </summary>
-	Declare Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal X As Integer, ByVal Y As Integer) As Integer
-
-	''' <summary>
 	''' Works on the shared MainForm.DefInstance, so the changes apply to the running main form. It
 	''' sets both Visible and Enabled for each fixed control. The selection box only gets Enabled,
 	''' so whether it is visible stays as it was. Being Private, it can be called only from code

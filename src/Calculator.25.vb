@@ -7,9 +7,6 @@ Imports System.Drawing.Drawing2D
 Partial Module Calculator
 
 
-    Declare Function WinHelpA Lib "user32" Alias "WinHelpA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As Integer, ByVal p3 As Integer) As Integer
-    Declare Function LineTo Lib "GDI32" Alias "LineTo" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As Integer) As Integer
-
     ''' <summary>
     ''' Sizes every main-form control from the form's current Width and Height, so it must run after
     ''' the form has its final size. The tree is fixed at 128 pixels on top and the tab control

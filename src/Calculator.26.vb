@@ -1,12 +1,6 @@
 Partial Module Calculator
 
     ''' <summary>
-    ''' Evaluate calls neither of these two Win32 declarations.
-    ''' </summary>
-    Public Declare Function WinHelpA Lib "user32" (ByVal hwnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-    Public Declare Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
-    ''' <summary>
     ''' Returns True with the value in totales, or False after showing a message box. The text is
     ''' split into operands (eleme) and the operator following each one (signos), and bracket
     ''' contents are evaluated recursively. Powers are applied first, then products, quotients and

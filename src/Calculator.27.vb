@@ -4,19 +4,6 @@ Imports System.Windows.Forms
 Partial Module Calculator
 
     ''' <summary>
-    ''' Declare uses Ansi marshalling by default, which matches the A entry point, so lpHelpFile is
-    ''' passed as an Ansi string. The meaning of dwData depends on the command given in wCommand.
-    ''' </summary>
-    Public Declare Function WinHelpA Lib "user32" (ByVal hwnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-
-    ''' <summary>
-    ''' Draws a line from the current position of the device context to (x, y) in logical
-    ''' coordinates, and that point becomes the new current position. A nonzero return value means
-    ''' the line was drawn.
-    ''' </summary>
-    Public Declare Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
-    ''' <summary>
     ''' Builds the help text for step nclick by joining fixed resource strings, then writes it to
     ''' the instruction box. Only values 0 to 21 are handled. Any other value changes neither the
     ''' box nor DisplayText. The ind argument is used only in step 9.

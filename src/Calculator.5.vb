@@ -1,20 +1,6 @@
 Partial Friend Module Calculator
 
     ''' <summary>
-    ''' Declares the Win32 WinHelpA entry point in user32, which opens a Windows Help file and sends
-    ''' it the command given in wCommand, with dwDate as that command's extra data. All four
-    ''' parameters, including the window handle, are passed as 32-bit Integer values.
-    ''' </summary>
-    Public Declare Function WinHelpA Lib "user32" (ByVal hWnd As Integer, ByVal helpfile As String, ByVal wCommand As Integer, ByVal dwDate As Integer) As Integer
-
-    ''' <summary>
-    ''' Declares the GDI LineTo entry point, which draws a line in the given device context from its
-    ''' current position to the point (x, y) and makes that point the new current position. It
-    ''' returns nonzero when the call succeeds.
-    ''' </summary>
-    Public Declare Function LineTo Lib "GDI32" (ByVal hDC As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
-    ''' <summary>
     ''' Rebuilds the lesson display for the topic string e on the form's default instance. It clears
     ''' four labels, then picks the Select case whose ResourceStrings.cpn key yields a string equal
     ''' to e. That case sets the Label6 heading and the captions of the first n radio buttons, or

@@ -3,17 +3,6 @@ Option Explicit On
 
 Partial Module Calculator
 	
-	''' <summary>
-	''' Declares WinHelpA from user32 so any code in the program can call it. Window handles and
-	''' data are passed as 32-bit Integers.
-	''' </summary>
-	Public Declare Function WinHelpA Lib "user32"  Alias "WinHelpA"(ByVal hwnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-	
-	''' <summary>
-	''' Declares GDI32 LineTo with the device context passed as a 32-bit Integer.
-	''' </summary>
-	Public Declare Function LineTo Lib "GDI32"  (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-	
 	
 	''' <summary>
 	''' Copies the factor and input into a UnitConverter. It then shows the result of wo() when

@@ -8,17 +8,6 @@ Imports ZedGraph
 Partial Friend Module Calculator
 
     ''' <summary>
-    ''' Declared with no Ansi or Unicode modifier, so Visual Basic marshals lpHelpFile as an ANSI
-    ''' string, which matches the A-suffixed user32 entry point.
-    ''' </summary>
-    Declare Function WinHelpA Lib "user32" (ByVal hwnd As Integer, ByVal lpHelpFile As String, ByVal wCommand As Integer, ByVal dwData As Integer) As Integer
-    ''' <summary>
-    ''' GDI32 line-drawing entry point, declared with the device context and coordinates passed as
-    ''' 32-bit Integer values.
-    ''' </summary>
-    Declare Function LineTo Lib "GDI32" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer) As Integer
-
-    ''' <summary>
     ''' Rebuilds the input area of MainForm for one method: hide everything, zero the four inputs,
     ''' then turn on only the captions, fields, buttons and help text the chosen stage needs. Stages
     ''' 1 to 7 each have a layout. Any other value falls through the Select, which leaves every
@@ -326,7 +315,7 @@ Partial Friend Module Calculator
             .GetAnswer5Label().Visible = False
             .GetAnswer6Label().Visible = False
             .GetAnswer7Label().Visible = False
-            .GetAnswer8Label().Visible = False
+            .GetAnswerPrs7Label().Visible = False
             .GetAnswerPrs8Label().Visible = False
             .GetAnswerPrs9Label().Visible = False
             .GetAnswerPrs10Label().Visible = False

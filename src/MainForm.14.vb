@@ -124,7 +124,7 @@ Partial Public Class MainForm
             Case ResourceStrings.GetString(133173306)
                 CalculatorForm7.GetInstance().ShowDialog()
             Case ResourceStrings.GetString(133205863)
-                WeightCalculatorForm3.GetDefaultInstance().ShowDialog()
+                WeightCalculatorForm3.DefaultInstance().ShowDialog()
         End Select
 
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class MainForm
             Case ResourceStrings.GetString(133205946)
                 EstimateForm2.Instance().ShowDialog()
             Case ResourceStrings.GetString(133205932)
-                EstimateForm.GetDefaultInstance().ShowDialog()
+                EstimateForm.DefaultInstance().ShowDialog()
         End Select
 
     End Sub

@@ -468,7 +468,7 @@ Partial Public Class MainForm
     Private Sub SelectFunction4(ByVal sender As Object, ByVal e As System.EventArgs) Handles sqr.Click
         Calculator.InsertText(ResourceStrings.GetString(133184280))
     End Sub
-    Private Sub SelectFunction5(ByVal sender As Object, ByVal e As System.EventArgs) Handles ypx.Click
+    Private Sub SelectFunction5(ByVal sender As Object, ByVal e As System.EventArgs) Handles PowerYxButton.Click
         Calculator.InsertText(ResourceStrings.GetString(133184429))
     End Sub
     ''' <summary>

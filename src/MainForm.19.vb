@@ -24,7 +24,7 @@ Partial Public Class MainForm
                     ' Passes the node text, the parent's index among its siblings and the node's
                     ' index among its siblings, so a child such as the third under the second root
                     ' yields indexes 1 and 2.
-                    Calculator.procedures(treeView1.SelectedNode.Text, treeView1.SelectedNode.Parent.Index, treeView1.SelectedNode.Index, eventSender)
+                    Calculator.HandleSelection(treeView1.SelectedNode.Text, treeView1.SelectedNode.Parent.Index, treeView1.SelectedNode.Index, eventSender)
                 Else
                     ' A root node has no parent, so it cannot give the parent index that
                     ' procedures needs and only gets an information message.

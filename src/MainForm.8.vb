@@ -1,7 +1,6 @@
 Imports ZedGraph
 Imports System.Math
 
-Imports Microsoft.VisualBasic.Compatibility.VB6
 Imports System.Net.Sockets
 Imports System.Security.Cryptography
 Partial Public Class MainForm
@@ -243,7 +242,7 @@ Partial Public Class MainForm
                 ' Calculator.chz receives the text of the node just selected, two zeros and the
                 ' tree. It must follow the selection above, or SelectedNode would not yet point at
                 ' Nodes(0).Nodes(0).
-                Calculator.chz(_activeTree.SelectedNode.Text, 0, 0, _activeTree)
+                Calculator.HandleSelection(_activeTree.SelectedNode.Text, 0, 0, _activeTree)
             Case ResourceStrings.cpn(133176140)
                 HelpDialog.ece().ShowDialog()
             Case UCase(ResourceStrings.cpn(133175703))

@@ -2,7 +2,6 @@ Option Strict Off
 Option Explicit On 
 Imports System.Windows.Forms
 Imports System.Drawing.Printing
-Imports Microsoft.VisualBasic.Compatibility
 
 Partial Public Class MainForm
 	Inherits System.Windows.Forms.Form
@@ -84,7 +83,7 @@ Partial Public Class MainForm
                 If Not IsNothing([as].Node.Parent) Then
                     ' Calculator.chz gets the parent index as an Integer rather than a String,
                     ' plus the sender e.
-                    Calculator.chz([as].Node.Text, [as].Node.Parent.Index, [as].Node.Index, e)
+                    Calculator.HandleSelection([as].Node.Text, [as].Node.Parent.Index, [as].Node.Index, e)
                 Else
                     ' A root node only shows a message box here; nothing is dispatched.
                     MsgBox(CPN(133213963))

@@ -1043,14 +1043,14 @@ ErrorHandler:
                             ' The fields go to labels on a second form rather than the main form.
                             MainForm2.GetInstance().BpelemLabel.Text = e
                             MainForm2.GetInstance().DelemLabel.Text = c
-                            MainForm2.GetInstance().NameLabel.Text = StrLine
+                            MainForm2.GetInstance().elname.Text = StrLine
                             MainForm2.GetInstance().MpelemLabel.Text = d
                             MainForm2.GetInstance().ShelemLabel.Text = Asplit
                             MainForm2.GetInstance().ZnumLabel.Text = a1
                             MainForm2.GetInstance().MlmassLabel.Text = b1
                             ' Fix drops the fractional part of b1 before a1 is subtracted: b1 =
                             ' 23.9 and a1 = 11 give 23 − 11 = 12.
-                            MainForm2.GetInstance().NeutronLabel.Text = Fix(b1) - a1
+                            MainForm2.GetInstance().ntrons.Text = Fix(b1) - a1
                             ' Appends b1's text to the current result text and takes Val of the
                             ' joined string; Val stops at the second decimal point, so "1.5"
                             ' followed by "2.0" becomes "1.52.0" and then 1.52.

@@ -229,4 +229,55 @@ Partial Class frmsolutions
 
     End Sub
 
+    Friend Function GetAnswer2Label() As System.Windows.Forms.Label
+        Return lab_ans_2
+    End Function
+
+    Friend Function GetAnswer3Label() As System.Windows.Forms.Label
+        Return lab_ans_3
+    End Function
+
+    Friend Function GetAnswer4Label() As System.Windows.Forms.Label
+        Return lab_ans_4
+    End Function
+
+    Friend Function GetAnswer5Label() As System.Windows.Forms.Label
+        Return lab_ans_5
+    End Function
+
+    Friend Function GetAnswer6Label() As System.Windows.Forms.Label
+        Return lab_ans_6
+    End Function
+
+    Friend Function GetAnswer7Label() As System.Windows.Forms.Label
+        Return lab_ans_7
+    End Function
+
+    Friend Function GetAnswerPrs7Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_7
+    End Function
+
+    Friend Function GetAnswerPrs8Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_8
+    End Function
+
+    Friend Function GetAnswerPrs9Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_9
+    End Function
+
+    Friend Function GetAnswerPrs10Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_10
+    End Function
+
+    Friend Function GetAnswerPrs11Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_11
+    End Function
+
+    Friend Function GetAnswerPrs12Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_12
+    End Function
+
+    Friend Function GetAnswerPrs13Label() As System.Windows.Forms.Label
+        Return lab_ans_prs_13
+    End Function
 End Class

@@ -186,4 +186,11 @@ Partial Class frmsplash
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend Function GetDateLabel() As System.Windows.Forms.Label
+        Return Lab_date
+    End Function
+
+    Friend Function GetProgressBar1() As System.Windows.Forms.ProgressBar
+        Return ProgressBar1
+    End Function
 End Class
