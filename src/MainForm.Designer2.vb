@@ -1743,6 +1743,7 @@ Partial Public Class MainForm
         Me.PanelUnits.Name = "PanelUnits"
         Me.PanelUnits.Size = New System.Drawing.Size(780, 440)
         Me.PanelUnits.TabIndex = 0
+        Me.PanelUnits.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabunits.Controls.AddRange(New System.Windows.Forms.Control() {Me.PanelUnits})
         '
         'Tabequations
@@ -1758,6 +1759,7 @@ Partial Public Class MainForm
         Me.panel_equations.Name = "panel_equations"
         Me.panel_equations.Size = New System.Drawing.Size(780, 440)
         Me.panel_equations.TabIndex = 0
+        Me.panel_equations.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabequations.Controls.AddRange(New System.Windows.Forms.Control() {Me.panel_equations})
         '
         'Tabchemical
@@ -2268,6 +2270,7 @@ Partial Public Class MainForm
         Me.GroupBox01.Name = "GroupBox01"
         Me.GroupBox01.Size = New System.Drawing.Size(780, 440)
         Me.GroupBox01.TabIndex = 67
+        Me.GroupBox01.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'h_change
         '
@@ -2892,6 +2895,7 @@ Partial Public Class MainForm
         Me.PanelOne.Name = "PanelOne"
         Me.PanelOne.Size = New System.Drawing.Size(780, 440)
         Me.PanelOne.TabIndex = 0
+        Me.PanelOne.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabdatafiles.Controls.AddRange(New System.Windows.Forms.Control() {Me.PanelOne})
         '
         'Tabgraphs
@@ -2907,6 +2911,7 @@ Partial Public Class MainForm
         Me.LineGraph1.Name = "LineGraph1"
         Me.LineGraph1.Size = New System.Drawing.Size(780, 440)
         Me.LineGraph1.TabIndex = 0
+        Me.LineGraph1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabgraphs.Controls.AddRange(New System.Windows.Forms.Control() {Me.LineGraph1})
         '
         'TabInfoCharts
@@ -2929,6 +2934,7 @@ Partial Public Class MainForm
         Me.LblDeflection.Name = "LblDeflection"
         Me.LblDeflection.Size = New System.Drawing.Size(780, 440)
         Me.LblDeflection.TabIndex = 0
+        Me.LblDeflection.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabExtPrograms.Controls.AddRange(New System.Windows.Forms.Control() {Me.LblDeflection})
         '
         'TabOptions
@@ -3037,6 +3043,7 @@ Partial Public Class MainForm
         Me.LblOutputs.Name = "LblOutputs"
         Me.LblOutputs.Size = New System.Drawing.Size(780, 440)
         Me.LblOutputs.TabIndex = 12
+        Me.LblOutputs.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'PanelTwo
         '
@@ -3044,6 +3051,7 @@ Partial Public Class MainForm
         Me.PanelTwo.Name = "PanelTwo"
         Me.PanelTwo.Size = New System.Drawing.Size(780, 440)
         Me.PanelTwo.TabIndex = 13
+        Me.PanelTwo.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'PictureBox1x
         '
@@ -3058,6 +3066,7 @@ Partial Public Class MainForm
         Me.PlotPanel.Name = "PlotPanel"
         Me.PlotPanel.Size = New System.Drawing.Size(780, 440)
         Me.PlotPanel.TabIndex = 15
+        Me.PlotPanel.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'ResultTextBox
         '
@@ -3409,28 +3418,28 @@ Partial Public Class MainForm
         Me.TabPage1.TabIndex = 6
         Me.TabPage1.Text = "TabPage1"
         '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(360, 200)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.Text = "GroupBox1"
+        '
         'checkBox1
         '
-        Me.checkBox1.Location = New System.Drawing.Point(8, 8)
+        Me.checkBox1.Location = New System.Drawing.Point(374, 8)
         Me.checkBox1.Name = "checkBox1"
         Me.checkBox1.Size = New System.Drawing.Size(130, 20)
-        Me.checkBox1.TabIndex = 0
+        Me.checkBox1.TabIndex = 1
         Me.checkBox1.Text = "checkBox1"
         '
         'ComboBoxUnits
         '
-        Me.ComboBoxUnits.Location = New System.Drawing.Point(144, 8)
+        Me.ComboBoxUnits.Location = New System.Drawing.Point(510, 8)
         Me.ComboBoxUnits.Name = "ComboBoxUnits"
         Me.ComboBoxUnits.Size = New System.Drawing.Size(130, 21)
-        Me.ComboBoxUnits.TabIndex = 1
-        '
-        'GroupBox1
-        '
-        Me.GroupBox1.Location = New System.Drawing.Point(280, 8)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(360, 200)
-        Me.GroupBox1.TabIndex = 2
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.ComboBoxUnits.TabIndex = 2
         '
         'Label1
         '
@@ -3510,7 +3519,7 @@ Partial Public Class MainForm
         Me.TxtUnitInput.Name = "TxtUnitInput"
         Me.TxtUnitInput.Size = New System.Drawing.Size(100, 20)
         Me.TxtUnitInput.TabIndex = 12
-        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.checkBox1, Me.ComboBoxUnits, Me.GroupBox1, Me.Label1, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
+        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.checkBox1, Me.ComboBoxUnits, Me.Label1, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
         '
         'RadioButton1
         '
