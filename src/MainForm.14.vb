@@ -253,7 +253,7 @@ Partial Public Class MainForm
     ''' the mouse movement. LastMousePoint is only read here and is never updated, so dx and dy are
     ''' measured from the point stored for it, not from the previous move event.
     ''' </summary>
-    Private Sub PanPictureOnDrag(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PanPictureOnDrag(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pb1.MouseMove
         If e.Button = MouseButtons.Left Then
             Dim dx, dy As Integer
 

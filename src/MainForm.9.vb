@@ -157,7 +157,7 @@ Partial Public Class MainForm
                 End Select
             ' Only child nodes reach the image actions below. Each entry calls ApplyImageAction
             ' with a mode number and a CPN value as its second argument.
-            Case CPN(133213185)
+            Case CPN(133175590)
                 tmpsz = CPN(133184044)
                 If Not IsNothing([as].Node.Parent) Then
                     ' Most entries use mode 1 and differ only in the second argument; modes 2 to 8
@@ -175,12 +175,12 @@ Partial Public Class MainForm
                             RecordFileLoader.ApplyImageAction(1, CPN(133213415))
                         Case CPN(133212949)
                             RecordFileLoader.ApplyImageAction(1, CPN(133212991))
-                        Case CPN(133212973)
+                        Case CPN(133207804)
                             tmpsz = CPN(133212973) 
                             ' Mode 2 reuses the CPN argument that the first record-file entry of
                             ' the previous case passes to LoadRecordFile.
                             RecordFileLoader.ApplyImageAction(2, CPN(133214094))
-                        Case CPN(133213021)
+                        Case CPN(133228506)
                             tmpsz = CPN(133211794)
                             ' Modes 3 to 8 all pass the same second argument as the first mode 1
                             ' entry above and differ only in the mode number. Unlike the mode 1
@@ -195,7 +195,7 @@ Partial Public Class MainForm
                             Else
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
-                        Case CPN(133213007)
+                        Case CPN(133228492)
                             tmpsz = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(4, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
@@ -203,7 +203,7 @@ Partial Public Class MainForm
                             Else
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
-                        Case CPN(133213054)
+                        Case CPN(133228543)
                             tmpsz = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(5, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
@@ -211,7 +211,7 @@ Partial Public Class MainForm
                             Else
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
-                        Case CPN(133213033)
+                        Case CPN(133228518)
                             tmpsz = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(6, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
@@ -219,7 +219,7 @@ Partial Public Class MainForm
                             Else
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
-                        Case CPN(133213076)
+                        Case CPN(133228053)
                             tmpsz = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(7, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
@@ -227,7 +227,7 @@ Partial Public Class MainForm
                             Else
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
-                        Case CPN(133213056)
+                        Case CPN(133228033)
                             tmpsz = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(8, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
