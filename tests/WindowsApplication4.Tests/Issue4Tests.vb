@@ -26,16 +26,19 @@ Public Class Issue4Tests
         End Try
     End Function
 
+    ' The unregistered title Sub Main gives the main window.
+    Private Shared ReadOnly Title As String = ResourceStrings.cpn(133176976) & ResourceStrings.cpn(133171530) & ResourceStrings.cpn(133176843) & ResourceStrings.cpn(133177054)
+
     <Fact>
     Public Sub StartShowsSplashThenMainWindowAndCountsTheLaunch()
         Dim seen = Start(0)
-        Assert.Equal(New String() {"frmsplash", "MainForm #133176976#133171530#133176843#133177054", "counter 1", "returned"}, seen)
+        Assert.Equal(New String() {"frmsplash", "MainForm " & Title, "counter 1", "returned"}, seen)
     End Sub
 
     <Fact>
     Public Sub TwentiethLaunchAsksForActivationAndAWrongEntryDoesNotRegister()
         Dim seen = Start(20)
-        Assert.Equal(New String() {"message", "ActivationForm", "counter 20", "password ", "title #133176976#133171530#133176843#133177054"}, seen)
+        Assert.Equal(New String() {"message", "ActivationForm", "counter 20", "password ", "title " & Title}, seen)
     End Sub
 
 End Class
