@@ -770,7 +770,7 @@ Partial Module Calculator
                             .GetAnswer2Label().Text = ResourceStrings.GetString(133224296)
                             .GetAnswer3Label().Text = ResourceStrings.GetString(133223623)
                             .GetAnswer4Label().Text = ResourceStrings.GetString(133223648)
-                            ShowLevelControls(2)
+                            ShowLevelControls(4)
                             .GetAnswerPrs7Label().Text = Format(_lastResult, NumberFormat)
                             .GetAnswerPrs8Label().Text = Format(SecondResult, NumberFormat)
                             .GetAnswerPrs9Label().Text = Format(_calcValue14, NumberFormat)
@@ -812,7 +812,7 @@ Partial Module Calculator
                             .GetAnswer4Label().Text = ResourceStrings.GetString(133222771)
                             .GetAnswer5Label().Text = ResourceStrings.GetString(133222798)
                             .GetAnswer6Label().Text = ResourceStrings.GetString(133222827)
-                            ShowLevelControls(2)
+                            ShowLevelControls(6)
                             ' Shown out of computation order: _calcValue16 sits in Prs8, between
                             ' _lastResult and SecondResult.
                             .GetAnswerPrs7Label().Text = Format(_lastResult, NumberFormat)
@@ -885,8 +885,8 @@ Partial Module Calculator
                         ' _calcValue18 steps up from _calcValue7 using the third. Both use
                         ' _calcValue16 and _calcValue9, so they depend on the lines above running
                         ' first. A zero A, B or C makes a ratio infinite and _calcValue15 zero.
-                        _calcValue17 = _calcValue8 - _calcValue16 * _lastResult * _calcValue9
-                        _calcValue18 = _calcValue7 + _calcValue16 * _calcValue14 * _calcValue9
+                        _calcValue17 = _calcValue8 - _calcValue16 * _lastResult / _calcValue9
+                        _calcValue18 = _calcValue7 + _calcValue16 * _calcValue14 / _calcValue9
                         With WindowsApplication4.frmsolutions.DefInstance
                             .lab_ans_1.Text = ResourceStrings.GetString(133225838)
                             .GetAnswer2Label().Text = ResourceStrings.GetString(133225881)
@@ -983,11 +983,11 @@ Partial Module Calculator
                         .GetLabel062().Text = ResourceStrings.GetString(133224607)
                         helpText = ResourceStrings.GetString(133224631)
                     ElseIf TypeOf source Is Button Then
-                        ' _lastResult = 2 × _calcValue8 × ElasticModulus × (A² − B²) ÷ 4. The two
+                        ' _lastResult = 2 × ThirdParameter × ElasticModulus × (A² − B²) ÷ 4. The two
                         ' further values multiply it by (C − _calcValue7), with D for SecondResult
                         ' and E for _calcValue14. If the other factors are positive, A smaller
                         ' than B makes all three negative.
-                        _lastResult = 2 * _calcValue8 * ElasticModulus * (DimensionA ^ 2 - DimensionB ^ 2) / 4
+                        _lastResult = 2 * ThirdParameter * ElasticModulus * (DimensionA ^ 2 - DimensionB ^ 2) / 4
                         SecondResult = DimensionD * _lastResult * (DimensionC - _calcValue7)
                         _calcValue14 = DimensionE * _lastResult * (DimensionC - _calcValue7)
                         With WindowsApplication4.frmsolutions.DefInstance
@@ -1170,12 +1170,12 @@ Partial Module Calculator
                         helpText = ResourceStrings.GetString(133246102)
                         SetHelpText(9, helpText)
                     ElseIf TypeOf source Is Button Then
-                        ' _lastResult = E × sin C, with C in radians, and SecondResult = √(2D ÷
-                        ' _lastResult). Example: E = 9.81, C = π/2, D = 19.62 gives 9.81 and √4 =
-                        ' 2. A negative quotient gives NaN from Math.Sqrt, and sin C = 0 gives
+                        ' _lastResult = D × sin B, with B in radians, and SecondResult = √(2C ÷
+                        ' _lastResult). Example: D = 9.81, B = π/2, C = 19.62 gives 9.81 and √4 =
+                        ' 2. A negative quotient gives NaN from Math.Sqrt, and sin B = 0 gives
                         ' infinity.
-                        _lastResult = DimensionE * Math.Sin(DimensionC)
-                        SecondResult = Math.Sqrt(2 * DimensionD / _lastResult)
+                        _lastResult = DimensionD * Math.Sin(DimensionB)
+                        SecondResult = Math.Sqrt(2 * DimensionC / _lastResult)
                         With WindowsApplication4.frmsolutions.DefInstance
                             .lab_ans_1.Text = ResourceStrings.GetString(133245849)
                             .GetAnswer2Label().Text = ResourceStrings.GetString(133245874)
@@ -1243,9 +1243,9 @@ Partial Module Calculator
                         helpText = ResourceStrings.GetString(133245017)
                         SetHelpText(9, helpText)
                     ElseIf TypeOf source Is Button Then
-                        ' D appears twice, so _lastResult = A × B × D² × sin C ÷ (A + B). Example:
-                        ' A = B = 1, D = 2, C = π/2 gives 4 ÷ 2 = 2, and SecondResult = 2 + 2 = 4.
-                        _lastResult = DimensionB * DimensionD * DimensionA * DimensionD * Math.Sin(DimensionC) / (DimensionA + DimensionB)
+                        ' _lastResult = (B × D − A × D × sin C) ÷ (A + B). Example: A = 1, B = 3,
+                        ' D = 10, C = π/6 gives (30 − 5) ÷ 4 = 6.25, and SecondResult = 5 + 6.25 = 11.25.
+                        _lastResult = (DimensionB * DimensionD - DimensionA * DimensionD * Math.Sin(DimensionC)) / (DimensionA + DimensionB)
                         SecondResult = DimensionA * DimensionD * Math.Sin(DimensionC) + DimensionA * _lastResult
                         With WindowsApplication4.frmsolutions.DefInstance
                             .lab_ans_1.Text = ResourceStrings.GetString(133246610)

@@ -506,7 +506,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetLabel062() As System.Windows.Forms.Label
-        Return Label062
+        Return LabEqus7
     End Function
 
     Friend Function GetLabel07() As System.Windows.Forms.Label
