@@ -56,10 +56,10 @@ Public Class Issue6Tests
     Private Shared Sub Calculate(ByVal formulaId As Integer, ByVal ParamArray values() As String)
         Dim form As MainForm = MainForm.DefInstance
         Dim boxes() As TextBox = {form.GetInputBox10(), form.GetInputBox01(), form.GetInputBox02(), form.GetInputBox03(), form.GetInputBox04(), form.GetInputBox05(), form.GetInputBox06(), form.GetInputBox07(), form.GetInputBox08(), form.GetInputBox09()}
-        ' The program shows its main window before any click.
-        form.Show()
-        ' A formula selection reports the missing picture file through the error tail.
+        ' The program shows its main window before any click. A formula selection (also one
+        ' made before the window was shown) reports the missing picture file through the error tail.
         WithDialogsClosed(Sub()
+                              form.Show()
                               FindMenuItem(form.Menu, ResourceStrings.cpn(133210566)).PerformClick()
                               form.treeView1.SelectedNode = FindNode(form.treeView1, ResourceStrings.GetString(formulaId))
                           End Sub)
