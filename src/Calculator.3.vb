@@ -13,8 +13,8 @@ Partial Module Calculator
         ' to the SetHelpText call after the Select.
         Dim helpText As String = String.Empty
         ' Any runtime error below, such as a failed CDbl conversion, jumps straight to L1. The
-        ' rest of the case is skipped, including the results dialog, and no message is shown.
-        ' EndOperation still runs. There is no Resume, so the method ends after L1.
+        ' rest of the case is skipped, including the results dialog, and EndOperation reports
+        ' the error. There is no Resume, so the method ends after L1.
         On Error GoTo L1
         If TypeOf source Is TreeView Then
             ' This is the default status for a tree selection. Cases that don't assign
