@@ -59,9 +59,10 @@ Partial Public Class MainForm
                 Else
                     treeView1.SelectedNode = [as].Node.Parent
                 End If
-            ' From here on the CPN values are compared without UCase. Otherwise the pattern
-            ' matches the cases above, routed to MainFormActions.SelectItem.
-            Case CPN(133210354)
+            ' The same id as the data-files mode set in MainForm.16 and MainForm.8, so it is
+            ' wrapped in UCase too. Otherwise the pattern matches the cases above, routed to
+            ' MainFormActions.SelectItem. From here on the CPN values are compared without UCase.
+            Case UCase(CPN(133210242))
                 If Not IsNothing([as].Node.Parent) Then
                     MainFormActions.SelectItem([as].Node.Text, CStr([as].Node.Parent.Index), [as].Node.Index)
                     treeView1.SelectedNode = [as].Node.Parent

@@ -361,8 +361,10 @@ Module MainFormActions
                         End If
                         str1 = String.Empty
                         ' Writes one line per grid row, using the same separator and trimming as
-                        ' the header.
+                        ' the header. The new-row placeholder at the end holds no data and is
+                        ' not written.
                         For j = 0 To .GetGridView().Rows.Count - 1
+                            If .GetGridView().Rows(j).IsNewRow Then Exit For
                             For k = 0 To .GetGridView().Columns.Count - 1
                                 ' VB's & turns a cell whose Value is Nothing into an empty field,
                                 ' so blank cells still keep their position between separators.
@@ -376,7 +378,7 @@ Module MainFormActions
                         ' Closing flushes the buffered lines to disk.
                         sw.Close()
                     End If
-                    .GetDlgfile().Dispose()
+                    .GetSaveFileDialog1().Dispose()
                 Case 4
                     ' Each call flips the grid between editable and read-only.
                     If .GetGridView().ReadOnly Then

@@ -851,8 +851,9 @@ ErrorHandler:
                 While Not EOF(1)
                     Input(1, StrLine)
                     If UCase(StrLine) = UCase(str2) Then
-                        ' The 24 fields after the matched one are read in order; the first of them
-                        ' is shown in GetLabel17.
+                        ' The 23 fields after the matched one, the rest of the 24-field record
+                        ' LoadRecordFile counts, are read in order; the first of them is shown in
+                        ' GetLabel17.
                         Input(1, StrLine)
                         Input(1, a1)
                         Input(1, b1)
@@ -876,7 +877,6 @@ ErrorHandler:
                         Input(1, th2)
                         Input(1, Tmin)
                         Input(1, Tmax)
-                        Input(1, Ksplit)
                         frmObj.GetLabel17().Text = StrLine
                         ' a1 is shown as read, without the NULL check the following fields get.
                         frmObj.Label37.Text = a1
@@ -974,9 +974,9 @@ ErrorHandler:
                         ' The record is fully read, so the file is closed here; the remaining
                         ' steps use only the form.
                         FileClose(1)
-                        ' If the text is Nothing, 298 is put in and the Sub ends before the
+                        ' If the text is empty, 298 is put in and the Sub ends before the
                         ' recalculation below.
-                        If IsNothing(frmObj.GetTextBox03().Text) Then
+                        If frmObj.GetTextBox03().Text = String.Empty Then
                             frmObj.GetTextBox03().Text = 298
                             Exit Sub
                         End If
@@ -995,9 +995,9 @@ ErrorHandler:
                             ' NULL in Ma, Vap or temp1 raises error 13 here.
                             frmObj.Label25.Text = CDbl(Z + (Ma * frmObj.GetTextBox03().Text) + (Vap * (frmObj.GetTextBox03().Text ^ 2)) + (temp1 * (frmObj.GetTextBox03().Text ^ 3)))
                         End If
-                        ' Same rule for the second temperature box: Nothing becomes 298 and the
+                        ' Same rule for the second temperature box: empty becomes 298 and the
                         ' Sub ends.
-                        If IsNothing(frmObj.GetText16().Text) Then
+                        If frmObj.GetText16().Text = String.Empty Then
                             frmObj.GetText16().Text = 298
                             Exit Sub
                         End If
