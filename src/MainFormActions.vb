@@ -72,8 +72,9 @@ Module MainFormActions
                     End While
                     shr1.Close()
                     ' Sizes the rows before any cell is written, so Item(k, j) can address every
-                    ' row directly in the second pass.
-                    .GetGridView().RowCount = i
+                    ' row directly in the second pass. The i rows are added ahead of the grid's
+                    ' new-row placeholder, so the last data line does not land in it.
+                    .GetGridView().Rows.Add(i)
                     ' Discards the header so that j = 0 lines up with the first data line.
                     data1 = shr.ReadLine
 
