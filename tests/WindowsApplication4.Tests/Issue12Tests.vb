@@ -1,6 +1,5 @@
 Imports WindowsApplication4
 
-<Collection("MainForm")>
 Public Class Issue12Tests
 
     ' Builds the data-files tree in its mode, as the menu and tab 3 do, and clicks a leaf. Under

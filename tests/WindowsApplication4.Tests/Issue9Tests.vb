@@ -1,6 +1,5 @@
 Imports WindowsApplication4
 
-<Collection("MainForm")>
 Public Class Issue9Tests
 
     ' Opens the records tree as the data-sets menu does, so a node is selected when the combo's
@@ -78,7 +77,7 @@ Public Class Issue9Tests
                            End Sub
         t.Start()
         RecordFileLoader.LoadRecordFile("NoSuchFile.dat")
-        t.Stop()
+        t.Dispose()
         Assert.Equal(1, shown)
         Assert.Equal(0, f.Combox_dataload.Items.Count)
         Assert.Equal(0, Err.Number)
