@@ -625,8 +625,13 @@ Partial Public Class MainForm
         Return Label22
     End Function
 
+    ' Heading labels of the mixture view. Label23 and Label26 are value labels of the same view
+    ' (RecordFileLoader), so these two headings are controls of their own.
+    Friend WithEvents LabelHeading23 As System.Windows.Forms.Label
+    Friend WithEvents LabelHeading26 As System.Windows.Forms.Label
+
     Friend Function GetLabel23() As System.Windows.Forms.Label
-        Return Label23
+        Return LabelHeading23
     End Function
 
     Friend Function GetLabel232() As System.Windows.Forms.Label
@@ -650,7 +655,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetLabel26() As System.Windows.Forms.Label
-        Return Label26
+        Return LabelHeading26
     End Function
 
     Friend Function GetLabel262() As System.Windows.Forms.Label
@@ -2543,6 +2548,24 @@ Partial Public Class MainForm
         Me.Label9.Size = New System.Drawing.Size(130, 20)
         Me.Label9.TabIndex = 101
         Me.Label9.Text = "Label9"
+        '
+        'LabelHeading23
+        '
+        Me.LabelHeading23 = New System.Windows.Forms.Label()
+        Me.LabelHeading23.Location = New System.Drawing.Point(416, 1504)
+        Me.LabelHeading23.Name = "LabelHeading23"
+        Me.LabelHeading23.Size = New System.Drawing.Size(130, 20)
+        Me.LabelHeading23.TabIndex = 101
+        Me.Tabchemical.Controls.Add(Me.LabelHeading23)
+        '
+        'LabelHeading26
+        '
+        Me.LabelHeading26 = New System.Windows.Forms.Label()
+        Me.LabelHeading26.Location = New System.Drawing.Point(552, 1504)
+        Me.LabelHeading26.Name = "LabelHeading26"
+        Me.LabelHeading26.Size = New System.Drawing.Size(130, 20)
+        Me.LabelHeading26.TabIndex = 101
+        Me.Tabchemical.Controls.Add(Me.LabelHeading26)
         '
         'm_dgv_MB
         '

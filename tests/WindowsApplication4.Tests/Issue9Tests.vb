@@ -45,7 +45,9 @@ Public Class Issue9Tests
         RecordFileLoader.LookupRecord("Mixture.dat", "Methanol-Water")
         Assert.Equal("Liquid", f.GetLabel17().Text)
         Assert.Equal(10 ^ (-1843 * (1 / 298 - 1 / 337.8)), CDbl(f.Label28.Text), 6)
+        Assert.Equal("273", f.Label23.Text)
         Assert.Equal("337", f.Label7.Text)
+        Assert.Equal(ResourceStrings.GetString(133320359), f.GetLabel23().Text)
         Assert.Equal(Math.Exp(18.5875 - 3626.55 / (298 - 34.29)), CDbl(f.Label24.Text), 6)
     End Sub
 
