@@ -24,8 +24,13 @@ Public Class MainWindowTests
         Next
         f.tabmain.SelectedIndex = 0
 
-        ' The formula-tree command shows no trial message: it builds its tree on tab 1.
-        MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133210566)).PerformClick()
+        ' The formula-tree command shows no trial message: it builds its tree on tab 1. Its first
+        ' formula reports the missing picture file, which the timer closes.
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList().ForEach(Sub(o) o.Close())
+            closer.Start()
+            MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133210566)).PerformClick()
+        End Using
         Assert.Equal(1, f.tabmain.SelectedIndex)
         Assert.Equal(6, f.treeView1.Nodes.Count)
         Assert.Same(f.treeView1.Nodes(0).Nodes(0), f.treeView1.SelectedNode)
