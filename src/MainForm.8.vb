@@ -244,7 +244,7 @@ Partial Public Class MainForm
                 ' Nodes(0).Nodes(0).
                 Calculator.HandleSelection(_activeTree.SelectedNode.Text, 0, 0, _activeTree)
             Case ResourceStrings.cpn(133176140)
-                HelpDialog.ece().ShowDialog()
+                HelpDialog.GetInstance().ShowDialog()
             Case UCase(ResourceStrings.cpn(133175703))
                 If bol_register = False Then
                     MsgBox(ResourceStrings.cpn(133210907) & Calculator.ItemText1 & ResourceStrings.cpn(133210938))
