@@ -90,7 +90,7 @@ Friend NotInheritable Class UnitSettingsForm
             ' A missing value reads as "0", which leaves the checkbox cleared.
             curval = CStr(rk.GetValue("NumericDecimalPlaces", "0"))
 
-            If curval.Contains(" ") Then
+            If curval.Contains("¯") Then
                 chkscinotation.Checked = True
             Else
                 chkscinotation.Checked = False
