@@ -158,7 +158,7 @@ Partial Module Calculator
 
         With MainForm.DefInstance
             .GetLabel27().Text = 0
-            .GetTb2().Text = 0
+            .GetInitialYValue().Text = 0
             .GetLabel292().Text = 0
             .GetLabel35().Text = 0
             .GetLabel34().Text = 0
@@ -169,7 +169,7 @@ Partial Module Calculator
             .GetLabel022().Text = 0
             .GetLabel372().Text = 0
             .GetLabel362().Text = 0
-            .GetTbDelrop().Text = 0
+            .GetPdeTermLabel().Text = 0
             .GetLabel08().Text = 0
             .GetLabel07().Text = 0
             .GetLabel06().Text = 0
@@ -177,6 +177,7 @@ Partial Module Calculator
             .GetLabel05().Text = 0
             .GetLabel042().Text = 0
             .GetLabel032().Text = 0
+            .GetLabel10().Text = 0
         End With
     End Sub
     ''' <summary>

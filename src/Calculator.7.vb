@@ -20,19 +20,19 @@ Partial Module Calculator
                 With MainForm.DefInstance
                     ' Each of these three lines sums seven different MainForm labels, giving three
                     ' independent totals that feed the three answers below.
-                    px104 = CDbl(.GetLabel27().Text) + CDbl(.GetLabel28().Text) + CDbl(.GetLabel292().Text) + CDbl(.GetLabel35().Text) + CDbl(.GetLabel34().Text) + CDbl(.GetLabel33().Text) + CDbl(.GetLabel322().Text)
-                    px107 = CDbl(.GetLabel312().Text) + CDbl(.GetLabel30().Text) + CDbl(.GetLabel022().Text) + CDbl(.GetLabel372().Text) + CDbl(.GetLabel362().Text) + CDbl(.GetLabel09().Text) + CDbl(.GetLabel08().Text)
+                    px104 = CDbl(.GetLabel27().Text) + CDbl(.GetInitialYValue().Text) + CDbl(.GetLabel292().Text) + CDbl(.GetLabel35().Text) + CDbl(.GetLabel34().Text) + CDbl(.GetLabel33().Text) + CDbl(.GetLabel322().Text)
+                    px107 = CDbl(.GetLabel312().Text) + CDbl(.GetLabel30().Text) + CDbl(.GetLabel022().Text) + CDbl(.GetLabel372().Text) + CDbl(.GetLabel362().Text) + CDbl(.GetPdeTermLabel().Text) + CDbl(.GetLabel08().Text)
                     px101 = CDbl(.GetLabel07().Text) + CDbl(.GetLabel06().Text) + CDbl(.GetLabel11().Text) + CDbl(.GetLabel05().Text) + CDbl(.GetLabel042().Text) + CDbl(.GetLabel032().Text) + CDbl(.GetLabel10().Text)
                     ' Inside this nested With, the leading dot refers to the solutions dialog, so
                     ' MainForm values must be named in full.
                     With frmsolutions.DefInstance
-                        .lab_ans_1.Visible = True : .GetAnswer2Label().Visible = True : .GetAnswer3Label().Visible = True : .GetAnswer4Label().Visible = True : .GetAnswerPrs8Label().Visible = True : .GetAnswerPrs9Label().Visible = True
+                        .lab_ans_1.Visible = True : .GetAnswer2Label().Visible = True : .GetAnswer3Label().Visible = True : .GetAnswerPrs7Label().Visible = True : .GetAnswerPrs8Label().Visible = True : .GetAnswerPrs9Label().Visible = True
                         .lab_ans_1.Text = ResourceStrings.GetString(133249262)
                         .GetAnswer2Label().Text = ResourceStrings.GetString(133236501)
                         .GetAnswer3Label().Text = ResourceStrings.GetString(133236530)
                         ' For example, InputBox12 = 10 and px104 = 0.5 give 0.567 + 0.5 − 0.25 =
                         ' 0.817 in the denominator, so the answer is about 12.24.
-                        .GetAnswer4Label().Text = Format(CDbl(MainForm.DefInstance.GetInputBox12().Text) / (0.567 + px104 - (px104 ^ 2)), NumberFormat)
+                        .GetAnswerPrs7Label().Text = Format(CDbl(MainForm.DefInstance.GetInputBox12().Text) / (0.567 + px104 - (px104 ^ 2)), NumberFormat)
                         ' Because ^ binds tighter than /, the square applies to the sum only. For
                         ' example, InputBox11 = 2 and px107 = 0.66 give 2 / 1.0² = 2.
                         .GetAnswerPrs8Label().Text = Format(CDbl(MainForm.DefInstance.GetInputBox11().Text) / (0.34 + px107) ^ 2, NumberFormat)
@@ -46,18 +46,18 @@ Partial Module Calculator
                 px104 = 1.1730000000000002E-13 * ((CDbl(MainForm.DefInstance.GetInputBox12().Text) * CDbl(MainForm.DefInstance.GetInputBox11().Text)) ^ 0.5) * CDbl(MainForm.DefInstance.GetTextBox02().Text)
                 ' The sum of Label27 and Label28 is raised to 0.6 and multiplied by TextBox01;
                 ' this becomes the divisor on the next answer line.
-                px107 = CDbl(MainForm.DefInstance.GetTextBox01().Text) * (CDbl(MainForm.DefInstance.GetLabel27().Text) + CDbl(MainForm.DefInstance.GetLabel28().Text)) ^ 0.6
+                px107 = CDbl(MainForm.DefInstance.GetTextBox01().Text) * (CDbl(MainForm.DefInstance.GetLabel27().Text) + CDbl(MainForm.DefInstance.GetInitialYValue().Text)) ^ 0.6
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236589)
                     ' Division by a zero px107 does not raise an error for Double; Format shows
                     ' Infinity or NaN instead.
-                    .GetAnswer4Label().Text = Format(px104 / px107, NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(px104 / px107, NumberFormat)
                     .lab_solution.Text = ResourceStrings.GetString(133236619)
                 End With
             Case ResourceStrings.GetString(133205989)
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236656)
                     .lab_solution.Text = ResourceStrings.GetString(133236691)
                     ' The reciprocal sum is square-rooted; for example, both boxes at 2 give (0.5
@@ -65,53 +65,53 @@ Partial Module Calculator
                     px104 = 1.0129999999999999E-07 * ((CDbl(MainForm.DefInstance.GetTextBox01().Text)) ^ 1.75) * ((1 / CDbl(MainForm.DefInstance.GetInputBox12().Text) + 1 / CDbl(MainForm.DefInstance.GetInputBox11().Text)) ^ 0.5)
                     ' The cube roots are added and then squared; for example, Label27 = 8 and
                     ' Label28 = 27 give (2 + 3)² = 25, times TextBox02.
-                    px107 = CDbl(MainForm.DefInstance.GetTextBox02().Text) * ((CDbl(MainForm.DefInstance.GetLabel27().Text) ^ (1 / 3) + CDbl(MainForm.DefInstance.GetLabel28().Text) ^ (1 / 3)) ^ 2)
-                    .GetAnswer4Label().Text = Format(px104 / px107, NumberFormat)
+                    px107 = CDbl(MainForm.DefInstance.GetTextBox02().Text) * ((CDbl(MainForm.DefInstance.GetLabel27().Text) ^ (1 / 3) + CDbl(MainForm.DefInstance.GetInitialYValue().Text) ^ (1 / 3)) ^ 2)
+                    .GetAnswerPrs7Label().Text = Format(px104 / px107, NumberFormat)
                 End With
             Case ResourceStrings.GetString(133205522)
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236733)
                     .lab_solution.Text = ResourceStrings.GetString(133236245)
                     ' Sums six of the seven labels from the first case, without Label322.
                     ' InputBox11 is then added, and the total is divided by InputBox12.
-                    px104 = CDbl(MainForm.DefInstance.GetLabel27().Text) + CDbl(MainForm.DefInstance.GetLabel28().Text) + CDbl(MainForm.DefInstance.GetLabel292().Text) + CDbl(MainForm.DefInstance.GetLabel35().Text) + CDbl(MainForm.DefInstance.GetLabel34().Text) + CDbl(MainForm.DefInstance.GetLabel33().Text)
+                    px104 = CDbl(MainForm.DefInstance.GetLabel27().Text) + CDbl(MainForm.DefInstance.GetInitialYValue().Text) + CDbl(MainForm.DefInstance.GetLabel292().Text) + CDbl(MainForm.DefInstance.GetLabel35().Text) + CDbl(MainForm.DefInstance.GetLabel34().Text) + CDbl(MainForm.DefInstance.GetLabel33().Text)
                     px104 += CDbl(MainForm.DefInstance.GetInputBox11().Text)
-                    .GetAnswer4Label().Text = Format(px104 / CDbl(MainForm.DefInstance.GetInputBox12().Text), NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(px104 / CDbl(MainForm.DefInstance.GetInputBox12().Text), NumberFormat)
                 End With
             Case ResourceStrings.GetString(133205506)
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236267)
                     .lab_solution.Text = ResourceStrings.GetString(133236303)
                     px104 = CDbl(MainForm.DefInstance.GetLabel27().Text) * CDbl(MainForm.DefInstance.GetInputBox11().Text) * 0.001 / CDbl(MainForm.DefInstance.GetInputBox12().Text) - 2.9
                     px104 = 10 ^ px104
-                    .GetAnswer4Label().Text = Format(10 ^ px104 / 10, NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(10 ^ px104 / 10, NumberFormat)
                 End With
             Case ResourceStrings.GetString(133205556)
                 px107 = CDbl(MainForm.DefInstance.GetInputBox12().Text)
                 px101 = CDbl(MainForm.DefInstance.GetInputBox11().Text)
                 px104 = CDbl(MainForm.DefInstance.GetTextBox02().Text)
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236328)
                     .lab_solution.Text = ResourceStrings.GetString(133236352)
                     ' For example, px101 = 2 and px107 = 2 give 16 / 2 = 8, whose cube root is 2;
                     ' that is then scaled by px104 and the constant.
-                    .GetAnswer4Label().Text = Format(3.5600000000000005E-05 * px104 * ((px101 ^ 4 / px107) ^ (1 / 3)), NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(3.5600000000000005E-05 * px104 * ((px101 ^ 4 / px107) ^ (1 / 3)), NumberFormat)
                 End With
             Case ResourceStrings.GetString(133205536)
                 px103 = CDbl(MainForm.DefInstance.GetInputBox12().Text)
                 px106 = CDbl(MainForm.DefInstance.GetInputBox11().Text)
                 px109 = CDbl(MainForm.DefInstance.GetTextBox02().Text)
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer4Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswerPrs7Label().Visible = True
                     ' Uses the same caption text as the previous case.
                     .lab_ans_1.Text = ResourceStrings.GetString(133236328)
                     .lab_solution.Text = ResourceStrings.GetString(133236447)
                     ' For example, 2, 1 and 5.2 give 10.4 / 5.2 = 2 and 1 + 2 = 3, so the answer
                     ' is 6.
-                    .GetAnswer4Label().Text = Format(px103 * (px106 + 10.4 / px109), NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(px103 * (px106 + 10.4 / px109), NumberFormat)
                 End With
             Case ResourceStrings.GetString(133205582)
                 ' Each box with a positive Val adds its count times a fixed weight. For example,
@@ -144,12 +144,12 @@ Partial Module Calculator
                 If Val(CStr(MainForm.DefInstance.GetTextBox10().Text)) > 0 Then px101 += CDbl(MainForm.DefInstance.GetTextBox10().Text) * 8.5
                 If Val(CStr(MainForm.DefInstance.GetTextBox09().Text)) > 0 Then px101 += CDbl(MainForm.DefInstance.GetTextBox09().Text) * 6.1
                 With frmsolutions.DefInstance
-                    .lab_ans_1.Visible = True : .GetAnswer2Label().Visible = True : .GetAnswer4Label().Visible = True : .GetAnswerPrs8Label().Visible = True
+                    .lab_ans_1.Visible = True : .GetAnswer2Label().Visible = True : .GetAnswerPrs7Label().Visible = True : .GetAnswerPrs8Label().Visible = True
                     .lab_ans_1.Text = ResourceStrings.GetString(133236476)
                     .GetAnswer2Label().Text = ResourceStrings.GetString(133236450)
                     .lab_solution.Text = ResourceStrings.GetString(133235970)
                     ' The weighted total is shown as-is and also reused in the next answer.
-                    .GetAnswer4Label().Text = Format(px101, NumberFormat)
+                    .GetAnswerPrs7Label().Text = Format(px101, NumberFormat)
                     ' The quotient is raised to the fourth power and scaled by 1e-12. For example,
                     ' px101 = 10, TextBox07 − TextBox08 = 100 and TextBox06 = 10 give 100^4 ×
                     ' 1e-12 = 1e-4.

@@ -127,7 +127,7 @@ Friend NotInheritable Class CalculatorForm3
             total += CDbl(ValueInput19.Text) * -0.0475
         End If
         ' CStr formats the total using the current culture.
-        WindowsApplication4.MainForm.DefInstance.ActivityCoefficientText.Text = CStr(total)
+        WindowsApplication4.MainForm.DefInstance.GetInitialYValue().Text = CStr(total)
         GetDefaultInstance().Close()
 ' Runtime errors jump here before the result is written. One example is "3abc", which Val reads as
 ' 3 but CDbl cannot convert.

@@ -56,8 +56,8 @@ Partial Friend NotInheritable Class ConverterForm
         If Val(SecondInputBox.Text) > 0 Then result = result + SecondInputBox.Text * 22.19
         If Val(ThirdInputBox.Text) > 0 Then result = result + ThirdInputBox.Text * 25.96
 
-        ' The sum is written unformatted to Label8 of the main form's default instance.
-        WindowsApplication4.MainForm.DefInstance.Label8.Text = CStr(result)
+        ' The sum is written unformatted to the main form's InitialYValue slot.
+        WindowsApplication4.MainForm.DefInstance.GetInitialYValue().Text = CStr(result)
         GetInstance().Close()
 ' Runtime errors above, such as a failed implicit conversion, jump here.
 Err_CalculateButton_Click:

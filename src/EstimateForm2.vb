@@ -80,7 +80,7 @@ Partial Friend NotInheritable Class EstimateForm2
 
         ' All three totals are written as plain CStr text, so there is no rounding.
         WindowsApplication4.MainForm.DefInstance.GetLabel33().Text = CStr(sum1)
-        WindowsApplication4.MainForm.DefInstance.__nf36517625d2f64cb693badb1().Text = CStr(sum2)
+        WindowsApplication4.MainForm.DefInstance.GetPdeTermLabel().Text = CStr(sum2)
         WindowsApplication4.MainForm.DefInstance.GetLabel032().Text = CStr(sum3)
 
         Instance().Close()

@@ -75,7 +75,7 @@ Partial Public Class MainForm
     ''' mapped to that caption. ShowDialog is modal, so the handler does not return until the dialog
     ''' closes. A caption that matches no case opens nothing.
     ''' </summary>
-    Private Sub ShowMainDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowMainDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton09.Click
         Select Case GetActionButton09().Text
             Case ResourceStrings.GetString(133202127)
                 CalculatorForm4.GetInstance().ShowDialog()
@@ -93,7 +93,7 @@ Partial Public Class MainForm
                 ScoreForm.GetInstance().ShowDialog()
         End Select
     End Sub
-    Private Sub ShowSecondaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSecondaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton08.Click
         Select Case GetActionButton08().Text
             Case ResourceStrings.GetString(133205852)
                 RateCalculatorForm.GetInstance().ShowDialog()
@@ -119,7 +119,7 @@ Partial Public Class MainForm
     ''' The caption keys 133173306 and 133205863 are also used in ShowPairedDialog. The same caption
     ''' opens a different dialog depending on which button carries it.
     ''' </summary>
-    Private Sub ShowTertiaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowTertiaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton07.Click
         Select Case GetActionButton07().Text
             Case ResourceStrings.GetString(133173306)
                 CalculatorForm7.GetInstance().ShowDialog()
@@ -132,7 +132,7 @@ Partial Public Class MainForm
     ''' The mapping runs in the opposite direction to ShowTertiaryDialog: key 133205863 opens
     ''' TotalsForm here, and key 133173306 opens CalculatorForm6.
     ''' </summary>
-    Private Sub ShowPairedDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowPairedDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton06.Click
         Select Case GetActionButton06().Text
             Case ResourceStrings.GetString(133205863)
                 TotalsForm.GetInstance().ShowDialog()
@@ -144,7 +144,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Opens one of two setup dialogs, chosen by the fifth action button's caption.
     ''' </summary>
-    Private Sub ShowSetupDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSetupDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton05.Click
         Select Case GetActionButton05().Text
             Case ResourceStrings.GetString(133205912)
                 CalculatorForm5.GetDefaultInstance().ShowDialog()
@@ -156,7 +156,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Opens one of the two estimation dialogs, chosen by the fourth action button's caption.
     ''' </summary>
-    Private Sub ShowCalibrationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowCalibrationDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton04.Click
         Select Case GetActionButton04().Text
             Case ResourceStrings.GetString(133205946)
                 EstimateForm2.Instance().ShowDialog()
@@ -169,14 +169,14 @@ Partial Public Class MainForm
     ''' Unlike its siblings, this handler does not check any caption. It always opens CalculatorForm
     ''' modally.
     ''' </summary>
-    Private Sub ShowRunDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowRunDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton03.Click
         CalculatorForm.GetInstance().ShowDialog()
     End Sub
     ''' <summary>
     ''' Maps the selected tree node's upper-cased text to a solution key and hands that key to the
     ''' calculator. Nodes outside the eight listed cases are ignored.
     ''' </summary>
-    Private Sub ApplyNodeCommand(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyNodeCommand(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnApply.Click
          Select Case treeView1.SelectedNode.Text.ToUpper
             Case ResourceStrings.GetString(133214147)
                 Calculator.CalculateSolution(ResourceStrings.GetString(133205975))
@@ -213,7 +213,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Always computes with one fixed solution key, whatever node or button state is current.
     ''' </summary>
-    Private Sub RunSelectedAction(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunSelectedAction(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button02.Click
         Calculator.CalculateSolution(ResourceStrings.GetString(133205582))
     End Sub
     ''' <summary>

@@ -107,18 +107,6 @@ Partial Public Class MainForm
     Friend WithEvents Y2Caption As System.Windows.Forms.Label
     Friend WithEvents Y2Value As System.Windows.Forms.Label
 
-    Friend ReadOnly Property _r_dr_2() As System.Windows.Forms.Label
-        Get
-            Return Label28
-        End Get
-    End Property
-
-    Friend ReadOnly Property ActivityCoefficientText() As System.Windows.Forms.Label
-        Get
-            Return Label28
-        End Get
-    End Property
-
     Friend ReadOnly Property panel_units() As System.Windows.Forms.Panel
         Get
             Return PanelUnits
@@ -271,10 +259,6 @@ Partial Public Class MainForm
 
     Friend Function __nf191c5e17f699291a8343e64() As System.Windows.Forms.Label
         Return LabGr4
-    End Function
-
-    Friend Function __nf36517625d2f64cb693badb1() As System.Windows.Forms.Label
-        Return LabEqus10
     End Function
 
     Friend Function __nf7d7036c23c62821e01d05c3() As System.Windows.Forms.Label
@@ -953,14 +937,6 @@ Partial Public Class MainForm
         Return TabGrpControl
     End Function
 
-    Friend Function GetTb2() As System.Windows.Forms.Label
-        Return Label28
-    End Function
-
-    Friend Function GetTbDelrop() As System.Windows.Forms.Label
-        Return LabEqus10
-    End Function
-
     Friend Function GetTbox1() As System.Windows.Forms.TextBox
         Return Tbox1
     End Function
@@ -975,10 +951,6 @@ Partial Public Class MainForm
 
     Friend Function GetText16() As System.Windows.Forms.TextBox
         Return Text16
-    End Function
-
-    Friend Function GetText27() As System.Windows.Forms.Label
-        Return Label28
     End Function
 
     Friend Function GetTextBox01() As System.Windows.Forms.TextBox

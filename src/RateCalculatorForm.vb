@@ -91,7 +91,7 @@ Friend NotInheritable Class RateCalculatorForm
 			ge_den = InputBox5.Text * 0.154 + ge_den
 			ge_phot = InputBox5.Text * 0.036 + ge_phot
 		End If
-		WindowsApplication4.MainForm.DefInstance._r_dr_2.Text = CStr(ge)
+		WindowsApplication4.MainForm.DefInstance.GetInitialYValue().Text = CStr(ge)
 		WindowsApplication4.MainForm.DefInstance.GetLabel30().Text = CStr(ge_den)
 		WindowsApplication4.MainForm.DefInstance.GetLabel06().Text = CStr(ge_phot)
 		' Closes the shared default instance rather than Me, creating one first if none exists.

@@ -152,7 +152,7 @@ Friend NotInheritable Class WeightCalculatorForm2
         If Calculator.IsModeActive Then
             WindowsApplication4.MainForm.DefInstance.GetLabel27().Text = N27
         Else
-            WindowsApplication4.MainForm.DefInstance.GetText27().Text = N27
+            WindowsApplication4.MainForm.DefInstance.GetInitialYValue().Text = N27
         End If
         ' This closes the shared default instance, which is this form only when this form is the
         ' default.
