@@ -149,7 +149,7 @@ Partial Module Calculator
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249715), 1, 1))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249745), 3, 3))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249773), 4, 4))
-			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249286), 5, 5))
+			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133213727), 5, 5))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249374), 6, 6))
 			' This node uses image 6 as well, the same icon as the node before it.
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249347), 6, 6))
@@ -163,7 +163,7 @@ Partial Module Calculator
 			
 			_firstGroupNode.Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249497)))
 			
-			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249482), 8, 8))
+			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133213590), 8, 8))
 			
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249513), 9, 9))
 			' This node receives two children, in insertion order.
@@ -178,7 +178,7 @@ Partial Module Calculator
 			
 			_secondGroupNode.Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249151)))
 			
-			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249133), 11, 11))
+			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133213899), 11, 11))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249166), 12, 12))
 			
 		End With
@@ -221,10 +221,10 @@ Partial Module Calculator
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133176290), 6, 6))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249347), 6, 6))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249433), 7, 7))
-			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249482), 8, 8))
+			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133213590), 8, 8))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249513), 9, 9))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249075), 10, 10))
-			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249133), 11, 11))
+			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133213899), 11, 11))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249166), 12, 12))
 		End With
 	End Sub
