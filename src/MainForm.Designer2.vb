@@ -1229,6 +1229,7 @@ Partial Public Class MainForm
         Me.bmol = New System.Windows.Forms.TextBox()
         Me.bots_text = New System.Windows.Forms.TextBox()
         Me.Button01 = New System.Windows.Forms.Button()
+        Me.BtnApply = New System.Windows.Forms.Button()
         Me.Button02 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -2849,7 +2850,7 @@ Partial Public Class MainForm
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.amol, Me.bmol, Me.bots_text, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.Label11, Me.Label112, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label37, Me.Label7, Me.Label9, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights})
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
         '
         'Tabdatafiles
         '
@@ -4197,7 +4198,7 @@ Partial Public Class MainForm
         Me.TextBoxEqu9.Name = "TextBoxEqu9"
         Me.TextBoxEqu9.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu9.TabIndex = 72
-        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Button02, Me.Frame2_truss, Me.Label062, Me.Label192, Me.Label202, Me.Label21, Me.Label232, Me.Label262, Me.Label272, Me.Label302, Me.Label342, Me.Label38, Me.Label39, Me.Label40, Me.Label41, Me.Label42, Me.Label43, Me.Label44, Me.Label45, Me.Label46, Me.Label472, Me.Label48, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.Tbox1, Me.Tbox2, Me.Tbox3, Me.TextBox05, Me.TextBox06, Me.TextBox07, Me.TextBox08, Me.TextBox09, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
+        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Frame2_truss, Me.Label062, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
         '
         '_Label2_1
         '
@@ -4632,6 +4633,14 @@ Partial Public Class MainForm
         Me.TextBox02.Size = New System.Drawing.Size(100, 20)
         Me.TextBox02.TabIndex = 54
         '
+        'BtnApply
+        '
+        Me.BtnApply.Location = New System.Drawing.Point(644, 76)
+        Me.BtnApply.Name = "BtnApply"
+        Me.BtnApply.Size = New System.Drawing.Size(100, 24)
+        Me.BtnApply.TabIndex = 58
+        Me.BtnApply.Text = "BtnApply"
+        '
         'Y1Caption
         '
         Me.Y1Caption.Location = New System.Drawing.Point(220, 495)
@@ -4655,7 +4664,7 @@ Partial Public Class MainForm
         Me.Y2Value.Size = New System.Drawing.Size(130, 20)
         Me.Y2Value.TabIndex = 57
         Me.Y2Value.Text = "Y2Value"
-        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.Button1, Me.Button2, Me.ComboBox1, Me.DataStatementLabel, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label12, Me.Label27, Me.Label28, Me.Label292, Me.Label312, Me.Label322, Me.Label362, Me.Label372, Me.Label8, Me.LbInstru1, Me.LbPedCap, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.TextBox01, Me.TextBox02, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
+        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.Button02, Me.Button1, Me.Button2, Me.ComboBox1, Me.Label192, Me.Label202, Me.Label21, Me.Label232, Me.Label262, Me.Label272, Me.Label302, Me.Label342, Me.Label38, Me.Label39, Me.Label40, Me.Label41, Me.Label42, Me.Label43, Me.Label44, Me.Label45, Me.Label46, Me.Label472, Me.Label48, Me.Label8, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.Tbox1, Me.Tbox2, Me.Tbox3, Me.TextBox05, Me.TextBox06, Me.TextBox07, Me.TextBox08, Me.TextBox09, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28})
         '
         'DataGridViewData
         '
