@@ -5,17 +5,26 @@ Imports WindowsApplication4
 ' calculate button shows the answers in frmsolutions. Dialogs are modal, so a Timer drives them
 ' while ShowDialog runs.
 Public Class Issue8Tests
+    Implements IDisposable
 
-    Private Shared Function Main2() As MainForm
-        Dim f As MainForm = MainForm.DefInstance
-        If Not f.Visible Then f.Show()
-        f.tabmain.SelectedIndex = 2
+    Private _form As MainForm
+
+    ' The main window is shown (its buttons and tree act only then) and is disposed after each
+    ' test, so the next user of MainForm.DefInstance gets a fresh one.
+    Private Function Main2() As MainForm
+        _form = MainForm.DefInstance
         ' What tab 2's click runs once its edition check has passed (that check is left to the
         ' program's start): the mode and the full tree.
         Calculator.LabelText1 = ResourceStrings.GetString(133210607)
         Calculator.PopulateFullTree(ResourceStrings.GetString(133210136))
-        Return f
+        _form.tabmain.SelectedIndex = 2
+        _form.Show()
+        Return _form
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _form IsNot Nothing Then _form.Dispose()
+    End Sub
 
     ' Selects the full-tree node whose caption is the id the dispatcher tests. The tree captions of
     ' stages 1, 3, 4, 6 and 7 are hidden ids that code cannot pair with their cases, so for those
