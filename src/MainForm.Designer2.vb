@@ -882,7 +882,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetPdeTermLabel() As System.Windows.Forms.Label
-        Return LabEqus10
+        Return Label352
     End Function
 
     Friend Function GetPicture1() As System.Windows.Forms.PictureBox
@@ -1354,6 +1354,7 @@ Partial Public Class MainForm
         Me.Label342 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label352 = New System.Windows.Forms.Label()
         Me.Label362 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label372 = New System.Windows.Forms.Label()
@@ -2853,7 +2854,7 @@ Partial Public Class MainForm
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
         '
         'Tabdatafiles
         '
@@ -4477,6 +4478,14 @@ Partial Public Class MainForm
         Me.Label322.Size = New System.Drawing.Size(130, 20)
         Me.Label322.TabIndex = 33
         Me.Label322.Text = "Label322"
+        '
+        'Label352
+        '
+        Me.Label352.Location = New System.Drawing.Point(416, 185)
+        Me.Label352.Name = "Label352"
+        Me.Label352.Size = New System.Drawing.Size(130, 20)
+        Me.Label352.TabIndex = 59
+        Me.Label352.Text = "Label352"
         '
         'Label362
         '
