@@ -12,6 +12,8 @@ Public Class Issue8Tests
     ' The main window is shown (its buttons and tree act only then) and is disposed after each
     ' test, so the next user of MainForm.DefInstance gets a fresh one.
     Private Function Main2() As MainForm
+        ' A window another test has shown would dispatch tree clicks under its own mode.
+        If MainForm.DefInstance.IsHandleCreated Then MainForm.DefInstance.Dispose()
         _form = MainForm.DefInstance
         ' What tab 2's click runs once its edition check has passed (that check is left to the
         ' program's start): the mode and the full tree.
