@@ -8,10 +8,10 @@ Module AppSettings
 #End Region
     ''' <summary>
     ''' True when the character may stand just before an opening bracket without an implied
-    ''' multiplication: an operator or another opening bracket.
+    ''' multiplication: an operator, another opening bracket, or a function letter s, c or t.
     ''' </summary>
     Public Function wi(ByVal c As String) As Boolean
-        Return c <> "" AndAlso InStr("+-*/^(", c) > 0
+        Return c <> "" AndAlso InStr("+-*/^(sct", c) > 0
     End Function
 
 End Module

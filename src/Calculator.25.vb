@@ -331,7 +331,7 @@ Partial Module Calculator
             endValue = System.Convert.ToDouble(.GetFirstInc().Value)
             Dim stepValue As Double = System.Convert.ToDouble(.GetThirdInc().Value)
             Dim x As Double
-
+            GraphPlotter.Points = New ZedGraph.PointPairList
 
             ' VB evaluates the bounds once, before the loop starts. If the start is above the end
             ' and the step is positive, the body never runs and PlotFunction is still called.
@@ -339,8 +339,8 @@ Partial Module Calculator
                 ctest = Evaluate(expression, result, 0, .GetRichTextBox43(), .GetRichTextBox43(), x)
 
                 If ctest = True Then
-                    ' GraphPlotter.Points is not cleared in this method, so new points are
-                    ' appended to whatever it already holds.
+                    ' GraphPlotter.Points was started afresh above, so the curves already on
+                    ' the pane keep their own points.
                     GraphPlotter.Points.Add(x, result)
                 Else
                     ' The first point that fails stops the loop, but the points added before it

@@ -39,16 +39,18 @@ Partial Module Calculator
         End If
 
         ' Every X is replaced by the text of valorX, so the scanner below only ever sees numbers,
-        ' signs and brackets.
-        expresion = expresion.ToUpper.Replace("X", valorX.ToString)
+        ' signs and brackets. The text is written in plain digits with a "." decimal point, never in
+        ' exponent form, so the scanner accepts every x.
+        expresion = expresion.ToUpper.Replace("X", valorX.ToString("0.############################", Globalization.CultureInfo.InvariantCulture))
 
         Dim j2 As Short, res As String, l As Short, find2 As String
-        find2 = Trim(expresion)
+        find2 = LCase(Trim(expresion))
         l = Len(find2)
         res = vbNullString
         ' When a character matches one of these cases, it is uppercased and the next two
         ' characters are skipped (one after an x). This reduces a three-letter name to a single
-        ' letter in res.
+        ' letter in res. The text is lower-cased before and after this pass, because these cases
+        ' and the scanner below match lower-case letters.
         For j2 = 1 To l
             Dim c2 As String
             c2 = Mid(find2, j2, 1)
@@ -68,7 +70,7 @@ Partial Module Calculator
             End Select
             res = res + c2
         Next j2
-        find2 = Trim(res)
+        find2 = LCase(Trim(res))
         l = Len(find2)
 
         ' continua marks a bracket value waiting in x to be stored. alternar is a pending unary
@@ -223,9 +225,9 @@ AgregaElemento:
                         color = RGB(CInt(Rnd() * 150 + 50), CInt(Rnd() * 150 + 50), CInt(Rnd() * 150 + 50))
                         continua = False
                     Else
-                        ' A plain number is converted from op. If op is empty, CDbl raises an
-                        ' error that tipoError handles.
-                        eleme(i) = CDbl(op)
+                        ' A plain number is converted from op with Val, which reads "." as the
+                        ' decimal point. An empty op, as before a function letter, gives 0.
+                        eleme(i) = Val(op)
                         If alternar Then eleme(i) = -eleme(i)
                         op = vbNullString
                         hsy = False
@@ -252,7 +254,7 @@ AgregaElemento:
             Randomize()
             color = RGB(CInt(Rnd() * 150 + 50), CInt(Rnd() * 150 + 50), CInt(Rnd() * 150 + 50))
         ElseIf op <> vbNullString Then
-            eleme(i) = CDbl(op)
+            eleme(i) = Val(op)
             If alternar Then eleme(i) = -eleme(i)
         Else
             ' No trailing operand is left here. An expression of just "-" reaches the first

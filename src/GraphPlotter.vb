@@ -4,8 +4,8 @@ Partial Module GraphPlotter
     Public SampleData As Array
     Public CurrentMode As Integer = 0
     ''' <summary>
-    ''' Shared point list that every plot appends to; only ClearGraph empties it, so the points of
-    ''' successive PlotFunction calls pile up unless the graph is cleared first. PlotFunction also
+    ''' Point list of the latest plot. PlotFunction and Calculator.PlotEquation start a new list for
+    ''' each plot, so the curves already on the pane keep their own points. PlotFunction also
     ''' hands it to the curve and bar items it creates.
     ''' </summary>
     Public Points As New ZedGraph.PointPairList
@@ -208,6 +208,7 @@ Partial Module GraphPlotter
                 Else
                     .__n0ef8ab2810dce1a98f5334b8().Checked = False
                 End If
+                If useStoredPoints = False Then Points = New ZedGraph.PointPairList
                 If useStoredPoints = True Then
                     ' Points is rebound to the same list object as Calculator._graphPoints. Later
                     ' additions, and ClearGraph's Clear, therefore change that list too.
@@ -463,7 +464,7 @@ Partial Module GraphPlotter
             Dim sym As ZedGraph.SymbolType
             ' GetFunctionCode returns an Integer, which is implicitly converted to
             ' ZedGraph.SymbolType for the curve's marker.
-            sym = GetFunctionCode(UCase(WindowsApplication4.MainForm.DefInstance.GetComboBox49().SelectedText))
+            sym = GetFunctionCode(UCase(WindowsApplication4.MainForm.DefInstance.GetComboBox49().Text))
             With WindowsApplication4.MainForm.DefInstance
                 goh.XAxis.Title.Text = .__n38a1b612aa008ae9f1bc1f2f().Text
                 goh.YAxis.Title.Text = .__nbef6b648afbaa492f0b1fb5f().Text
@@ -532,10 +533,10 @@ Partial Module GraphPlotter
         'END Graph Property
         '************************
 
-        If isFreeFormula Then
-            ' This second parse runs whenever isFreeFormula is set, even when useStoredPoints was
-            ' used. It happens after the curve was created, appending the same kind of pairs to
-            ' Points.
+        If isFreeFormula And useStoredPoints Then
+            ' This second parse runs only when isFreeFormula is set together with useStoredPoints;
+            ' without stored points the pairs were already read above. It happens after the curve
+            ' was created, appending the same kind of pairs to Points.
             freeFormula = freeFormula.Replace(ResourceStrings.cpn(133330527), ResourceStrings.cpn(133184429))
             FreeBodyFormulaSplit = freeFormula.Split("^"c)
 
@@ -615,10 +616,10 @@ Partial Module GraphPlotter
         ' Rescales the axes to the items now on the pane. Without it, the axis ranges would stay
         ' fitted to earlier data.
         goh.AxisChange()
-        ' The combo box is reset to index 6, which matches no Case above. A later call therefore
-        ' adds no bar-type item unless the user picks one again.
+        ' The combo box is reset to no selection, which matches no Case above, and shows the text
+        ' of 133200593. A later call therefore adds no bar-type item unless the user picks one again.
+        WindowsApplication4.MainForm.DefInstance.GetComboBox6().SelectedIndex = -1
         WindowsApplication4.MainForm.DefInstance.GetComboBox6().Text = ResourceStrings.cpn(133200593)
-        WindowsApplication4.MainForm.DefInstance.GetComboBox6().SelectedIndex = 6
         ' __n7d444… is the control that is repainted after each plot and clear, and shown by
         ' ShowGraphPanel.
         WindowsApplication4.MainForm.DefInstance.__n7d4448d2fa6097fd6c3782e3().Refresh()

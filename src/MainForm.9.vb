@@ -69,8 +69,9 @@ Partial Public Class MainForm
                     treeView1.SelectedNode = [as].Node.Parent
                 End If
             ' Child entries go to GraphPlotter.ApplyMenuSelection with the same three arguments,
-            ' then the selection moves to the parent.
-            Case CPN(133213976)
+            ' then the selection moves to the parent. The mode is the upper-cased id 133175727 that
+            ' the graph tab and its menu item store.
+            Case UCase(CPN(133175727))
                 If Not IsNothing([as].Node.Parent) Then
                     GraphPlotter.ApplyMenuSelection([as].Node.Text, CStr([as].Node.Parent.Index), [as].Node.Index)
                     treeView1.SelectedNode = [as].Node.Parent
