@@ -318,7 +318,7 @@ Partial Public Class MainForm
     ''' MainForm.DefInstance rather than of Me. SelectTab is zero-based, so index 1 is the second
     ''' page.
     ''' </summary>
-    Private Sub ReplotAndShowTabOne(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplotAndShowTabOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnApplyGraph.Click
         GraphPlotter.PlotFunction(ZedGraphControl2, False, String.Empty, False, String.Empty, False)
         MainForm.DefInstance.GetTabControl1().SelectTab(1)
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class MainForm
     ''' Shows the dialog returned by GetColourDialog, and only on OK copies its Color to Label47's
     ''' background. Cancel leaves the label unchanged.
     ''' </summary>
-    Private Sub PickPanelColorOne(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PickPanelColorOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnColour.Click
         If MainForm.DefInstance.GetColourDialog().ShowDialog() = Windows.Forms.DialogResult.OK Then
             MainForm.DefInstance.GetLabel47().BackColor = MainForm.DefInstance.GetColourDialog().Color
         End If
@@ -359,7 +359,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Makes the same PlotFunction call as ReplotAndShowTabOne but leaves the selected tab alone.
     ''' </summary>
-    Private Sub ReplotGraph(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ReplotGraph(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnAplyGrp.Click
         GraphPlotter.PlotFunction(ZedGraphControl2, False, String.Empty, False, String.Empty, False)
     End Sub
     ''' <summary>
@@ -385,38 +385,37 @@ Partial Public Class MainForm
         Calculator.HandleKeypad(1)
     End Sub
     ''' <summary>
-    ''' Each ApplyOption handler passes the digit in its name to Calculator.InsertDigit. None of
-    ''' them has a Handles clause, so a click reaches them only once they are attached with
-    ''' AddHandler or by the designer.
+    ''' Each ApplyOption handler passes the digit in its name to Calculator.InsertDigit, and each is
+    ''' bound through Handles to the keypad button Btn0 to Btn9 with the same digit.
     ''' </summary>
-    Private Sub ApplyOption7(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption7(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn7.Click
         Calculator.InsertDigit(7)
     End Sub
-    Private Sub ApplyOption0(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption0(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn0.Click
         Calculator.InsertDigit(0)
     End Sub
-    Private Sub ApplyOption8(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption8(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn8.Click
         Calculator.InsertDigit(8)
     End Sub
-    Private Sub ApplyOption9(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption9(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn9.Click
         Calculator.InsertDigit(9)
     End Sub
-    Private Sub ApplyOption4(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption4(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn4.Click
         Calculator.InsertDigit(4)
     End Sub
-    Private Sub ApplyOption5(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption5(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn5.Click
         Calculator.InsertDigit(5)
     End Sub
-    Private Sub ApplyOption6(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption6(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn6.Click
         Calculator.InsertDigit(6)
     End Sub
-    Private Sub ApplyOption3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption3(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn3.Click
         Calculator.InsertDigit(3)
     End Sub
-    Private Sub ApplyOption2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn2.Click
         Calculator.InsertDigit(2)
     End Sub
-    Private Sub ApplyOption1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyOption1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn1.Click
         Calculator.InsertDigit(1)
     End Sub
     ''' <summary>
@@ -453,9 +452,10 @@ Partial Public Class MainForm
         Calculator.InsertText(ResourceStrings.GetString(133205433))
     End Sub
     ''' <summary>
-    ''' Passes 4 to HandleKeypad. Unlike the other operator handlers, it carries no Handles clause.
+    ''' Passes 4 to HandleKeypad, which plots the equation. There is no _Operator_4 button; the plot
+    ''' command is BtnPlotGraph.
     ''' </summary>
-    Private Sub SetModeFour(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetModeFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnPlotGraph.Click
         Calculator.HandleKeypad(4)
     End Sub
     ''' <summary>
@@ -574,7 +574,7 @@ Partial Public Class MainForm
     ''' Targets Label47, the same label as PickPanelColorOne, so whichever handler runs last sets
     ''' its colour.
     ''' </summary>
-    Private Sub PickPanelColorThree(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PickPanelColorThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnOptColour.Click
         If DefInstance.GetColourDialog().ShowDialog() = Windows.Forms.DialogResult.OK Then
             DefInstance.GetLabel47().BackColor = DefInstance.GetColourDialog().Color
         End If
@@ -586,7 +586,7 @@ Partial Public Class MainForm
     ''' Follows the same OK-only update and unconditional Dispose as the other pickers, applied to
     ''' Label52.
     ''' </summary>
-    Private Sub PickPanelColorFour(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PickPanelColorFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnChrtFill.Click
         If DefInstance.GetColourDialog().ShowDialog() = Windows.Forms.DialogResult.OK Then
             DefInstance.GetLabel52().BackColor = DefInstance.GetColourDialog().Color
         End If
@@ -597,7 +597,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Same pattern, applied to Label55.
     ''' </summary>
-    Private Sub PickPanelColorFive(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PickPanelColorFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnBckFill.Click
         If DefInstance.GetColourDialog().ShowDialog() = Windows.Forms.DialogResult.OK Then
             DefInstance.GetLabel55().BackColor = DefInstance.GetColourDialog().Color
         End If
@@ -610,7 +610,7 @@ Partial Public Class MainForm
     ''' ignored. The colouring uses CurrentCell, so it relies on the clicked cell being the current
     ''' one.
     ''' </summary>
-    Private Sub PickCellColorOnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub PickCellColorOnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView61.CellClick
         If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
             If DefInstance.GetColourDialog().ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Fore and back colours get the same value, so any text in the cell is drawn in
@@ -630,7 +630,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Differs from ReplotGraph only in passing True as the fourth argument to PlotFunction.
     ''' </summary>
-    Private Sub PlotWithLabels(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PlotWithLabels(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnPieChart.Click
         GraphPlotter.PlotFunction(ZedGraphControl2, False, String.Empty, True, String.Empty, False)
     End Sub
     ''' <summary>
@@ -638,7 +638,7 @@ Partial Public Class MainForm
     ''' thrown while plotting is caught here and does not propagate, and the graph is left in
     ''' whatever state PlotFunction reached.
     ''' </summary>
-    Private Sub PlotFromInputText(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PlotFromInputText(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim Function_compiled As String = DefInstance.GetTextBoxOne().Text
         Try
             GraphPlotter.PlotFunction(ZedGraphControl2, False, String.Empty, False, Function_compiled, True)
@@ -708,7 +708,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Same OK-only pattern, applied to LabelSix's background.
     ''' </summary>
-    Private Sub PickPanelColorSix(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PickPanelColorSix(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnSymColour.Click
         If DefInstance.GetColourDialog().ShowDialog() = Windows.Forms.DialogResult.OK Then
             DefInstance.GetLabelSix().BackColor = DefInstance.GetColourDialog().Color
         End If

@@ -111,7 +111,7 @@ Partial Public Class MainForm
     Private Sub OnSummaryChanged(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub RedrawGraph(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RedrawGraph(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDrwGraphOptions.Click
         'Have graph redraw using axes data
         GraphPlotter.PlotFunction(ZedGraphControl2, False, String.Empty, False, String.Empty, False)
 

@@ -370,11 +370,11 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetFirstInc() As System.Windows.Forms.NumericUpDown
-        Return FirstInc
+        Return MaxXAxis
     End Function
 
     Friend Function GetFirstValue() As System.Windows.Forms.NumericUpDown
-        Return FirstValue
+        Return MinXAxis
     End Function
 
     Friend Function GetFormulaInput() As System.Windows.Forms.Panel
@@ -1098,7 +1098,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetThirdInc() As System.Windows.Forms.NumericUpDown
-        Return ThirdInc
+        Return NumStep
     End Function
 
     Friend Function GetToolBar5() As System.Windows.Forms.ToolBar
@@ -3074,6 +3074,7 @@ Partial Public Class MainForm
         Me.ThirdInc.TabIndex = 17
         Me.TabOptions.Controls.AddRange(New System.Windows.Forms.Control() {Me.AnswerLabel, Me.EquationLabel, Me.FirstInc, Me.FirstValue, Me.GroupBox2, Me.GroupBox3, Me.GroupBox4, Me.ImpPan, Me.LabDataNote1, Me.LabDataNote2, Me.LabDataNote3, Me.LabTreeNote, Me.LblOutputs, Me.PanelTwo, Me.PictureBox1x, Me.PlotPanel, Me.ResultTextBox, Me.ThirdInc})
         Me.TabGrpControl.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabGrGen, Me.TabTitles, Me.TabGrpOptions, Me.TabPieChart, Me.TabMoreOptions, Me.TabFurtherOptions, Me.TabPage1})
+        Me.TabGrGen.AutoScroll = True
         Me.TabGrGen.Name = "TabGrGen"
         Me.TabGrGen.TabIndex = 0
         Me.TabGrGen.Text = "TabGrGen"
@@ -3100,6 +3101,7 @@ Partial Public Class MainForm
         Me.CmbAddGraph.Name = "CmbAddGraph"
         Me.CmbAddGraph.Size = New System.Drawing.Size(130, 21)
         Me.CmbAddGraph.TabIndex = 2
+        Me.CmbAddGraph.Items.AddRange(New Object() {"Bar", "ErrorBar", "HiLowBar", "JapaneseCandleStick", "OHLCBar", "Stick", ResourceStrings.cpn(133200593)})
         '
         'CmbLineStepType
         '
@@ -3107,6 +3109,8 @@ Partial Public Class MainForm
         Me.CmbLineStepType.Name = "CmbLineStepType"
         Me.CmbLineStepType.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineStepType.TabIndex = 3
+        Me.CmbLineStepType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbLineStepType.Items.AddRange(New Object() {"ForwardSegment", "ForwardStep", "NonStep", "RearwardSegment", "RearwardStep"})
         '
         'CmbLineStyle
         '
@@ -3114,6 +3118,8 @@ Partial Public Class MainForm
         Me.CmbLineStyle.Name = "CmbLineStyle"
         Me.CmbLineStyle.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineStyle.TabIndex = 4
+        Me.CmbLineStyle.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbLineStyle.Items.AddRange(New Object() {"Dash", "DashDot", "DashDotDot", "Dot", "Solid"})
         '
         'CmbLineTyp
         '
@@ -3121,6 +3127,7 @@ Partial Public Class MainForm
         Me.CmbLineTyp.Name = "CmbLineTyp"
         Me.CmbLineTyp.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineTyp.TabIndex = 5
+        Me.CmbLineTyp.Items.AddRange(New Object() {ResourceStrings.cpn(133337364), ResourceStrings.cpn(133337353)})
         '
         'CmbMarkers
         '
@@ -3128,10 +3135,11 @@ Partial Public Class MainForm
         Me.CmbMarkers.Name = "CmbMarkers"
         Me.CmbMarkers.Size = New System.Drawing.Size(130, 21)
         Me.CmbMarkers.TabIndex = 6
+        Me.CmbMarkers.Items.AddRange(New Object() {ResourceStrings.cpn(133200956), ResourceStrings.cpn(133201393), ResourceStrings.cpn(133200932), ResourceStrings.cpn(133201404), ResourceStrings.cpn(133201014), ResourceStrings.cpn(133200905), ResourceStrings.cpn(133200945), ResourceStrings.cpn(133200983), ResourceStrings.cpn(133337319), ResourceStrings.cpn(133200962), ResourceStrings.cpn(133337333), ResourceStrings.cpn(133200593)})
         '
         'DataGridView61
         '
-        Me.DataGridView61.Location = New System.Drawing.Point(280, 35)
+        Me.DataGridView61.Location = New System.Drawing.Point(8, 8)
         Me.DataGridView61.Name = "DataGridView61"
         Me.DataGridView61.Size = New System.Drawing.Size(420, 200)
         Me.DataGridView61.TabIndex = 7
@@ -3150,6 +3158,7 @@ Partial Public Class MainForm
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(130, 20)
         Me.Label47.TabIndex = 9
+        Me.Label47.BackColor = System.Drawing.Color.Blue
         Me.Label47.Text = "Label47"
         '
         'Label52
@@ -3158,6 +3167,7 @@ Partial Public Class MainForm
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(130, 20)
         Me.Label52.TabIndex = 10
+        Me.Label52.BackColor = System.Drawing.Color.White
         Me.Label52.Text = "Label52"
         '
         'Label55
@@ -3166,6 +3176,7 @@ Partial Public Class MainForm
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(130, 20)
         Me.Label55.TabIndex = 11
+        Me.Label55.BackColor = System.Drawing.Color.White
         Me.Label55.Text = "Label55"
         '
         'LabGr1
@@ -3262,6 +3273,7 @@ Partial Public Class MainForm
         Me.LbSymColour.Name = "LbSymColour"
         Me.LbSymColour.Size = New System.Drawing.Size(130, 20)
         Me.LbSymColour.TabIndex = 23
+        Me.LbSymColour.BackColor = System.Drawing.Color.Blue
         Me.LbSymColour.Text = "LbSymColour"
         '
         'MaxXAxis
@@ -3270,6 +3282,10 @@ Partial Public Class MainForm
         Me.MaxXAxis.Name = "MaxXAxis"
         Me.MaxXAxis.Size = New System.Drawing.Size(80, 20)
         Me.MaxXAxis.TabIndex = 24
+        Me.MaxXAxis.Value = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.MaxXAxis.DecimalPlaces = 2
+        Me.MaxXAxis.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.MaxXAxis.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'MinXAxis
         '
@@ -3277,6 +3293,9 @@ Partial Public Class MainForm
         Me.MinXAxis.Name = "MinXAxis"
         Me.MinXAxis.Size = New System.Drawing.Size(80, 20)
         Me.MinXAxis.TabIndex = 25
+        Me.MinXAxis.DecimalPlaces = 2
+        Me.MinXAxis.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.MinXAxis.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum1
         '
@@ -3284,6 +3303,9 @@ Partial Public Class MainForm
         Me.NNum1.Name = "NNum1"
         Me.NNum1.Size = New System.Drawing.Size(80, 20)
         Me.NNum1.TabIndex = 26
+        Me.NNum1.DecimalPlaces = 2
+        Me.NNum1.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum1.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum2
         '
@@ -3291,6 +3313,9 @@ Partial Public Class MainForm
         Me.NNum2.Name = "NNum2"
         Me.NNum2.Size = New System.Drawing.Size(80, 20)
         Me.NNum2.TabIndex = 27
+        Me.NNum2.DecimalPlaces = 2
+        Me.NNum2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum2.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum3
         '
@@ -3298,6 +3323,9 @@ Partial Public Class MainForm
         Me.NNum3.Name = "NNum3"
         Me.NNum3.Size = New System.Drawing.Size(80, 20)
         Me.NNum3.TabIndex = 28
+        Me.NNum3.DecimalPlaces = 2
+        Me.NNum3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum3.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum4
         '
@@ -3305,6 +3333,9 @@ Partial Public Class MainForm
         Me.NNum4.Name = "NNum4"
         Me.NNum4.Size = New System.Drawing.Size(80, 20)
         Me.NNum4.TabIndex = 29
+        Me.NNum4.DecimalPlaces = 2
+        Me.NNum4.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum4.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum5
         '
@@ -3312,6 +3343,9 @@ Partial Public Class MainForm
         Me.NNum5.Name = "NNum5"
         Me.NNum5.Size = New System.Drawing.Size(80, 20)
         Me.NNum5.TabIndex = 30
+        Me.NNum5.DecimalPlaces = 2
+        Me.NNum5.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum5.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum6
         '
@@ -3319,6 +3353,9 @@ Partial Public Class MainForm
         Me.NNum6.Name = "NNum6"
         Me.NNum6.Size = New System.Drawing.Size(80, 20)
         Me.NNum6.TabIndex = 31
+        Me.NNum6.DecimalPlaces = 2
+        Me.NNum6.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum6.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NumLneWdh
         '
@@ -3326,6 +3363,7 @@ Partial Public Class MainForm
         Me.NumLneWdh.Name = "NumLneWdh"
         Me.NumLneWdh.Size = New System.Drawing.Size(80, 20)
         Me.NumLneWdh.TabIndex = 32
+        Me.NumLneWdh.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'NumSmoothten
         '
@@ -3333,6 +3371,10 @@ Partial Public Class MainForm
         Me.NumSmoothten.Name = "NumSmoothten"
         Me.NumSmoothten.Size = New System.Drawing.Size(80, 20)
         Me.NumSmoothten.TabIndex = 33
+        Me.NumSmoothten.DecimalPlaces = 1
+        Me.NumSmoothten.Increment = New Decimal(New Integer() {1, 0, 0, 1})
+        Me.NumSmoothten.Maximum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumSmoothten.Value = New Decimal(New Integer() {5, 0, 0, 1})
         '
         'NumStep
         '
@@ -3340,6 +3382,10 @@ Partial Public Class MainForm
         Me.NumStep.Name = "NumStep"
         Me.NumStep.Size = New System.Drawing.Size(80, 20)
         Me.NumStep.TabIndex = 34
+        Me.NumStep.DecimalPlaces = 2
+        Me.NumStep.Increment = New Decimal(New Integer() {1, 0, 0, 1})
+        Me.NumStep.Minimum = New Decimal(New Integer() {1, 0, 0, 2})
+        Me.NumStep.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'NumSymSize
         '
@@ -3347,10 +3393,11 @@ Partial Public Class MainForm
         Me.NumSymSize.Name = "NumSymSize"
         Me.NumSymSize.Size = New System.Drawing.Size(80, 20)
         Me.NumSymSize.TabIndex = 35
+        Me.NumSymSize.Value = New Decimal(New Integer() {7, 0, 0, 0})
         '
         'TxtGraphData
         '
-        Me.TxtGraphData.Location = New System.Drawing.Point(524, 345)
+        Me.TxtGraphData.Location = New System.Drawing.Point(434, 8)
         Me.TxtGraphData.Name = "TxtGraphData"
         Me.TxtGraphData.Size = New System.Drawing.Size(100, 20)
         Me.TxtGraphData.TabIndex = 36
@@ -3389,7 +3436,7 @@ Partial Public Class MainForm
         Me.TxtOptGrLegend.Name = "TxtOptGrLegend"
         Me.TxtOptGrLegend.Size = New System.Drawing.Size(100, 20)
         Me.TxtOptGrLegend.TabIndex = 41
-        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.ChkNoCurve, Me.ChkSmooth, Me.CmbAddGraph, Me.CmbLineStepType, Me.CmbLineStyle, Me.CmbLineTyp, Me.CmbMarkers, Me.DataGridView61, Me.Label452, Me.Label47, Me.Label52, Me.Label55, Me.LabGr1, Me.LabGr2, Me.LabGr3, Me.LabGr4, Me.LabGr5, Me.LabGr6, Me.LabMaxX, Me.LabMinX, Me.LabOptColour, Me.LabStep, Me.LbGraphEq, Me.LbSymColour, Me.MaxXAxis, Me.MinXAxis, Me.NNum1, Me.NNum2, Me.NNum3, Me.NNum4, Me.NNum5, Me.NNum6, Me.NumLneWdh, Me.NumSmoothten, Me.NumStep, Me.NumSymSize, Me.TxtGraphData, Me.TxtGrLegend, Me.TxtGrTitle, Me.TxtGrXAxis, Me.TxtGrYAxis, Me.TxtOptGrLegend})
+        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.ChkNoCurve, Me.ChkSmooth, Me.CmbAddGraph, Me.CmbLineStepType, Me.CmbLineStyle, Me.CmbLineTyp, Me.CmbMarkers, Me.Label452, Me.Label47, Me.Label52, Me.Label55, Me.LabGr1, Me.LabGr2, Me.LabGr3, Me.LabGr4, Me.LabGr5, Me.LabGr6, Me.LabMaxX, Me.LabMinX, Me.LabOptColour, Me.LabStep, Me.LbGraphEq, Me.LbSymColour, Me.MaxXAxis, Me.MinXAxis, Me.NNum1, Me.NNum2, Me.NNum3, Me.NNum4, Me.NNum5, Me.NNum6, Me.NumLneWdh, Me.NumSmoothten, Me.NumStep, Me.NumSymSize, Me.TxtGrLegend, Me.TxtGrTitle, Me.TxtGrXAxis, Me.TxtGrYAxis, Me.TxtOptGrLegend})
         Me.TabTitles.Name = "TabTitles"
         Me.TabTitles.TabIndex = 1
         Me.TabTitles.Text = "TabTitles"
@@ -4903,6 +4950,235 @@ Partial Public Class MainForm
         Me.sqrt.Size = New System.Drawing.Size(100, 24)
         Me.sqrt.TabIndex = 17
         Me.sqrt.Text = "sqrt"
+        '
+        'Btn0
+        '
+        Me.Btn0 = New System.Windows.Forms.Button()
+        Me.Btn0.Location = New System.Drawing.Point(8, 134)
+        Me.Btn0.Name = "Btn0"
+        Me.Btn0.Size = New System.Drawing.Size(40, 24)
+        Me.Btn0.TabIndex = 18
+        Me.Btn0.Text = "0"
+        '
+        'Btn1
+        '
+        Me.Btn1 = New System.Windows.Forms.Button()
+        Me.Btn1.Location = New System.Drawing.Point(54, 134)
+        Me.Btn1.Name = "Btn1"
+        Me.Btn1.Size = New System.Drawing.Size(40, 24)
+        Me.Btn1.TabIndex = 19
+        Me.Btn1.Text = "1"
+        '
+        'Btn2
+        '
+        Me.Btn2 = New System.Windows.Forms.Button()
+        Me.Btn2.Location = New System.Drawing.Point(100, 134)
+        Me.Btn2.Name = "Btn2"
+        Me.Btn2.Size = New System.Drawing.Size(40, 24)
+        Me.Btn2.TabIndex = 20
+        Me.Btn2.Text = "2"
+        '
+        'Btn3
+        '
+        Me.Btn3 = New System.Windows.Forms.Button()
+        Me.Btn3.Location = New System.Drawing.Point(146, 134)
+        Me.Btn3.Name = "Btn3"
+        Me.Btn3.Size = New System.Drawing.Size(40, 24)
+        Me.Btn3.TabIndex = 21
+        Me.Btn3.Text = "3"
+        '
+        'Btn4
+        '
+        Me.Btn4 = New System.Windows.Forms.Button()
+        Me.Btn4.Location = New System.Drawing.Point(192, 134)
+        Me.Btn4.Name = "Btn4"
+        Me.Btn4.Size = New System.Drawing.Size(40, 24)
+        Me.Btn4.TabIndex = 22
+        Me.Btn4.Text = "4"
+        '
+        'Btn5
+        '
+        Me.Btn5 = New System.Windows.Forms.Button()
+        Me.Btn5.Location = New System.Drawing.Point(8, 164)
+        Me.Btn5.Name = "Btn5"
+        Me.Btn5.Size = New System.Drawing.Size(40, 24)
+        Me.Btn5.TabIndex = 23
+        Me.Btn5.Text = "5"
+        '
+        'Btn6
+        '
+        Me.Btn6 = New System.Windows.Forms.Button()
+        Me.Btn6.Location = New System.Drawing.Point(54, 164)
+        Me.Btn6.Name = "Btn6"
+        Me.Btn6.Size = New System.Drawing.Size(40, 24)
+        Me.Btn6.TabIndex = 24
+        Me.Btn6.Text = "6"
+        '
+        'Btn7
+        '
+        Me.Btn7 = New System.Windows.Forms.Button()
+        Me.Btn7.Location = New System.Drawing.Point(100, 164)
+        Me.Btn7.Name = "Btn7"
+        Me.Btn7.Size = New System.Drawing.Size(40, 24)
+        Me.Btn7.TabIndex = 25
+        Me.Btn7.Text = "7"
+        '
+        'Btn8
+        '
+        Me.Btn8 = New System.Windows.Forms.Button()
+        Me.Btn8.Location = New System.Drawing.Point(146, 164)
+        Me.Btn8.Name = "Btn8"
+        Me.Btn8.Size = New System.Drawing.Size(40, 24)
+        Me.Btn8.TabIndex = 26
+        Me.Btn8.Text = "8"
+        '
+        'Btn9
+        '
+        Me.Btn9 = New System.Windows.Forms.Button()
+        Me.Btn9.Location = New System.Drawing.Point(192, 164)
+        Me.Btn9.Name = "Btn9"
+        Me.Btn9.Size = New System.Drawing.Size(40, 24)
+        Me.Btn9.TabIndex = 27
+        Me.Btn9.Text = "9"
+        '
+        'BtnPlotGraph
+        '
+        Me.BtnPlotGraph = New System.Windows.Forms.Button()
+        Me.BtnPlotGraph.Location = New System.Drawing.Point(238, 134)
+        Me.BtnPlotGraph.Name = "BtnPlotGraph"
+        Me.BtnPlotGraph.Size = New System.Drawing.Size(100, 24)
+        Me.BtnPlotGraph.TabIndex = 28
+        Me.BtnPlotGraph.Text = "BtnPlotGraph"
+        Me.FormulaInput.Controls.AddRange(New System.Windows.Forms.Control() {Me.Btn0, Me.Btn1, Me.Btn2, Me.Btn3, Me.Btn4, Me.Btn5, Me.Btn6, Me.Btn7, Me.Btn8, Me.Btn9, Me.BtnPlotGraph})
+        '
+        'BtnApplyGraph
+        '
+        Me.BtnApplyGraph = New System.Windows.Forms.Button()
+        Me.BtnApplyGraph.Location = New System.Drawing.Point(8, 397)
+        Me.BtnApplyGraph.Name = "BtnApplyGraph"
+        Me.BtnApplyGraph.Size = New System.Drawing.Size(100, 24)
+        Me.BtnApplyGraph.TabIndex = 42
+        Me.BtnApplyGraph.Text = "BtnApplyGraph"
+        '
+        'BtnAplyGrp
+        '
+        Me.BtnAplyGrp = New System.Windows.Forms.Button()
+        Me.BtnAplyGrp.Location = New System.Drawing.Point(114, 397)
+        Me.BtnAplyGrp.Name = "BtnAplyGrp"
+        Me.BtnAplyGrp.Size = New System.Drawing.Size(100, 24)
+        Me.BtnAplyGrp.TabIndex = 43
+        Me.BtnAplyGrp.Text = "BtnAplyGrp"
+        '
+        'BtnDrwGraphOptions
+        '
+        Me.BtnDrwGraphOptions = New System.Windows.Forms.Button()
+        Me.BtnDrwGraphOptions.Location = New System.Drawing.Point(220, 397)
+        Me.BtnDrwGraphOptions.Name = "BtnDrwGraphOptions"
+        Me.BtnDrwGraphOptions.Size = New System.Drawing.Size(100, 24)
+        Me.BtnDrwGraphOptions.TabIndex = 44
+        Me.BtnDrwGraphOptions.Text = "BtnDrwGraphOptions"
+        '
+        'BtnColour
+        '
+        Me.BtnColour = New System.Windows.Forms.Button()
+        Me.BtnColour.Location = New System.Drawing.Point(8, 423)
+        Me.BtnColour.Name = "BtnColour"
+        Me.BtnColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnColour.TabIndex = 45
+        Me.BtnColour.Text = "BtnColour"
+        '
+        'BtnOptColour
+        '
+        Me.BtnOptColour = New System.Windows.Forms.Button()
+        Me.BtnOptColour.Location = New System.Drawing.Point(114, 423)
+        Me.BtnOptColour.Name = "BtnOptColour"
+        Me.BtnOptColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnOptColour.TabIndex = 46
+        Me.BtnOptColour.Text = "BtnOptColour"
+        '
+        'BtnChrtFill
+        '
+        Me.BtnChrtFill = New System.Windows.Forms.Button()
+        Me.BtnChrtFill.Location = New System.Drawing.Point(220, 423)
+        Me.BtnChrtFill.Name = "BtnChrtFill"
+        Me.BtnChrtFill.Size = New System.Drawing.Size(100, 24)
+        Me.BtnChrtFill.TabIndex = 47
+        Me.BtnChrtFill.Text = "BtnChrtFill"
+        '
+        'BtnBckFill
+        '
+        Me.BtnBckFill = New System.Windows.Forms.Button()
+        Me.BtnBckFill.Location = New System.Drawing.Point(326, 423)
+        Me.BtnBckFill.Name = "BtnBckFill"
+        Me.BtnBckFill.Size = New System.Drawing.Size(100, 24)
+        Me.BtnBckFill.TabIndex = 48
+        Me.BtnBckFill.Text = "BtnBckFill"
+        '
+        'BtnSymColour
+        '
+        Me.BtnSymColour = New System.Windows.Forms.Button()
+        Me.BtnSymColour.Location = New System.Drawing.Point(432, 423)
+        Me.BtnSymColour.Name = "BtnSymColour"
+        Me.BtnSymColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnSymColour.TabIndex = 49
+        Me.BtnSymColour.Text = "BtnSymColour"
+        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnApplyGraph, Me.BtnAplyGrp, Me.BtnDrwGraphOptions, Me.BtnColour, Me.BtnOptColour, Me.BtnChrtFill, Me.BtnBckFill, Me.BtnSymColour})
+        '
+        'Column1
+        '
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'PieColour
+        '
+        Me.PieColour = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.PieColour.HeaderText = "PieColour"
+        Me.PieColour.Name = "PieColour"
+        '
+        'PieColour2
+        '
+        Me.PieColour2 = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.PieColour2.HeaderText = "PieColour2"
+        Me.PieColour2.Name = "PieColour2"
+        '
+        'PieFillLang
+        '
+        Me.PieFillLang = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieFillLang.HeaderText = "PieFillLang"
+        Me.PieFillLang.Name = "PieFillLang"
+        '
+        'PieDisplace
+        '
+        Me.PieDisplace = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieDisplace.HeaderText = "PieDisplace"
+        Me.PieDisplace.Name = "PieDisplace"
+        '
+        'PieLabel
+        '
+        Me.PieLabel = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieLabel.HeaderText = "PieLabel"
+        Me.PieLabel.Name = "PieLabel"
+        Me.DataGridView61.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.PieColour, Me.PieColour2, Me.PieFillLang, Me.PieDisplace, Me.PieLabel})
+        '
+        'BtnPieChart
+        '
+        Me.BtnPieChart = New System.Windows.Forms.Button()
+        Me.BtnPieChart.Location = New System.Drawing.Point(434, 34)
+        Me.BtnPieChart.Name = "BtnPieChart"
+        Me.BtnPieChart.Size = New System.Drawing.Size(100, 24)
+        Me.BtnPieChart.TabIndex = 2
+        Me.BtnPieChart.Text = "BtnPieChart"
+        '
+        'Button6
+        '
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button6.Location = New System.Drawing.Point(540, 8)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(100, 24)
+        Me.Button6.TabIndex = 3
+        Me.Button6.Text = "Button6"
+        Me.TabPieChart.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGridView61, Me.TxtGraphData, Me.BtnPieChart, Me.Button6})
         Me.FormulaInput.Controls.AddRange(New System.Windows.Forms.Control() {Me._Operator_0, Me._Operator_1, Me._Operator_2, Me._Operator_3, Me._Operator_5, Me._Operator_6, Me.Button20, Me.Cancel, Me.cccos, Me.ccsin, Me.cmd_inv_trig, Me.HypButton, Me.ModeButton, Me.PowerYxButton, Me.RichTxtReadout, Me.sqr, Me.TanButton, Me.sqrt})
         Me.ImpPan.AutoScroll = True
         '
