@@ -27,9 +27,10 @@ Partial Module Calculator
         On Error GoTo tipoError
 
         ' Both a Nothing expression and one with no X in any case are rejected before anything is
-        ' evaluated.
+        ' evaluated. Only the outer call (nivel 0) is checked: a bracket is evaluated after every X
+        ' has been replaced by its value, so its text holds no X.
         If Not IsNothing(expresion) Then
-            If expresion.ToUpper.LastIndexOfAny(CType("X", Char())) = -1 Then
+            If nivel = 0 And expresion.ToUpper.LastIndexOfAny(CType("X", Char())) = -1 Then
                 MsgBox("Se requiere una variable 'x' para crear una función.", MsgBoxStyle.Critical, Nothing)
                 Return False
             End If

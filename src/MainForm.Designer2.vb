@@ -3282,10 +3282,10 @@ Partial Public Class MainForm
         Me.MaxXAxis.Name = "MaxXAxis"
         Me.MaxXAxis.Size = New System.Drawing.Size(80, 20)
         Me.MaxXAxis.TabIndex = 24
-        Me.MaxXAxis.Value = New Decimal(New Integer() {10, 0, 0, 0})
         Me.MaxXAxis.DecimalPlaces = 2
         Me.MaxXAxis.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.MaxXAxis.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
+        Me.MaxXAxis.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'MinXAxis
         '
@@ -3372,9 +3372,9 @@ Partial Public Class MainForm
         Me.NumSmoothten.Size = New System.Drawing.Size(80, 20)
         Me.NumSmoothten.TabIndex = 33
         Me.NumSmoothten.DecimalPlaces = 1
-        Me.NumSmoothten.Increment = New Decimal(New Integer() {1, 0, 0, 1})
+        Me.NumSmoothten.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.NumSmoothten.Maximum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.NumSmoothten.Value = New Decimal(New Integer() {5, 0, 0, 1})
+        Me.NumSmoothten.Value = New Decimal(New Integer() {5, 0, 0, 65536})
         '
         'NumStep
         '
@@ -3383,8 +3383,8 @@ Partial Public Class MainForm
         Me.NumStep.Size = New System.Drawing.Size(80, 20)
         Me.NumStep.TabIndex = 34
         Me.NumStep.DecimalPlaces = 2
-        Me.NumStep.Increment = New Decimal(New Integer() {1, 0, 0, 1})
-        Me.NumStep.Minimum = New Decimal(New Integer() {1, 0, 0, 2})
+        Me.NumStep.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumStep.Minimum = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumStep.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'NumSymSize

@@ -1,0 +1,167 @@
+Imports System.Collections.Generic
+Imports System.Linq
+Imports WindowsApplication4
+Imports ZedGraph
+
+''' <summary>
+''' Issue 11: keypad plotter, graph-tab function leaves, typed points, pie and presets on
+''' ZedGraphControl2, reached through the graph menu command as a user reaches them.
+''' </summary>
+Public Class Issue11Tests
+
+    Private Shared Function OpenGraphs() As MainForm
+        Dim f As MainForm = MainForm.DefInstance
+        If Not f.Visible Then
+            f.Show()
+            Calculator.ArrangeLayout()
+        End If
+        MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133175727)).PerformClick()
+        f.Cancel.PerformClick()
+        Return f
+    End Function
+
+    Private Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
+        For Each item As MenuItem In items
+            If item.Text = caption Then Return item
+            Dim found = MenuLeaf(item.MenuItems, caption)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Runs the action while a timer closes any message box; returns their titles.</summary>
+    Private Shared Function Boxes(ByVal action As Action) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim closer As New Timer()
+        closer.Interval = 100
+        AddHandler closer.Tick, Sub()
+                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                                        Dim box As Form = Application.OpenForms(i)
+                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
+                                            titles.Add(box.Text)
+                                            box.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+        End Try
+        Return titles
+    End Function
+
+    Private Shared Function LastCurve(ByVal f As MainForm) As CurveItem
+        Dim list = f.ZedGraphControl2.GraphPane.CurveList
+        Return list(list.Count - 1)
+    End Function
+
+    <Fact>
+    Public Sub KeypadExpressionPlotsOverTheRangeAndCancelClears()
+        Dim f As MainForm = OpenGraphs()
+        Dim saved = Threading.Thread.CurrentThread.CurrentCulture
+        ' A comma-decimal culture, and x passing near zero in exponent form (-1.39E-16).
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            f.MinXAxis.Value = -1D
+            f.MaxXAxis.Value = 1D
+            f.NumStep.Value = 0.1D
+            f.RichTxtReadout.Text = "X*X+"
+            f.RichTxtReadout.SelectionStart = 4
+            f.Btn3.PerformClick()
+            Assert.Equal("X*X+3", f.RichTxtReadout.Text)
+            Assert.Empty(Boxes(Sub() f.BtnPlotGraph.PerformClick()))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+
+        Dim pts = LastCurve(f).Points
+        Assert.True(pts.Count >= 20)
+        For i As Integer = 0 To pts.Count - 1
+            Assert.Equal(pts(i).X * pts(i).X + 3, pts(i).Y, 9)
+        Next
+        Assert.Equal(3.0, pts(10).Y, 9)
+
+        f.Cancel.PerformClick()
+        Assert.Equal(0, f.ZedGraphControl2.GraphPane.CurveList.Count)
+        Assert.Equal(String.Empty, f.RichTxtReadout.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FunctionTokenAfterAnOperatorIsAccepted()
+        Dim total As Double
+        Dim ok As Boolean
+        Assert.Empty(Boxes(Sub() ok = Calculator.Evaluate("X+COS(X)", total, 0, Nothing, Nothing, 2)))
+        Assert.True(ok)
+    End Sub
+
+    <Fact>
+    Public Sub FunctionLeafPlotsItsCurveFromTheCoefficients()
+        Dim f As MainForm = OpenGraphs()
+        Dim cubic = f.treeView1.Nodes(1).Nodes(3)
+        f.treeView1.SelectedNode = cubic
+        Assert.Equal(cubic.Text, f.LbGraphEq.Text)
+        Assert.True(f.NNum4.Visible)
+        Assert.False(f.NNum5.Visible)
+
+        f.NNum1.Value = 1D : f.NNum2.Value = 0D : f.NNum3.Value = -1D : f.NNum4.Value = 0D
+        f.MinXAxis.Value = 0D : f.MaxXAxis.Value = 2D : f.NumStep.Value = 1D
+        f.TxtGrTitle.Text = "T"
+        f.CmbMarkers.SelectedIndex = 0
+        Assert.Empty(Boxes(Sub()
+                               f.BtnApplyGraph.PerformClick()
+                               f.TabGrpControl.SelectTab(0)
+                               f.BtnApplyGraph.PerformClick()
+                           End Sub))
+
+        ' Each plot keeps its own points: the second curve holds three, not six.
+        Assert.Equal(2, f.ZedGraphControl2.GraphPane.CurveList.Count)
+        Dim curve = CType(LastCurve(f), LineItem)
+        Assert.Equal(3, curve.Points.Count)
+        Assert.Equal(0.0, curve.Points(1).Y, 9)
+        Assert.Equal(6.0, curve.Points(2).Y, 9)
+        Assert.Equal("T", f.ZedGraphControl2.GraphPane.Title.Text)
+        Assert.Equal(f.Label47.BackColor.ToArgb(), curve.Color.ToArgb())
+        Assert.Equal(SymbolType.Square, curve.Symbol.Type)
+    End Sub
+
+    <Fact>
+    Public Sub TypedPointsPlotOnce()
+        Dim f As MainForm = OpenGraphs()
+        f.treeView1.SelectedNode = f.treeView1.Nodes(1).Nodes(2)
+        Dim mark = ResourceStrings.cpn(133209072)
+        f.TxtGraphData.Text = "1,2," & mark & "^3,4," & mark
+        Assert.Empty(Boxes(Sub() f.Button6.PerformClick()))
+
+        Dim pts = LastCurve(f).Points
+        Assert.Equal(2, pts.Count)
+        Assert.Equal(4.0, pts(1).Y, 9)
+    End Sub
+
+    <Fact>
+    Public Sub PieChartDrawsItsSlicesFromTheGrid()
+        Dim f As MainForm = OpenGraphs()
+        f.TabGrpControl.SelectTab(f.TabPieChart)
+        f.DataGridView61.Rows.Clear()
+        f.DataGridView61.Rows.Add(30.0, Drawing.Color.Red, Drawing.Color.White, 0.0F, 0.0, "a")
+        f.DataGridView61.Rows.Add(70.0, Drawing.Color.Blue, Drawing.Color.White, 0.0F, 0.1, "b")
+        Assert.Empty(Boxes(Sub() f.BtnPieChart.PerformClick()))
+
+        Dim slices = f.ZedGraphControl2.GraphPane.CurveList.Where(Function(c) c.IsPie).Cast(Of PieItem)().ToList()
+        Assert.Equal(2, slices.Count)
+        Assert.Equal(70.0, slices(1).Value, 9)
+        Assert.False(f.ZedGraphControl2.GraphPane.CurveList.Any(Function(c) c.IsLine))
+    End Sub
+
+    <Fact>
+    Public Sub PresetLeafDrawsItsChart()
+        Dim f As MainForm = OpenGraphs()
+        f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(1)
+        Dim pane = f.ZedGraphControl2.GraphPane
+        Assert.Equal(1, pane.CurveList.Count)
+        Assert.True(pane.CurveList(0).IsBar)
+        Assert.Equal(ResourceStrings.GetString(133326696), pane.Title.Text)
+    End Sub
+
+End Class
