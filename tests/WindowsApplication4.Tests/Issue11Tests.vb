@@ -8,14 +8,26 @@ Imports ZedGraph
 ''' ZedGraphControl2, reached through the graph menu command as a user reaches them.
 ''' </summary>
 Public Class Issue11Tests
+    Implements IDisposable
 
-    Private Shared Function OpenGraphs() As MainForm
+    Private shownHere As MainForm
+
+    ''' <summary>A window these tests showed is closed again, so later tests find it as it was.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If shownHere IsNot Nothing Then shownHere.Dispose()
+    End Sub
+
+    Private Function OpenGraphs() As MainForm
         Dim f As MainForm = MainForm.DefInstance
+        Dim graphs = MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133175727))
+        ' The graph command runs before the window is first shown, so the tree selection that
+        ' showing it replays is a graph-tree one.
+        graphs.PerformClick()
         If Not f.Visible Then
             f.Show()
-            Calculator.ArrangeLayout()
+            shownHere = f
         End If
-        MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133175727)).PerformClick()
+        graphs.PerformClick()
         f.Cancel.PerformClick()
         Return f
     End Function
