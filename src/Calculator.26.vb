@@ -40,9 +40,10 @@ Partial Module Calculator
         End If
 
         ' Every X is replaced by the text of valorX, so the scanner below only ever sees numbers,
-        ' signs and brackets. The text is written in plain digits with a "." decimal point, never in
-        ' exponent form, so the scanner accepts every x.
-        expresion = expresion.ToUpper.Replace("X", valorX.ToString("0.############################", Globalization.CultureInfo.InvariantCulture))
+        ' signs and brackets. The value is written in plain digits with a "." decimal point, never
+        ' in exponent form, and in brackets, so that "2X" is a product and "X^2" squares a negative
+        ' x as a whole.
+        expresion = expresion.ToUpper.Replace("X", "(" & valorX.ToString("0.###############", Globalization.CultureInfo.InvariantCulture) & ")")
 
         Dim j2 As Short, res As String, l As Short, find2 As String
         find2 = LCase(Trim(expresion))

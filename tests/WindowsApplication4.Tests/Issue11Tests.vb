@@ -73,16 +73,16 @@ Public Class Issue11Tests
     Public Sub KeypadExpressionPlotsOverTheRangeAndCancelClears()
         Dim f As MainForm = OpenGraphs()
         Dim saved = Threading.Thread.CurrentThread.CurrentCulture
-        ' A comma-decimal culture, and x passing near zero in exponent form (-1.39E-16).
+        ' A comma-decimal culture, negative x, and x passing near zero in exponent form (-1.39E-16).
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
             f.MinXAxis.Value = -1D
             f.MaxXAxis.Value = 1D
             f.NumStep.Value = 0.1D
-            f.RichTxtReadout.Text = "X*X+"
+            f.RichTxtReadout.Text = "X^2+"
             f.RichTxtReadout.SelectionStart = 4
             f.Btn3.PerformClick()
-            Assert.Equal("X*X+3", f.RichTxtReadout.Text)
+            Assert.Equal("X^2+3", f.RichTxtReadout.Text)
             Assert.Empty(Boxes(Sub() f.BtnPlotGraph.PerformClick()))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = saved
