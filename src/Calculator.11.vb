@@ -33,7 +33,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CDbl(CStr(value1 / (1 - value3)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(-(value1 / value2 - -1)))
+                        _lastResult = CDbl(CStr(-(value1 / value2 - 1)))
                     End If
                 Case 162
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -44,9 +44,9 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CDbl(CStr(value1 / (1 - -value3 * value4)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value1 / (value2 - 1) / value4))
+                        _lastResult = CDbl(CStr((value1 / value2 - 1) / value4))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value1 / (value2 - 1) / value3))
+                        _lastResult = CDbl(CStr((value1 / value2 - 1) / value3))
                     End If
                 Case 163
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -62,7 +62,7 @@ Partial Module Calculator
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CDbl(CStr(value2 * (1 - value3 / (value4 * (1 - -value5 * value3)))))
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value1 * (value4 * (1 - -value5 * value3 / (1 - value3)))))
+                        _lastResult = CDbl(CStr(value1 / (1 - value3 / (value4 * (1 - -value5 * value3)))))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
                         ' For this formula InputBox02's field has no branch that computes it, so a
                         ' notice is shown instead.
@@ -71,9 +71,9 @@ Partial Module Calculator
                         ' on this path and _lastResult is unchanged.
                         Exit Sub
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 * (1 - value3 / (value1 * (1 - -value5 * value3)))))
+                        _lastResult = CDbl(CStr(value3 / ((1 - value1 / value2) * (1 - -value5 * value3))))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 * (1 - value3 / (value1 * value4 - 1) / value3)))
+                        _lastResult = CDbl(CStr((value3 / ((1 - value1 / value2) * value4) - 1) / value3))
                     End If
                 Case 165
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -86,7 +86,7 @@ Partial Module Calculator
                         MsgBox(ResourceStrings.cpn(133291422), MsgBoxStyle.Information)
                         Exit Sub
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 * (1 - value3 / value1 - 1) / value3))
+                        _lastResult = CDbl(CStr((value3 / (1 - value1 / value2) - 1) / value3))
                     End If
                 Case 166
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -148,9 +148,9 @@ Partial Module Calculator
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CDbl(CStr(value2 / (value1 * (1 - -value4 * value5))))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 / (value1 * value3 - 1) / value5))
+                        _lastResult = CDbl(CStr((value2 / (value1 * value3) - 1) / value5))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 / (value1 * value3 - 1) / value4))
+                        _lastResult = CDbl(CStr((value2 / (value1 * value3) - 1) / value4))
                     End If
                 Case 172
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -160,11 +160,11 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CDbl(CStr(value1 / (value3 - value4 / value5)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value1 / value2 * (value5 - -value4)))
+                        _lastResult = CDbl(CStr(value1 / value2 + value4 / value5))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(-(value1 / value2 * (value5 - -value3))))
+                        _lastResult = CDbl(CStr((value3 - value1 / value2) * value5))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CDbl(CStr(value2 * (value3 - value4 / value1)))
+                        _lastResult = CDbl(CStr(value4 / (value3 - value1 / value2)))
                     End If
             End Select
         End With

@@ -51,16 +51,16 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(-value1)
                     End If
-                ' Six ids share this body. Box10 multiplies value2 by value3, box01 multiplies
-                ' value1 by value3, and box02 divides value2 by value1. Example: value2 = 4,
+                ' Six ids share this body. Box10 multiplies value2 by value3, box01 divides
+                ' value1 by value3, and box02 divides value1 by value2. Example: value2 = 4,
                 ' value3 = 0.5 gives 2.
                 Case 276, 279, 280, 281, 284, 286
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(value2 * value3)
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(value1 * value3)
+                        _lastResult = CStr(value1 / value3)
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(value2 / value1)
+                        _lastResult = CStr(value1 / value2)
                     End If
                 ' Math.Log is the natural logarithm, so value2 = 2 gives ln 2 / 2 ≈ 0.3466. Zero
                 ' gives Infinity rather than an error.
@@ -191,7 +191,7 @@ Partial Module Calculator
                         ' inner 4·(−value5·−value1/2) equals 2·value5·value1, and the divisor
                         ' 2·(−value5/2) equals −value5. A negative discriminant makes both roots
                         ' NaN, and value5 = 0 makes them Infinity or NaN.
-                        Dim tmp32 As Double = Math.Sqrt(Math.Pow(value2 * value4, 2) - 4 * (-value5 * -value1 / 2))
+                        Dim tmp32 As Double = Math.Sqrt(Math.Pow(value2 * Math.Sin(value4), 2) - 4 * (-value5 * -value1 / 2))
                         Dim x1 As Double = (-value2 * Math.Sin(value4) + tmp32) / (2 * (-value5 / 2))
                         Dim x2 As Double = (-value2 * Math.Sin(value4) - tmp32) / (2 * (-value5 / 2))
                         _lastResult = x1 & ("; ") & x2
@@ -444,11 +444,11 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(value1 * (Math.Sin(value4) / Math.Sin(value3)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        ' Evaluated left to right as (value1 / value2) · sin(value4). Example:
-                        ' value1 = 2, value2 = 4, value4 = π/2 gives 0.5.
-                        _lastResult = CStr(value1 / value2 * Math.Sin(value4))
+                        ' The angle whose sine is (value1 / value2) · sin(value4). Example:
+                        ' value1 = 2, value2 = 4, value4 = π/2 gives asin 0.5 ≈ 0.5236.
+                        _lastResult = CStr(Math.Asin(value1 / value2 * Math.Sin(value4)))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(value2 * Math.Sin(value3) / value1)
+                        _lastResult = CStr(Math.Asin(value2 * Math.Sin(value3) / value1))
                     End If
                 Case 143
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -465,9 +465,9 @@ Partial Module Calculator
                     End If
                 Case 144
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
-                        ' Box10 returns a plain ratio. The other branches apply Math.Tan to
-                        ' value1, so they read value1 as an angle in radians.
-                        _lastResult = CStr(value2 * Math.Pow(value3, 2) / value4)
+                        ' Box10 returns the angle whose tangent is the ratio. The other branches
+                        ' apply Math.Tan to value1, so they read value1 as an angle in radians.
+                        _lastResult = CStr(Math.Atan(value2 * Math.Pow(value3, 2) / value4))
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(Math.Tan(value1) * value4 / Math.Pow(value3, 2))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
@@ -477,9 +477,9 @@ Partial Module Calculator
                     End If
                 Case 145
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
-                        ' Box10 is a ratio. Box01 and box02 read value1 through Math.Tan, so they
-                        ' treat value1 as an angle in radians.
-                        _lastResult = CStr(value2 / value3)
+                        ' Box10 is the angle whose tangent is the ratio. Box01 and box02 read value1
+                        ' through Math.Tan, so they treat value1 as an angle in radians.
+                        _lastResult = CStr(Math.Atan(value2 / value3))
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(Math.Tan(value1) * value3)
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
