@@ -14,7 +14,7 @@ Partial Public Class MainForm
     ''' casing as long as the keys it is compared with are upper case. Cases are tried in order and
     ''' the first match wins. A label that matches none of them does nothing.
     ''' </summary>
-    Private Sub HandleTreeNodeAction(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleTreeNodeAction(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton01.Click
         ' The parent is read up front so both branches can reject a root node. A root node has no
         ' parent, so temp is Nothing and only the information message is shown.
         Dim temp As TreeNode = treeView1.SelectedNode.Parent
