@@ -7,7 +7,7 @@ Public Class Issue7Tests
     ' markBox names another box) and clicks the panel's calculate button. The results dialog is
     ' read and closed by its own button from a timer. Returns the answer text and the unknown's
     ' caption.
-    Private Shared Function Solve(ByVal root As Integer, ByVal leaf As Integer, ByVal markBox As Integer, ByVal ParamArray values() As Double) As String()
+    Private Shared Function Solve(ByVal root As Integer, ByVal leaf As Integer, ByVal markBox As Integer, ByVal values As String) As String()
         Dim form As MainForm = MainForm.DefInstance
         form.Show()
         form.tabmain.SelectedIndex = 1
@@ -15,7 +15,7 @@ Public Class Issue7Tests
         Calculator.PopulateTree()
         ' SetPictureImages loads the leaf's picture from the program folder; the pictures ship
         ' outside this source, so the test provides a blank one under each name these leaves use.
-        For Each id As Integer In New Integer() {133226529, 133288248, 133291938}
+        For Each id As Integer In New Integer() {133226529, 133288248, 133291938, 133290236}
             Dim path As String = Application.StartupPath & ResourceStrings.cpn(133249634) & ResourceStrings.cpn(id)
             If Not IO.File.Exists(path) Then
                 Using bmp As New Drawing.Bitmap(1, 1)
@@ -25,8 +25,9 @@ Public Class Issue7Tests
         Next
         form.treeView1.SelectedNode = form.treeView1.Nodes(root).Nodes(leaf)
         Dim boxes() As TextBox = {form.GetInputBox10(), form.GetInputBox01(), form.GetInputBox02(), form.GetInputBox03(), form.GetInputBox04(), form.GetInputBox05()}
-        For i As Integer = 0 To values.Length - 1
-            boxes(i + 1).Text = CStr(values(i))
+        Dim parts() As String = values.Split(" "c)
+        For i As Integer = 0 To parts.Length - 1
+            boxes(i + 1).Text = CStr(Val(parts(i)))
         Next
         If markBox <> 0 Then
             boxes(0).Text = boxes(markBox).Text
@@ -46,13 +47,27 @@ Public Class Issue7Tests
         Return result
     End Function
 
+    <Theory>
+    <InlineData(12, 0, 133304110, "1.2", "2 3")>
+    <InlineData(13, 25, 133313040, "2", "6 3")>
+    <InlineData(14, 0, 133269919, "7", "1 2 3")>
+    <InlineData(15, 7, 133291981, "8", "6 4 3")>
+    Public Sub LeafShowsItsCaptionsAndSolvesTheMarkedBox(ByVal root As Integer, ByVal leaf As Integer, ByVal captionId As Integer, ByVal answer As String, ByVal values As String)
+        ' One leaf per labeler and solver: SetStepLabels 1 with CalculateFormula 37 (b1·b2/(b1 + b2)),
+        ' ShowPreset 26 with CalculateInverse 75 (v1/v2), ApplyLayout 1 with SolveFormula 114
+        ' (v2 + v3·v4), and SetStepState 9 (after the skipped step 7) with ComputeResult 167 (x2·x3/x4).
+        Dim r() As String = Solve(root, leaf, 0, values)
+        Assert.Equal(ResourceStrings.cpn(captionId), MainForm.DefInstance.GetLabel102().Text)
+        Assert.Equal(answer, r(0))
+        Assert.Equal(ResourceStrings.cpn(captionId), r(1))
+    End Sub
+
     <Fact>
-    Public Sub LeafOfRoot12CaptionsAndSolves()
-        ' Leaf 1 is SetStepLabels 1 and formula 37: box10 = b1·b2/(b1 + b2).
-        Dim r() As String = Solve(12, 0, 0, 2, 3)
-        Assert.Equal(ResourceStrings.GetString(133304110), MainForm.DefInstance.GetLabel102().Text)
-        Assert.Equal("1.2", r(0))
-        Assert.Equal(MainForm.DefInstance.GetLabel102().Text, r(1))
+    Public Sub MendedInverseUndoesItsForwardProduct()
+        ' ApplyLayout 66 with SolveFormula 276: box10 = box01·box02, so 3 = box01·0.5 gives 6.
+        Dim r() As String = Solve(14, 56, 1, "3 0.5")
+        Assert.Equal("6", r(0))
+        Assert.Equal(ResourceStrings.cpn(133290282), r(1))
     End Sub
 
 End Class
