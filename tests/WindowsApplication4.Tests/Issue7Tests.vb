@@ -5,7 +5,8 @@ Public Class Issue7Tests
     ' Puts the catalogue on the main window as tab 1 does, selects leaf (root, leaf) of the tree,
     ' fills boxes 01.. with the given values (box10 keeps the marker from ResetMainForm, unless
     ' markBox names another box) and clicks the panel's calculate button. The results dialog is
-    ' read and closed by its own button from a timer. Returns the answer text and the unknown's
+    ' read and closed by its own button from a timer, which also closes
+    ' any other modal box (an error report) so that no test waits. Returns the answer text and the unknown's
     ' caption.
     Private Shared Function Solve(ByVal root As Integer, ByVal leaf As Integer, ByVal markBox As Integer, ByVal values As String) As String()
         Dim form As MainForm = MainForm.DefInstance
@@ -36,10 +37,15 @@ Public Class Issue7Tests
         Dim result() As String = {Nothing, Nothing}
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   result(0) = frmsolutions.DefInstance.GetAnswerPrs7Label().Text
-                                   result(1) = frmsolutions.DefInstance.lab_ans_1.Text
-                                   frmsolutions.DefInstance.btn_sol.PerformClick()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If TypeOf f Is frmsolutions Then
+                                           result(0) = frmsolutions.DefInstance.GetAnswerPrs7Label().Text
+                                           result(1) = frmsolutions.DefInstance.lab_ans_1.Text
+                                           frmsolutions.DefInstance.btn_sol.PerformClick()
+                                       ElseIf f.Modal Then
+                                           f.Close()
+                                       End If
+                                   Next
                                End Sub
         timer.Start()
         form.GetActionButton01().PerformClick()
