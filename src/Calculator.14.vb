@@ -265,7 +265,7 @@ Done:
                     .GetLabel02().Text = ResourceStrings.cpn(133316440)
                     .GetLabel03().Text = ResourceStrings.cpn(133316461)
                     .GetLabel04().Text = ResourceStrings.cpn(133316488)
-                    ShowStepControls(4)
+                    ShowStepControls(5)
                 Case 9
                     .GetLabel102().Text = ResourceStrings.cpn(133316518)
                     ' Label01 here reuses the caption given in cases 2, 8, 20 and 21.

@@ -95,10 +95,9 @@ Partial Module Calculator
                         _lastResult = CStr(DimensionA / (1.7320508075688772 * DimensionB * Math.Cos(DimensionD)))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
 
-                        ' For box03 the branch returns
-                        ' DimensionA/(1.7320508075688772·DimensionB·DimensionC). That is the value
-                        ' the cosine factor must have, not the angle DimensionD itself.
-                        _lastResult = CStr(DimensionA / (1.7320508075688772 * DimensionB * DimensionC))
+                        ' For box03 the branch returns the angle whose cosine is
+                        ' DimensionA/(1.7320508075688772·DimensionB·DimensionC).
+                        _lastResult = CStr(Math.Acos(DimensionA / (1.7320508075688772 * DimensionB * DimensionC)))
 
                     End If
 
@@ -116,9 +115,8 @@ Partial Module Calculator
                         _lastResult = CStr(DimensionA / (1.7320508075688772 * DimensionB * Math.Sin(DimensionD)))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
 
-                        ' As in case 272, the box03 result is the required sine value, not an
-                        ' angle.
-                        _lastResult = CStr(DimensionA / (1.7320508075688772 * DimensionB * DimensionC))
+                        ' As in case 272, the box03 result is the angle, here through its sine.
+                        _lastResult = CStr(Math.Asin(DimensionA / (1.7320508075688772 * DimensionB * DimensionC)))
 
                     End If
 
@@ -316,7 +314,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(DimensionA/(Math.Pow(DimensionB, 2)*DimensionD))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(DimensionA/(DimensionC/Math.Pow(DimensionB, 2)))
+                        _lastResult = CStr(DimensionA/(DimensionC*Math.Pow(DimensionB, 2)))
                     End If
                 Case 35
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -503,7 +501,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(CDbl(.GetInputBox10().Text)/(CDbl(.GetInputBox02().Text)*Math.Sqrt(2*(CDbl(.GetInputBox03().Text)/CDbl(.GetInputBox04().Text)))))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr((CDbl(.GetInputBox10().Text)/CDbl(.GetInputBox01().Text)*Math.Sqrt(2*(CDbl(.GetInputBox03().Text)/CDbl(.GetInputBox04().Text)))))
+                        _lastResult = CStr((CDbl(.GetInputBox10().Text)/(CDbl(.GetInputBox01().Text)*Math.Sqrt(2*(CDbl(.GetInputBox03().Text)/CDbl(.GetInputBox04().Text))))))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(Math.Pow((CDbl(.GetInputBox10().Text)/(CDbl(.GetInputBox01().Text)*CDbl(.GetInputBox02().Text))), 2)*CDbl(.GetInputBox04().Text)/2)
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
@@ -634,7 +632,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr((-CDbl(.GetInputBox10().Text))-(-CDbl(.GetInputBox01().Text))-(-CDbl(.GetInputBox02().Text))-(-CDbl(.GetInputBox04().Text)))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr((-CDbl(.GetInputBox10().Text))-(-CDbl(.GetInputBox01().Text))-(-CDbl(.GetInputBox02().Text))-(-CDbl(.GetInputBox04().Text)))
+                        _lastResult = CStr(CDbl(.GetInputBox10().Text)-CDbl(.GetInputBox01().Text)-CDbl(.GetInputBox02().Text)-(-CDbl(.GetInputBox03().Text)))
                     End If
                 Case 23
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -647,9 +645,9 @@ Partial Module Calculator
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(Math.Pow(CDbl(.GetInputBox10().Text)*Math.Pow(CDbl(.GetInputBox03().Text)*CDbl(.GetInputBox04().Text), 3/4)/CDbl(.GetInputBox01().Text), 2))
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(Math.Pow(CDbl(.GetInputBox01().Text)*Math.Pow(CDbl(.GetInputBox02().Text), 1/2)/Math.Pow(CDbl(.GetInputBox04().Text), 3/4)*CDbl(.GetInputBox10().Text), 4)/3)
+                        _lastResult = CStr(Math.Pow(CDbl(.GetInputBox01().Text)*Math.Pow(CDbl(.GetInputBox02().Text), 1/2)/(Math.Pow(CDbl(.GetInputBox04().Text), 3/4)*CDbl(.GetInputBox10().Text)), 4/3))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(Math.Pow(CDbl(.GetInputBox01().Text)*Math.Pow(CDbl(.GetInputBox02().Text), 1/2)/Math.Pow(CDbl(.GetInputBox03().Text), 3/4)*CDbl(.GetInputBox10().Text), 4)/3)
+                        _lastResult = CStr(Math.Pow(CDbl(.GetInputBox01().Text)*Math.Pow(CDbl(.GetInputBox02().Text), 1/2)/(Math.Pow(CDbl(.GetInputBox03().Text), 3/4)*CDbl(.GetInputBox10().Text)), 4/3))
                     End If
                 Case 25
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
