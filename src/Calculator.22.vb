@@ -197,7 +197,7 @@ hata:
                         ' Grows the principal for C periods and subtracts the accumulated value of
                         ' payments E made at the start of each period. (1+D-1) in the denominator
                         ' is just D.
-                        _lastResult = DimensionB * (1 + DimensionD) ^ DimensionC - DimensionE * (1 + DimensionD) * (((1 + DimensionD) ^ _lastNodeIndex - 1) / (1 + DimensionD - 1))
+                        _lastResult = DimensionB * (1 + DimensionD) ^ DimensionC - DimensionE * (1 + DimensionD) * (((1 + DimensionD) ^ DimensionC - 1) / (1 + DimensionD - 1))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
                         ' Rearranges the balance equation for the payment: E = (B(1+D)^C - A)·D /
                         ' (((1+D)^C - 1)(1+D)). A rate of zero divides zero by zero.
@@ -219,7 +219,7 @@ hata:
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
                         ' The deposit form of case 2: payments are added to the grown principal
                         ' instead of subtracted.
-                        _lastResult = DimensionB * (1 + DimensionD) ^ DimensionC + DimensionE * (1 + DimensionD) * (((1 + DimensionD) ^ _lastNodeIndex - 1) / (1 + DimensionD - 1))
+                        _lastResult = DimensionB * (1 + DimensionD) ^ DimensionC + DimensionE * (1 + DimensionD) * (((1 + DimensionD) ^ DimensionC - 1) / (1 + DimensionD - 1))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = (DimensionA - DimensionB * (1 + DimensionD) ^ DimensionC) * (1 + DimensionD - 1) / (((1 + DimensionD) ^ DimensionC - 1) * (1 + DimensionD))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
