@@ -1,6 +1,12 @@
 Imports WindowsApplication4
 
 Public Class Issue7Tests
+    Implements IDisposable
+
+    ' The tests show the main window; the next test gets a fresh, unshown one.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MainForm.DefInstance.Dispose()
+    End Sub
 
     ' Puts the catalogue on the main window as tab 1 does, selects leaf (root, leaf) of the tree,
     ' fills boxes 01.. with the given values (box10 keeps the marker from ResetMainForm, unless
