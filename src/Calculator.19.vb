@@ -483,8 +483,8 @@ Partial Module Calculator
                         ' Solves for D.
                         _lastResult = CStr(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(DimensionA) * Cos(CDbl(DimensionE))))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        ' Box 04 returns B·C/(A·D).
-                        _lastResult = CStr(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(DimensionA) * CDbl(DimensionD)))
+                        ' Box 04 returns the angle E whose cosine is B·C/(A·D).
+                        _lastResult = CStr(Acos(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(DimensionA) * CDbl(DimensionD))))
                     End If
                 Case 375 'Twist rudder formular
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
@@ -501,8 +501,8 @@ Partial Module Calculator
                         ' Solves for D.
                         _lastResult = CStr(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(2) * CDbl(DimensionA) * Cos(CDbl(DimensionE))))
                     ElseIf .GetInputBox04().Text = ResourceStrings.cpn(133194484) Then
-                        ' Box 04 returns B·C/(2·A·D).
-                        _lastResult = CStr(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(2) * CDbl(DimensionA) * CDbl(DimensionD)))
+                        ' Box 04 returns the angle E whose cosine is B·C/(2·A·D).
+                        _lastResult = CStr(Acos(CDbl(DimensionB) * CDbl(DimensionC) / (CDbl(2) * CDbl(DimensionA) * CDbl(DimensionD))))
                     End If
                 Case 378 'Triangle raes
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then

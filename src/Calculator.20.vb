@@ -211,13 +211,12 @@ Partial Module Calculator
                     If .GetInputBox10().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr((DimensionE * DimensionD * DimensionB - DimensionB * DimensionC) / DimensionD))
                     ElseIf .GetInputBox01().Text = ResourceStrings.GetString(133194484) Then
-                        ' VB evaluates 1 / E * A * C left to right, so the term is A*C/E, not
-                        ' 1/(E*A*C).
-                        _lastResult = CDbl(CStr((1 / DimensionE * DimensionA * DimensionC - DimensionA * DimensionD) / DimensionC))
+                        ' From E = A/B + C/D: B = A·D/(E·D − C).
+                        _lastResult = CDbl(CStr(DimensionA * DimensionD / (DimensionE * DimensionD - DimensionC)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr((DimensionE * DimensionD * DimensionB - DimensionA * DimensionD) / DimensionB))
                     ElseIf .GetInputBox03().Text = ResourceStrings.GetString(133194484) Then
-                        _lastResult = CDbl(CStr((1 / DimensionE * DimensionA * DimensionC - DimensionC * DimensionB) / DimensionA))
+                        _lastResult = CDbl(CStr(DimensionB * DimensionC / (DimensionE * DimensionB - DimensionA)))
                     ElseIf .GetInputBox04().Text = ResourceStrings.GetString(133194484) Then
                         ' Subtracting the negated C/D is the same as adding it, which keeps this
                         ' case a sum.
@@ -248,11 +247,11 @@ Partial Module Calculator
                     If .GetInputBox10().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr((DimensionE * DimensionD * DimensionB - (-DimensionB * DimensionC)) / DimensionD))
                     ElseIf .GetInputBox01().Text = ResourceStrings.GetString(133194484) Then
-                        _lastResult = CDbl(CStr((1 / DimensionE * DimensionA * DimensionC - (-DimensionA * DimensionD)) / DimensionC))
+                        _lastResult = CDbl(CStr(DimensionA * DimensionD / (DimensionE * DimensionD + DimensionC)))
                     ElseIf .GetInputBox02().Text = ResourceStrings.GetString(133194484) Then
-                        _lastResult = CDbl(CStr((DimensionE * DimensionD * DimensionB - (-DimensionA * DimensionD)) / DimensionB))
+                        _lastResult = CDbl(CStr((DimensionA * DimensionD - DimensionE * DimensionD * DimensionB) / DimensionB))
                     ElseIf .GetInputBox03().Text = ResourceStrings.GetString(133194484) Then
-                        _lastResult = CDbl(CStr((1 / DimensionE * DimensionA * DimensionC - (-DimensionC * DimensionB)) / DimensionA))
+                        _lastResult = CDbl(CStr(DimensionB * DimensionC / (DimensionA - DimensionE * DimensionB)))
                     ElseIf .GetInputBox04().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr((DimensionA / DimensionB) - (DimensionC / DimensionD)))
                     End If
@@ -268,7 +267,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox02().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr(DimensionD * DimensionA / (DimensionB * DimensionE)))
                     ElseIf .GetInputBox03().Text = ResourceStrings.GetString(133194484) Then
-                        _lastResult = CDbl(CStr(DimensionB * DimensionC / (DimensionA * DimensionE)))
+                        _lastResult = CDbl(CStr(DimensionB * DimensionC * DimensionE / DimensionA))
                     ElseIf .GetInputBox04().Text = ResourceStrings.GetString(133194484) Then
                         _lastResult = CDbl(CStr(DimensionA * DimensionD / (DimensionC * DimensionB)))
                     End If

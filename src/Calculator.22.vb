@@ -74,9 +74,9 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(DimensionA / DimensionD ^ (DimensionC - 1))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(Math.Log(DimensionA / DimensionB) - Math.Log(DimensionD) + 1)
+                        _lastResult = CStr(Math.Log(DimensionA / DimensionB) / Math.Log(DimensionD) + 1)
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr((DimensionA / DimensionB) ^ (DimensionC - 1))
+                        _lastResult = CStr((DimensionA / DimensionB) ^ (1 / (DimensionC - 1)))
                     End If
 
                 Case 3
@@ -88,7 +88,7 @@ Partial Module Calculator
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
                         _lastResult = CStr(DimensionA * (1 - DimensionD) / (1 - DimensionD ^ DimensionC))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(-((Math.Log((DimensionA * (1 - DimensionD)) / DimensionB - 1)) - Math.Log(DimensionD)))
+                        _lastResult = CStr(Math.Log(1 - (DimensionA * (1 - DimensionD)) / DimensionB) / Math.Log(DimensionD))
                     End If
 
                 Case 4
