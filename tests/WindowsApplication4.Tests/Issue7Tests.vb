@@ -3,7 +3,7 @@ Imports WindowsApplication4
 Public Class Issue7Tests
     Implements IDisposable
 
-    ' The tests show the main window; the next test gets a fresh, unshown one.
+    ' Each test starts on a fresh main window and leaves a fresh, unshown one behind.
     Public Sub Dispose() Implements IDisposable.Dispose
         MainForm.DefInstance.Dispose()
     End Sub
@@ -11,14 +11,28 @@ Public Class Issue7Tests
     ' Puts the catalogue on the main window as tab 1 does, selects leaf (root, leaf) of the tree,
     ' fills boxes 01.. with the given values (box10 keeps the marker from ResetMainForm, unless
     ' markBox names another box) and clicks the panel's calculate button. The results dialog is
-    ' read and closed by its own button from a timer, which also closes
-    ' any other modal box (an error report) so that no test waits. Returns the answer text and the unknown's
-    ' caption.
+    ' read and closed by its own button from a timer, which also closes any other modal box (an
+    ' error report) so that no test waits. Returns the answer text and the unknown's caption.
     Private Shared Function Solve(ByVal root As Integer, ByVal leaf As Integer, ByVal markBox As Integer, ByVal values As String) As String()
+        Dim result() As String = {Nothing, Nothing}
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If TypeOf f Is frmsolutions Then
+                                           result(0) = frmsolutions.DefInstance.GetAnswerPrs7Label().Text
+                                           result(1) = frmsolutions.DefInstance.lab_ans_1.Text
+                                           frmsolutions.DefInstance.btn_sol.PerformClick()
+                                       ElseIf f.Modal Then
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        MainForm.DefInstance.Dispose()
+        Calculator.LabelText1 = ResourceStrings.GetString(133210206)
         Dim form As MainForm = MainForm.DefInstance
         form.Show()
         form.tabmain.SelectedIndex = 1
-        Calculator.LabelText1 = ResourceStrings.GetString(133210206)
         Calculator.PopulateTree()
         ' SetPictureImages loads the leaf's picture from the program folder; the pictures ship
         ' outside this source, so the test provides a blank one under each name these leaves use.
@@ -40,20 +54,6 @@ Public Class Issue7Tests
             boxes(0).Text = boxes(markBox).Text
             boxes(markBox).Text = ResourceStrings.cpn(133194484)
         End If
-        Dim result() As String = {Nothing, Nothing}
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If TypeOf f Is frmsolutions Then
-                                           result(0) = frmsolutions.DefInstance.GetAnswerPrs7Label().Text
-                                           result(1) = frmsolutions.DefInstance.lab_ans_1.Text
-                                           frmsolutions.DefInstance.btn_sol.PerformClick()
-                                       ElseIf f.Modal Then
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
         form.GetActionButton01().PerformClick()
         timer.Dispose()
         Return result
