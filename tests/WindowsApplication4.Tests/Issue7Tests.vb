@@ -8,7 +8,7 @@ Public Class Issue7Tests
         MainForm.DefInstance.Dispose()
     End Sub
 
-    ' Puts the catalogue on the main window as tab 1 does, selects leaf (root, leaf) of the tree,
+    ' Opens the catalogue from its menu command, selects leaf (root, leaf) of the tree,
     ' fills boxes 01.. with the given values (box10 keeps the marker from ResetMainForm, unless
     ' markBox names another box) and clicks the panel's calculate button. The results dialog is
     ' read and closed by its own button from a timer, which also closes any other modal box (an
@@ -29,11 +29,8 @@ Public Class Issue7Tests
                                End Sub
         timer.Start()
         MainForm.DefInstance.Dispose()
-        Calculator.LabelText1 = ResourceStrings.GetString(133210206)
         Dim form As MainForm = MainForm.DefInstance
         form.Show()
-        form.tabmain.SelectedIndex = 1
-        Calculator.PopulateTree()
         ' SetPictureImages loads the leaf's picture from the program folder; the pictures ship
         ' outside this source, so the test provides a blank one under each name these leaves use.
         For Each id As Integer In New Integer() {133226529, 133288248, 133291938, 133290236}
@@ -44,6 +41,8 @@ Public Class Issue7Tests
                 End Using
             End If
         Next
+        ' The catalogue's menu command (its trial notice is closed by the timer).
+        form.MenuItem11.PerformClick()
         form.treeView1.SelectedNode = form.treeView1.Nodes(root).Nodes(leaf)
         Dim boxes() As TextBox = {form.GetInputBox10(), form.GetInputBox01(), form.GetInputBox02(), form.GetInputBox03(), form.GetInputBox04(), form.GetInputBox05()}
         Dim parts() As String = values.Split(" "c)
