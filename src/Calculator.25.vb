@@ -158,7 +158,7 @@ Partial Module Calculator
 
         With MainForm.DefInstance
             .GetLabel27().Text = 0
-            .GetTb2().Text = 0
+            .GetInitialYValue().Text = 0
             .GetLabel292().Text = 0
             .GetLabel35().Text = 0
             .GetLabel34().Text = 0
@@ -169,7 +169,7 @@ Partial Module Calculator
             .GetLabel022().Text = 0
             .GetLabel372().Text = 0
             .GetLabel362().Text = 0
-            .GetTbDelrop().Text = 0
+            .GetPdeTermLabel().Text = 0
             .GetLabel08().Text = 0
             .GetLabel07().Text = 0
             .GetLabel06().Text = 0
@@ -177,6 +177,7 @@ Partial Module Calculator
             .GetLabel05().Text = 0
             .GetLabel042().Text = 0
             .GetLabel032().Text = 0
+            .GetLabel10().Text = 0
         End With
     End Sub
     ''' <summary>
@@ -331,7 +332,7 @@ Partial Module Calculator
             endValue = System.Convert.ToDouble(.GetFirstInc().Value)
             Dim stepValue As Double = System.Convert.ToDouble(.GetThirdInc().Value)
             Dim x As Double
-
+            GraphPlotter.Points = New ZedGraph.PointPairList
 
             ' VB evaluates the bounds once, before the loop starts. If the start is above the end
             ' and the step is positive, the body never runs and PlotFunction is still called.
@@ -339,8 +340,8 @@ Partial Module Calculator
                 ctest = Evaluate(expression, result, 0, .GetRichTextBox43(), .GetRichTextBox43(), x)
 
                 If ctest = True Then
-                    ' GraphPlotter.Points is not cleared in this method, so new points are
-                    ' appended to whatever it already holds.
+                    ' GraphPlotter.Points was started afresh above, so the curves already on
+                    ' the pane keep their own points.
                     GraphPlotter.Points.Add(x, result)
                 Else
                     ' The first point that fails stops the loop, but the points added before it
