@@ -94,7 +94,7 @@ Partial Public Class MainForm
                     Case ResourceStrings.GetString(133217531)
                         Calculator.ShowConversion(CDbl(txtunitinput.Text), 0.0001141)
                     Case ResourceStrings.GetString(133217518)
-                        Calculator.ShowConversion(CDbl(txtunitinput.Text), 0.000009101)
+                        Calculator.ShowConversion(CDbl(txtunitinput.Text), 0.0000019013)
                     Case ResourceStrings.GetString(133217507)
                         Calculator.ShowConversion(CDbl(txtunitinput.Text), 0.000000032)
                 End Select
@@ -123,13 +123,14 @@ Partial Public Class MainForm
                     Case ResourceStrings.GetString(133217116)
                         Calculator.ShowConversion(CDbl(txtunitinput.Text), 0.555555556)
                     Case ResourceStrings.GetString(133217102)
-                        Calculator.ShowConversion(CDbl(txtunitinput.Text), 273.15)
+                        ' An offset, not a factor: input 100 gives 373.15.
+                        label3.Text = CStr(CDbl(txtunitinput.Text) + 273.15)
+                        Label4.Text = CStr(273.15)
                     Case ResourceStrings.GetString(133217088)
                         ' Computed inline because an offset is involved, not just a factor. For
-                        ' input 50: 50 - 32 = 18, then 18 - -273.15 = 291.15, and 291.15 *
-                        ' 0.5555555555555556 ≈ 161.75 is written to label3. The double minus adds
-                        ' 273.15.
-                        label3.Text = 0.5555555555555556 * (CDbl(txtunitinput.Text) - 32 - -273.15)
+                        ' input 50: 50 - 32 = 18, 18 * 0.5555555555555556 = 10, and 10 - -273.15
+                        ' = 283.15 is written to label3. The double minus adds 273.15.
+                        label3.Text = 0.5555555555555556 * (CDbl(txtunitinput.Text) - 32) - -273.15
                         Label4.Text = ResourceStrings.GetString(133217137)
                 End Select
             ' Single-option group that passes factor 1, so the shown value equals the input.

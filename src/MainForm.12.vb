@@ -207,10 +207,10 @@ Partial Public Class MainForm
         Calculator.ShowStatusLabels(radioButton6.Text)
 	End Sub
 	''' <summary>
-	''' Has no Handles clause, so it responds to radioButton7 only through an AddHandler or a direct
-	''' call. Its body keeps the same sequence as the other group handlers.
+	''' Runs on every CheckedChanged of radioButton7. Its body keeps the same sequence as the other
+	''' group handlers.
 	''' </summary>
-	Private Sub OnUnitGroup7Clicked(sender As Object, e As EventArgs)
+	Private Sub OnUnitGroup7Clicked(sender As Object, e As EventArgs) Handles radioButton7.CheckedChanged
 '************************************************TO N Si units********************
 		Calculator.ValidateUnitInput()
 		Select Case radioButton7.Text

@@ -101,7 +101,7 @@ Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Same sequence as the other Convert handlers, reading radioButton14's caption.
     ''' </summary>
-    Private Sub ConvertPowerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConvertPowerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioButton14.CheckedChanged
 
         Calculator.ValidateUnitInput()
 
