@@ -1,0 +1,81 @@
+Imports WindowsApplication4
+
+''' <summary>
+''' Issue 5: the unit converter on main tab 0, driven through MainForm.DefInstance as the program
+''' starts it (Calculator.ArrangeLayout builds the topics tree and selects the default topic).
+''' </summary>
+Public Class Issue5Tests
+
+    Private Shared Function StartConverter() As MainForm
+        Dim f As MainForm = MainForm.DefInstance
+        If Not f.Visible Then f.Show()
+        Calculator.ArrangeLayout()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub TopicRadioButtonConvertsAndDirectionBoxSwapsIt()
+        Dim f As MainForm = StartConverter()
+        f.checkBox1.Checked = False
+        f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(7)
+        Assert.True(f.radioButton14.Visible)
+        Assert.Equal(ResourceStrings.cpn(133202001), f.radioButton14.Text)
+
+        f.txtunitinput.Text = "2"
+        f.radioButton14.PerformClick()
+        Assert.Equal(Format(200.0, Calculator.NumberFormat), f.label3.Text)
+        Assert.Equal(CStr(100), f.Label4.Text)
+
+        f.checkBox1.Checked = True
+        f.radioButton14.PerformClick()
+        Assert.Equal(Format(0.02, Calculator.NumberFormat), f.label3.Text)
+        f.checkBox1.Checked = False
+    End Sub
+
+    <Fact>
+    Public Sub TemperatureToKelvinAddsTheOffsets()
+        Dim f As MainForm = StartConverter()
+        f.treeView1.SelectedNode = f.treeView1.Nodes(2).Nodes(2)
+        Assert.True(f.GetSelectionBox().Visible)
+
+        f.GetSelectionBox().Text = ResourceStrings.cpn(133217102)
+        f.txtunitinput.Text = "100"
+        f.radioButton1.PerformClick()
+        Assert.Equal(373.15, CDbl(f.label3.Text), 6)
+
+        f.GetSelectionBox().Text = ResourceStrings.cpn(133217088)
+        f.txtunitinput.Text = "32"
+        f.radioButton1.PerformClick()
+        Assert.Equal(273.15, CDbl(f.label3.Text), 6)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericEntryGivesTheMessageAndResetsTheBox()
+        Dim f As MainForm = StartConverter()
+        f.checkBox1.Checked = False
+        f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(7)
+        Dim titles As New System.Collections.Generic.List(Of String)
+        Dim closer As New System.Windows.Forms.Timer()
+        closer.Interval = 100
+        AddHandler closer.Tick, Sub()
+                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                                        Dim box As Form = Application.OpenForms(i)
+                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
+                                            titles.Add(box.Text)
+                                            box.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            f.txtunitinput.Text = "abc"
+            f.radioButton14.PerformClick()
+        Finally
+            closer.Stop()
+        End Try
+        Assert.Contains(ResourceStrings.cpn(133250040), titles)
+        Assert.Equal("1", f.txtunitinput.Text)
+        Assert.Equal(Format(100.0, Calculator.NumberFormat), f.label3.Text)
+    End Sub
+
+End Class
