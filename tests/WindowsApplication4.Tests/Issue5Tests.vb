@@ -5,13 +5,20 @@ Imports WindowsApplication4
 ''' starts it (Calculator.ArrangeLayout builds the topics tree and selects the default topic).
 ''' </summary>
 Public Class Issue5Tests
+    Implements IDisposable
 
+    ' The converter is set up before the form is shown, and the form is hidden again after each
+    ' test, so a form left in another mode by another test shows no dialog here.
     Private Shared Function StartConverter() As MainForm
         Dim f As MainForm = MainForm.DefInstance
-        If Not f.Visible Then f.Show()
         Calculator.ArrangeLayout()
+        f.Show()
         Return f
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MainForm.DefInstance.Hide()
+    End Sub
 
     <Fact>
     Public Sub TopicRadioButtonConvertsAndDirectionBoxSwapsIt()
