@@ -7,8 +7,8 @@ Imports WindowsApplication4
 Public Class Issue5Tests
     Implements IDisposable
 
-    ' The converter is set up before the form is shown, and the form is hidden again after each
-    ' test, so a form left in another mode by another test shows no dialog here.
+    ' The converter is set up before the form is shown, and the shown form is disposed after each
+    ' test (DefInstance then makes a new one), so no test meets a form left in another mode.
     Private Shared Function StartConverter() As MainForm
         Dim f As MainForm = MainForm.DefInstance
         Calculator.ArrangeLayout()
@@ -17,7 +17,7 @@ Public Class Issue5Tests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        MainForm.DefInstance.Hide()
+        MainForm.DefInstance.Dispose()
     End Sub
 
     <Fact>
