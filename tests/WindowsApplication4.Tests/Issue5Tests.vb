@@ -23,7 +23,6 @@ Public Class Issue5Tests
     <Fact>
     Public Sub TopicRadioButtonConvertsAndDirectionBoxSwapsIt()
         Dim f As MainForm = StartConverter()
-        f.checkBox1.Checked = False
         f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(7)
         Assert.True(f.radioButton14.Visible)
         Assert.Equal(ResourceStrings.cpn(133202001), f.radioButton14.Text)
@@ -36,7 +35,6 @@ Public Class Issue5Tests
         f.checkBox1.Checked = True
         f.radioButton14.PerformClick()
         Assert.Equal(Format(0.02, Calculator.NumberFormat), f.label3.Text)
-        f.checkBox1.Checked = False
     End Sub
 
     <Fact>
@@ -59,7 +57,6 @@ Public Class Issue5Tests
     <Fact>
     Public Sub NonNumericEntryGivesTheMessageAndResetsTheBox()
         Dim f As MainForm = StartConverter()
-        f.checkBox1.Checked = False
         f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(7)
         Dim titles As New System.Collections.Generic.List(Of String)
         Dim closer As New System.Windows.Forms.Timer()
