@@ -2924,6 +2924,8 @@ Partial Public Class MainForm
         'Tabgraphs
         '
         Me.Tabgraphs.AutoScroll = True
+        Me.Tabgraphs.Location = New System.Drawing.Point(4, 22)
+        Me.Tabgraphs.Size = New System.Drawing.Size(792, 446)
         Me.Tabgraphs.Name = ResourceStrings.cpn(133210258)
         Me.Tabgraphs.TabIndex = 4
         Me.Tabgraphs.Text = "Tabgraphs"
@@ -3451,7 +3453,7 @@ Partial Public Class MainForm
         '
         'checkBox1
         '
-        Me.checkBox1.Location = New System.Drawing.Point(374, 8)
+        Me.checkBox1.Location = New System.Drawing.Point(8, 266)
         Me.checkBox1.Name = "checkBox1"
         Me.checkBox1.Size = New System.Drawing.Size(130, 20)
         Me.checkBox1.TabIndex = 1
@@ -3459,7 +3461,7 @@ Partial Public Class MainForm
         '
         'ComboBoxUnits
         '
-        Me.ComboBoxUnits.Location = New System.Drawing.Point(510, 8)
+        Me.ComboBoxUnits.Location = New System.Drawing.Point(144, 266)
         Me.ComboBoxUnits.Name = "ComboBoxUnits"
         Me.ComboBoxUnits.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxUnits.TabIndex = 2
