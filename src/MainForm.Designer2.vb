@@ -3577,162 +3577,162 @@ Partial Public Class MainForm
         '
         'RadioButton10
         '
-        Me.RadioButton10.Location = New System.Drawing.Point(184, 20)
+        Me.RadioButton10.Location = New System.Drawing.Point(184, 72)
         Me.RadioButton10.Name = "RadioButton10"
         Me.RadioButton10.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton10.TabIndex = 1
+        Me.RadioButton10.TabIndex = 9
         Me.RadioButton10.Text = "RadioButton10"
         '
         'RadioButton11
         '
-        Me.RadioButton11.Location = New System.Drawing.Point(360, 20)
+        Me.RadioButton11.Location = New System.Drawing.Point(360, 72)
         Me.RadioButton11.Name = "RadioButton11"
         Me.RadioButton11.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton11.TabIndex = 2
+        Me.RadioButton11.TabIndex = 10
         Me.RadioButton11.Text = "RadioButton11"
         '
         'RadioButton12
         '
-        Me.RadioButton12.Location = New System.Drawing.Point(536, 20)
+        Me.RadioButton12.Location = New System.Drawing.Point(536, 72)
         Me.RadioButton12.Name = "RadioButton12"
         Me.RadioButton12.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton12.TabIndex = 3
+        Me.RadioButton12.TabIndex = 11
         Me.RadioButton12.Text = "RadioButton12"
         '
         'RadioButton13
         '
-        Me.RadioButton13.Location = New System.Drawing.Point(8, 46)
+        Me.RadioButton13.Location = New System.Drawing.Point(8, 98)
         Me.RadioButton13.Name = "RadioButton13"
         Me.RadioButton13.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton13.TabIndex = 4
+        Me.RadioButton13.TabIndex = 12
         Me.RadioButton13.Text = "RadioButton13"
         '
         'radioButton14
         '
-        Me.radioButton14.Location = New System.Drawing.Point(184, 46)
+        Me.radioButton14.Location = New System.Drawing.Point(184, 98)
         Me.radioButton14.Name = "radioButton14"
         Me.radioButton14.Size = New System.Drawing.Size(170, 20)
-        Me.radioButton14.TabIndex = 5
+        Me.radioButton14.TabIndex = 13
         Me.radioButton14.Text = "radioButton14"
         '
         'RadioButton15
         '
-        Me.RadioButton15.Location = New System.Drawing.Point(360, 46)
+        Me.RadioButton15.Location = New System.Drawing.Point(360, 98)
         Me.RadioButton15.Name = "RadioButton15"
         Me.RadioButton15.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton15.TabIndex = 6
+        Me.RadioButton15.TabIndex = 14
         Me.RadioButton15.Text = "RadioButton15"
         '
         'RadioButton16
         '
-        Me.RadioButton16.Location = New System.Drawing.Point(536, 46)
+        Me.RadioButton16.Location = New System.Drawing.Point(536, 98)
         Me.RadioButton16.Name = "RadioButton16"
         Me.RadioButton16.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton16.TabIndex = 7
+        Me.RadioButton16.TabIndex = 15
         Me.RadioButton16.Text = "RadioButton16"
         '
         'RadioButton17
         '
-        Me.RadioButton17.Location = New System.Drawing.Point(8, 72)
+        Me.RadioButton17.Location = New System.Drawing.Point(8, 124)
         Me.RadioButton17.Name = "RadioButton17"
         Me.RadioButton17.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton17.TabIndex = 8
+        Me.RadioButton17.TabIndex = 16
         Me.RadioButton17.Text = "RadioButton17"
         '
         'RadioButton18
         '
-        Me.RadioButton18.Location = New System.Drawing.Point(184, 72)
+        Me.RadioButton18.Location = New System.Drawing.Point(184, 124)
         Me.RadioButton18.Name = "RadioButton18"
         Me.RadioButton18.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton18.TabIndex = 9
+        Me.RadioButton18.TabIndex = 17
         Me.RadioButton18.Text = "RadioButton18"
         '
         'RadioButton19
         '
-        Me.RadioButton19.Location = New System.Drawing.Point(360, 72)
+        Me.RadioButton19.Location = New System.Drawing.Point(360, 124)
         Me.RadioButton19.Name = "RadioButton19"
         Me.RadioButton19.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton19.TabIndex = 10
+        Me.RadioButton19.TabIndex = 18
         Me.RadioButton19.Text = "RadioButton19"
         '
         'RadioButton2
         '
-        Me.RadioButton2.Location = New System.Drawing.Point(536, 72)
+        Me.RadioButton2.Location = New System.Drawing.Point(184, 20)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton2.TabIndex = 11
+        Me.RadioButton2.TabIndex = 1
         Me.RadioButton2.Text = "RadioButton2"
         '
         'RadioButton20
         '
-        Me.RadioButton20.Location = New System.Drawing.Point(8, 98)
+        Me.RadioButton20.Location = New System.Drawing.Point(536, 124)
         Me.RadioButton20.Name = "RadioButton20"
         Me.RadioButton20.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton20.TabIndex = 12
+        Me.RadioButton20.TabIndex = 19
         Me.RadioButton20.Text = "RadioButton20"
         '
         'RadioButton21
         '
-        Me.RadioButton21.Location = New System.Drawing.Point(184, 98)
+        Me.RadioButton21.Location = New System.Drawing.Point(8, 150)
         Me.RadioButton21.Name = "RadioButton21"
         Me.RadioButton21.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton21.TabIndex = 13
+        Me.RadioButton21.TabIndex = 20
         Me.RadioButton21.Text = "RadioButton21"
         '
         'RadioButton3
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(360, 98)
+        Me.RadioButton3.Location = New System.Drawing.Point(360, 20)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton3.TabIndex = 14
+        Me.RadioButton3.TabIndex = 2
         Me.RadioButton3.Text = "RadioButton3"
         '
         'RadioButton4
         '
-        Me.RadioButton4.Location = New System.Drawing.Point(536, 98)
+        Me.RadioButton4.Location = New System.Drawing.Point(536, 20)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton4.TabIndex = 15
+        Me.RadioButton4.TabIndex = 3
         Me.RadioButton4.Text = "RadioButton4"
         '
         'RadioButton5
         '
-        Me.RadioButton5.Location = New System.Drawing.Point(8, 124)
+        Me.RadioButton5.Location = New System.Drawing.Point(8, 46)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton5.TabIndex = 16
+        Me.RadioButton5.TabIndex = 4
         Me.RadioButton5.Text = "RadioButton5"
         '
         'RadioButton6
         '
-        Me.RadioButton6.Location = New System.Drawing.Point(184, 124)
+        Me.RadioButton6.Location = New System.Drawing.Point(184, 46)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton6.TabIndex = 17
+        Me.RadioButton6.TabIndex = 5
         Me.RadioButton6.Text = "RadioButton6"
         '
         'radioButton7
         '
-        Me.radioButton7.Location = New System.Drawing.Point(360, 124)
+        Me.radioButton7.Location = New System.Drawing.Point(360, 46)
         Me.radioButton7.Name = "radioButton7"
         Me.radioButton7.Size = New System.Drawing.Size(170, 20)
-        Me.radioButton7.TabIndex = 18
+        Me.radioButton7.TabIndex = 6
         Me.radioButton7.Text = "radioButton7"
         '
         'RadioButton8
         '
-        Me.RadioButton8.Location = New System.Drawing.Point(536, 124)
+        Me.RadioButton8.Location = New System.Drawing.Point(536, 46)
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton8.TabIndex = 19
+        Me.RadioButton8.TabIndex = 7
         Me.RadioButton8.Text = "RadioButton8"
         '
         'RadioButton9
         '
-        Me.RadioButton9.Location = New System.Drawing.Point(8, 150)
+        Me.RadioButton9.Location = New System.Drawing.Point(8, 72)
         Me.RadioButton9.Name = "RadioButton9"
         Me.RadioButton9.Size = New System.Drawing.Size(170, 20)
-        Me.RadioButton9.TabIndex = 20
+        Me.RadioButton9.TabIndex = 8
         Me.RadioButton9.Text = "RadioButton9"
         Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.RadioButton1, Me.RadioButton10, Me.RadioButton11, Me.RadioButton12, Me.RadioButton13, Me.radioButton14, Me.RadioButton15, Me.RadioButton16, Me.RadioButton17, Me.RadioButton18, Me.RadioButton19, Me.RadioButton2, Me.RadioButton20, Me.RadioButton21, Me.RadioButton3, Me.RadioButton4, Me.RadioButton5, Me.RadioButton6, Me.radioButton7, Me.RadioButton8, Me.RadioButton9})
         '
