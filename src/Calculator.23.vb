@@ -388,8 +388,8 @@ L0:
                     ' FirstTableColumns − 1.
                     For CalcMode = 0 To FirstTableRows
                         For columnIndex = 0 To FirstTableColumns - 1
-                            textLength = CShort(Len(.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value))
-                            cellText = .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value
+                            textLength = CShort(Len(CStr(.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value)))
+                            cellText = CStr(.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value)
                             ' Padding only lengthens a cell; longer text is kept whole. Example:
                             ' "abc" gets 17 spaces and becomes 20 characters.
                             If textLength < 20 Then
@@ -412,8 +412,8 @@ L0:
                     ' second grid.
                     For CalcMode = 0 To SecondTableRows
                         For columnIndex = 0 To SecondTableColumns - 1
-                            textLength = CShort(Len(.__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value))
-                            cellValue = .__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value
+                            textLength = CShort(Len(CStr(.__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value)))
+                            cellValue = CStr(.__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value)
                             If textLength < 20 Then
                                 padCount = 20 - textLength
                                 For padIndex = 1 To CShort(padCount)
@@ -431,8 +431,8 @@ L0:
                     ' Same layout again, using ShortValue3 and ShortValue4 on the third grid.
                     For CalcMode = 0 To ShortValue3
                         For columnIndex = 0 To ShortValue4 - 1
-                            textLength = CShort(Len(.__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value))
-                            cellValue = .__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value
+                            textLength = CShort(Len(CStr(.__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value)))
+                            cellValue = CStr(.__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value)
                             If textLength < 20 Then
                                 padCount = 20 - textLength
                                 For padIndex = 1 To CShort(padCount)
@@ -450,6 +450,8 @@ L0:
 ' The normal path also falls through to this label with Err.Number 0, which matches Case Else and
 ' does nothing.
 L0:
+        ' A failed export may have left file 1 open; closing it lets the next attempt open it.
+        FileClose(fileNumber)
         ' Error 53 and error 75 each get their own message. Every other number from 1 to 423 gets
         ' a general message. Error 32755 and anything else end without a message.
         Select Case Err.Number
@@ -469,7 +471,7 @@ L0:
 
     ''' <summary>
     ''' Walks rows 1 through compn of the second grid. Column 1 is read as the divisor and column 2
-    ''' as the value, and each row's ratio goes in column 3. Running sums go in row compn + 3.
+    ''' as the value, and each row's ratio goes in column 3. Running sums go in row compn + 2.
     ''' Columns 4 and 5 take the value divided by the running ratio so far, not by the final total.
     ''' </summary>
     Public Sub RecalculateGridTotals()
@@ -490,27 +492,27 @@ L0:
                 CurrentValue = CDbl(.Item(2, rowIndex).Value)
                 PartialValue = CDbl(.Item(1, rowIndex).Value)
                 .Item(3, rowIndex).Value = CStr(CurrentValue / PartialValue)
-                ' The totals row sits three rows below the last data row. It is recomputed before
+                ' The totals row sits two rows below the last data row. It is recomputed before
                 ' each write but always has the same value.
-                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 3
+                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 2
                 CumulativeRatio += CurrentValue / PartialValue
                 .Item(3, totalsRow).Value = CStr(CumulativeRatio)
-                totalsRow = CInt(CDbl(WindowsApplication4.MainForm.DefInstance.compn.Text) + 3)
+                totalsRow = CInt(CDbl(WindowsApplication4.MainForm.DefInstance.compn.Text) + 2)
                 CumulativeValue += CurrentValue
                 .Item(2, totalsRow).Value = CStr(CumulativeValue)
-                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 3
+                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 2
                 SubtotalP += PartialValue
                 .Item(1, totalsRow).Value = CStr(SubtotalP)
                 percent = CurrentValue / CumulativeRatio * 100
                 .Item(4, rowIndex).Value = percent
                 share = CurrentValue / CumulativeRatio
                 .Item(5, rowIndex).Value = share
-                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 3
+                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 2
                 ' cumulativePercent and cumulativeShare are locals starting at 0 on each call,
                 ' unlike the three module-level sums above.
                 cumulativePercent += percent
                 .Item(4, totalsRow).Value = cumulativePercent
-                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 3
+                totalsRow = CInt(WindowsApplication4.MainForm.DefInstance.compn.Text) + 2
                 cumulativeShare += share
                 .Item(5, totalsRow).Value = cumulativeShare
             Next

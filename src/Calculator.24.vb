@@ -15,7 +15,7 @@ Partial Module Calculator
         Dim rx As DataGridView
         Dim k As Integer, i As Integer, n As Integer
 
-        rx = MainForm.DefInstance.DataGridView1
+        rx = MainForm.DefInstance.DataGrid
 
         ' compn.Text is converted on every use, and a non-numeric count raises an error that jumps
         ' straight to errr.
@@ -129,7 +129,7 @@ errr:
         Dim rx As DataGridView
         Dim k As Integer, i As Integer, n As Integer
 
-        rx = MainForm.DefInstance.DataGridView1
+        rx = MainForm.DefInstance.DataGrid
 
         For i = 1 To CInt(MainForm.DefInstance.compn.Text)
             k = 2
@@ -217,7 +217,7 @@ errr:
         Dim rx As DataGridView
         Dim k As Integer, i As Integer, n As Integer
 
-        rx = MainForm.DefInstance.DataGridView1
+        rx = MainForm.DefInstance.DataGrid
 
         For i = 1 To CInt(MainForm.DefInstance.compn.Text)
             k = 2
@@ -348,18 +348,18 @@ errr:
             ._data_1_3.Text = 1
             k = 1
             i = 1
-            .DataGridView1.Text = ""
+            .DataGrid.Text = ""
             k = 1
             i = 0
-            .DataGridView1.Text = ""
+            .DataGrid.Text = ""
             k = 0
             i = 1
-            .DataGridView1.Text = ""
+            .DataGrid.Text = ""
 
             ' With no columns or rows left, a recalculation that runs before the grid is rebuilt
             ' fails on its first cell access and jumps to its error handler.
-            .DataGridView1.Columns.Clear()
-            .DataGridView1.Rows.Clear()
+            .DataGrid.Columns.Clear()
+            .DataGrid.Rows.Clear()
 
 
             .weights.Checked = False
@@ -400,17 +400,17 @@ errr:
 
             ' These cell writes run before the clear; if the grid has fewer than two rows or
             ' columns, the access raises and Resume Next skips it.
-            .DataGridView1.Item(1, 1).Value = ""
-            .DataGridView1.Item(1, 0).Value = ""
-            .DataGridView1.Item(0, 1).Value = ""
+            .DataGrid.Item(1, 1).Value = ""
+            .DataGrid.Item(1, 0).Value = ""
+            .DataGrid.Item(0, 1).Value = ""
 
-            .DataGridView1.Columns.Clear()
-            .DataGridView1.Rows.Clear()
+            .DataGrid.Columns.Clear()
+            .DataGrid.Rows.Clear()
 
             ' Afterwards, only indices 0 and 1 exist in each direction, so the grid still has to
             ' grow before a recalculation with compn of 1 or more can reach its totals row.
-            .DataGridView1.ColumnCount = 2
-            .DataGridView1.RowCount = 2
+            .DataGrid.ColumnCount = 2
+            .DataGrid.RowCount = 2
         End With
     End Sub
 

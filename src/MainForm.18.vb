@@ -567,7 +567,7 @@ L0:     ApplicationHelper.wj()
         SplitSolver.FactorI = ((R_flux.Text * f_text.Text + tops_text.Text - (R_flux.Text + 1) * bots_text.Text) / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text)))
         SplitSolver.ReferenceFactorK = ((f_text.Text - tops_text.Text) * bots_text.Text / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text)))
         SplitSolver.QuadraticCoefficient = SplitSolver.FactorI * (rel_strip.Text - 1)
-        SplitSolver.LinearCoefficient = (SplitSolver.FactorI + SplitSolver.ReferenceFactorK * (rel_strip.Text - 1)) - RelativeVolumeBox.Text
+        SplitSolver.LinearCoefficient = (SplitSolver.FactorI + SplitSolver.ReferenceFactorK * (rel_strip.Text - 1)) - rel_strip.Text
         SplitSolver.ConstantTerm = SplitSolver.ReferenceFactorK
         ' The second-root flag is turned on only at this point, so the rectifying solve ran with
         ' it off, while the first-root flag stays on for both solves.

@@ -606,8 +606,8 @@ out:
     End Sub
 
     ''' <summary>
-    ''' This variant combines two substitutions: Split3Percent is the second stream's percentage and
-    ''' Split5Percent the third stream's percentage. Both streams keep their flow boxes.
+    ''' In this variant Split5Percent is the third stream's percentage. The third stream keeps its
+    ''' flow box, and the first two blocks read their boxes.
     ''' </summary>
     Sub FillGridStreams04()
 
@@ -624,10 +624,10 @@ out:
 
             .m_dgv_MB.Item(1, 4).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
-            .m_dgv_MB.Item(1, 7).Value = CStr(._stream_info_2.Text * Split3Percent / 100)
+            .m_dgv_MB.Item(1, 7).Value = CStr(._stream_info_2.Text * ._stream_info_3.Text / 100)
             Calculator.ResultScale = .m_dgv_MB.Item(1, 7).Value
 
-            .m_dgv_MB.Item(1, 8).Value = CStr(._stream_info_2.Text * ((100 - Split3Percent) / 100))
+            .m_dgv_MB.Item(1, 8).Value = CStr(._stream_info_2.Text * ((100 - ._stream_info_3.Text) / 100))
             Calculator.ResultOffset = .m_dgv_MB.Item(1, 8).Value
 
             .m_dgv_MB.Item(1, 9).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
@@ -648,11 +648,11 @@ out:
             Calculator.ResultOffset = .m_dgv_MB.Item(2, 3).Value
             .m_dgv_MB.Item(2, 4).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
-            ' Both substituted percentages also drive their blocks' fractions, so column 2 matches
+            ' The substituted percentage also drives its block's fractions, so column 2 matches
             ' the amounts in column 1.
-            .m_dgv_MB.Item(2, 7).Value = CStr(Split3Percent / 100)
+            .m_dgv_MB.Item(2, 7).Value = CStr(._stream_info_3.Text / 100)
             Calculator.ResultScale = .m_dgv_MB.Item(2, 7).Value
-            .m_dgv_MB.Item(2, 8).Value = CStr((100 - Split3Percent) / 100)
+            .m_dgv_MB.Item(2, 8).Value = CStr((100 - ._stream_info_3.Text) / 100)
             Calculator.ResultOffset = .m_dgv_MB.Item(2, 8).Value
             .m_dgv_MB.Item(2, 9).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
@@ -856,8 +856,8 @@ out:
     End Sub
 
     ''' <summary>
-    ''' Here Split6Percent serves as the flow for both the first and the second streams, each split
-    ''' by its own percentage box. The third block reads its boxes.
+    ''' Here Split6Percent is the first stream's flow and Split2Percent the second stream's, each
+    ''' split by its own percentage box. The third block reads its boxes.
     ''' </summary>
     Sub FillGridStreams08()
 
@@ -876,12 +876,11 @@ out:
             .m_dgv_MB.Item(1, 4).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
 
-            ' The same Split6Percent 100 with _stream_info_3 at 40 gives "40" and "60", so both
-            ' blocks total the same flow.
-            .m_dgv_MB.Item(1, 7).Value = CStr(Split6Percent * ._stream_info_3.Text / 100)
+            ' For example, Split2Percent 50 with _stream_info_3 at 40 gives "20" and "30".
+            .m_dgv_MB.Item(1, 7).Value = CStr(Split2Percent * ._stream_info_3.Text / 100)
             Calculator.ResultScale = .m_dgv_MB.Item(1, 7).Value
 
-            .m_dgv_MB.Item(1, 8).Value = CStr(Split6Percent * ((100 - ._stream_info_3.Text) / 100))
+            .m_dgv_MB.Item(1, 8).Value = CStr(Split2Percent * ((100 - ._stream_info_3.Text) / 100))
             Calculator.ResultOffset = .m_dgv_MB.Item(1, 8).Value
 
             .m_dgv_MB.Item(1, 9).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
@@ -1102,8 +1101,8 @@ out:
     End Sub
 
     ''' <summary>
-    ''' Here Split4Percent is the flow for both the second and the third streams, each split by its
-    ''' own percentage box. The first block reads _stream_info_0 and _stream_info_1.
+    ''' Here Split2Percent is the second stream's flow and Split4Percent the third stream's, each
+    ''' split by its own percentage box. The first block reads _stream_info_0 and _stream_info_1.
     ''' </summary>
     Sub FillGridStreams12()
 
@@ -1120,17 +1119,16 @@ out:
 
             .m_dgv_MB.Item(1, 4).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
-            ' For example, Split4Percent 50 with _stream_info_3 at 40 gives "20" and "30".
-            .m_dgv_MB.Item(1, 7).Value = CStr(Split4Percent * ._stream_info_3.Text / 100)
+            ' For example, Split2Percent 50 with _stream_info_3 at 40 gives "20" and "30".
+            .m_dgv_MB.Item(1, 7).Value = CStr(Split2Percent * ._stream_info_3.Text / 100)
             Calculator.ResultScale = .m_dgv_MB.Item(1, 7).Value
 
-            .m_dgv_MB.Item(1, 8).Value = CStr(Split4Percent * ((100 - ._stream_info_3.Text) / 100))
+            .m_dgv_MB.Item(1, 8).Value = CStr(Split2Percent * ((100 - ._stream_info_3.Text) / 100))
             Calculator.ResultOffset = .m_dgv_MB.Item(1, 8).Value
 
             .m_dgv_MB.Item(1, 9).Value = CStr(Calculator.ResultScale - -Calculator.ResultOffset)
 
-            ' The same Split4Percent 50 with _stream_info_5 at 10 gives "5" and "45", so both
-            ' blocks total 50.
+            ' For example, Split4Percent 50 with _stream_info_5 at 10 gives "5" and "45".
             .m_dgv_MB.Item(1, 12).Value = CStr(Split4Percent * ._stream_info_5.Text / 100)
             Calculator.ResultScale = .m_dgv_MB.Item(1, 12).Value
 
