@@ -247,6 +247,9 @@ Partial Public Class MainForm
         OffsetY = GetPb1().Height
         LineCount = CInt(GetPb1().Height / 2)
         LastStepValue = GetPb1().Width
+        ' The mass-balance grid gets its rows, headers and row captions once, before dresults
+        ' fills it.
+        SplitSolver.InitializeResultGrid()
     End Sub
     ''' <summary>
     ''' Pans the container while the left button is held down, by moving its scroll position against

@@ -2213,6 +2213,7 @@ Partial Public Class MainForm
         '
         'DataGrid
         '
+        Me.DataGrid.AllowUserToAddRows = False
         Me.DataGrid.Location = New System.Drawing.Point(8, 280)
         Me.DataGrid.Name = "DataGrid"
         Me.DataGrid.Size = New System.Drawing.Size(420, 200)
@@ -2543,6 +2544,7 @@ Partial Public Class MainForm
         '
         'm_dgv_MB
         '
+        Me.m_dgv_MB.ColumnCount = 3
         Me.m_dgv_MB.Location = New System.Drawing.Point(8, 1530)
         Me.m_dgv_MB.Name = "m_dgv_MB"
         Me.m_dgv_MB.Size = New System.Drawing.Size(420, 200)
@@ -2878,6 +2880,16 @@ Partial Public Class MainForm
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
         Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.amol, Me.bmol, Me.bots_text, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.Label11, Me.Label112, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label37, Me.Label7, Me.Label9, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights})
+        '
+        'Button1
+        '
+        Me.SetActionButton(New System.Windows.Forms.Button())
+        Me.Button1.Location = New System.Drawing.Point(434, 1560)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(100, 24)
+        Me.Button1.TabIndex = 148
+        Me.Button1.Text = "Button1"
+        Me.Tabchemical.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
         '

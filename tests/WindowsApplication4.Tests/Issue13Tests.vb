@@ -1,0 +1,182 @@
+Imports WindowsApplication4
+
+''' <summary>
+''' Issue 13: the balances on the main window's chemical tab, driven through MainForm.DefInstance
+''' and its buttons. Every click runs with a timer that closes message boxes (and a file dialog),
+''' so no path can hang; the texts of the closed windows' titles are returned.
+''' </summary>
+Public Class Issue13Tests
+
+    Private Shared Function Start() As MainForm
+        Dim f As MainForm = MainForm.DefInstance
+        If Not f.Visible Then f.Show()
+        f.tabmain.SelectedTab = f.Tabchemical
+        Return f
+    End Function
+
+    Private Shared Function Click(ByVal action As Action) As Integer
+        Dim closed As Integer = 0
+        Dim closer As New System.Windows.Forms.Timer()
+        closer.Interval = 100
+        AddHandler closer.Tick, Sub()
+                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+                                        Dim box As Form = Application.OpenForms(i)
+                                        Dim name As String = box.GetType().FullName
+                                        If name.Contains("MessageBox") Or name.Contains("FileDialog") Then
+                                            closed += 1
+                                            box.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+        Return closed
+    End Function
+
+    Private Shared Sub SetStreams(ByVal f As MainForm, ByVal ParamArray texts() As String)
+        f._stream_info_0.Text = texts(0)
+        f._stream_info_1.Text = texts(1)
+        f._stream_info_2.Text = texts(2)
+        f._stream_info_3.Text = texts(3)
+        f._stream_info_4.Text = texts(4)
+        f._stream_info_5.Text = texts(5)
+    End Sub
+
+    <Fact>
+    Public Sub SplitBalanceSolvesTheMarkedProductPercentAndFillsTheThreeBlocks()
+        Dim f As MainForm = Start()
+        Dim marker As String = ResourceStrings.cpn(133194484)
+        ' A value left from an earlier run must not leak into stream 2's block.
+        SplitSolver.Split3Percent = 99
+        SetStreams(f, "40", "40", "60", "20", "100", marker)
+        Assert.Equal(0, Click(Sub() f.dresults.PerformClick()))
+
+        Dim g As DataGridView = f.m_dgv_MB
+        Assert.Equal(28.0, SplitSolver.Split5Percent, 6)
+        Assert.Equal(16.0, CDbl(g(1, 2).Value), 6)
+        Assert.Equal(40.0, CDbl(g(1, 4).Value), 6)
+        Assert.Equal(12.0, CDbl(g(1, 7).Value), 6)
+        Assert.Equal(48.0, CDbl(g(1, 8).Value), 6)
+        Assert.Equal(0.2, CDbl(g(2, 7).Value), 6)
+        Assert.Equal(28.0, CDbl(g(1, 12).Value), 6)
+        Assert.Equal(100.0, CDbl(g(1, 14).Value), 6)
+        Assert.Equal(0.72, CDbl(g(2, 13).Value), 6)
+    End Sub
+
+    <Fact>
+    Public Sub SplitBalanceWithBothFeedPercentsUnknownFillsNothing()
+        Dim f As MainForm = Start()
+        Dim marker As String = ResourceStrings.cpn(133194484)
+        For r As Integer = 0 To f.m_dgv_MB.RowCount - 1
+            f.m_dgv_MB(1, r).Value = Nothing
+        Next
+        SetStreams(f, "40", marker, "60", marker, "100", "30")
+        Click(Sub() f.dresults.PerformClick())
+        For r As Integer = 0 To f.m_dgv_MB.RowCount - 1
+            Assert.Null(f.m_dgv_MB(1, r).Value)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StoichiometricBalanceFindsTheLimitingStreamAndWorksBackFromTheProduct()
+        Dim f As MainForm = Start()
+        f.amol.Text = "1" : f.bmol.Text = "2" : f.cmol.Text = "1"
+        f.Channel1MaxText.Text = "100" : f.Channel1MaxWidthText.Text = "2" : f._aconBox.Text = "50"
+        f.Channel2MaxText.Text = "60" : f.Channel2MaxWidthText.Text = "1" : f._bconBox.Text = "50"
+        f.Channel3MaxText.Text = ""
+        Assert.Equal(0, Click(Sub() f.calch.PerformClick()))
+        Assert.Equal(25.0, CDbl(f._Label7_1.Text), 2)
+        Assert.Equal(15.0, CDbl(f._Label7_2.Text), 2)
+        Assert.Equal(15.0, CDbl(f._Label9_3.Text), 2)
+        Assert.Equal(10.0, CDbl(f._Label7_3.Text), 2)
+        Assert.Equal(-20.0, CDbl(f._Label8_3.Text), 2)
+
+        ' Reverse: only the product stream is given.
+        f.Channel1MaxText.Text = ""
+        f.Channel3MaxText.Text = "40" : f.Channel3MaxWidthText.Text = "4" : f._cconBox.Text = "50"
+        Assert.Equal(0, Click(Sub() f.calch.PerformClick()))
+        Assert.Equal(5.0, CDbl(f._Label9_3.Text), 2)
+        Assert.Equal(20.0, CDbl(f._Label8_5.Text), 2)
+    End Sub
+
+    <Fact>
+    Public Sub CompositionSheetRecordsEachComponentAndTotalsAtTheLast()
+        Dim f As MainForm = Start()
+        Click(Sub() f.mol_clear.PerformClick())
+        f.compn.Text = "2"
+        f.weights.Checked = True
+        Dim rows() As String = {"A", "30", "60", "B", "20", "40"}
+        For i As Integer = 0 To 3 Step 3
+            f._data_1_0.Text = "100"
+            f.comp_name.Text = rows(i)
+            f._data_1_1.Text = rows(i + 1)
+            f._data_1_2.Text = rows(i + 2)
+            Assert.Equal(0, Click(Sub() f.Command4.PerformClick()))
+        Next
+
+        Dim g As DataGridView = f.DataGrid
+        Assert.Equal("B", g(0, 2).Value)
+        Assert.Equal("TOTAL", g(0, 4).Value)
+        Assert.Equal(60.0, CDbl(g(1, 1).Value), 6)
+        Assert.Equal(50.0, CDbl(g(5, 1).Value), 6)
+        Assert.Equal(0.5, CDbl(g(6, 2).Value), 6)
+        Assert.Equal(100.0, CDbl(g(1, 4).Value), 6)
+        Assert.Equal(100.0, CDbl(g(5, 4).Value), 6)
+        Assert.Equal(1.0, CDbl(g(6, 4).Value), 6)
+        Assert.False(f.Command4.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub StreamHeatSheetWritesEachStreamAndTheBalance()
+        Dim f As MainForm = Start()
+        Click(Sub() f.Command1.PerformClick())
+        f.fstreams.Text = "1" : f.pstreams.Text = "1" : f.pchange.Text = "0"
+        Assert.Equal(0, Click(Sub() f.en_okay.PerformClick()))
+
+        f.ncomp.Text = "1"
+        f.com_name.Text = "feed" : f._Text5_1.Text = "2" : f._Text5_2.Text = "3" : f.Temp_change.Text = "4"
+        Click(Sub() f.next_comp.PerformClick())
+        ' The closing click of the last feed stream tells the user so and hands over to prod_comp.
+        Assert.Equal(1, Click(Sub() f.next_comp.PerformClick()))
+        Assert.True(f.prod_comp.Enabled)
+
+        f.ncomp.Text = "1"
+        f.com_name.Text = "product" : f._Text5_1.Text = "5" : f._Text5_2.Text = "6" : f.Temp_change.Text = "1"
+        Click(Sub() f.prod_comp.PerformClick())
+        Click(Sub() f.prod_comp.PerformClick())
+
+        Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
+        Assert.Equal("feed", g(0, 2).Value)
+        Assert.Equal(24.0, CDbl(g(1, 2).Value), 6)
+        Assert.Equal("product", g(0, 5).Value)
+        Assert.Equal(30.0, CDbl(g(2, 5).Value), 6)
+        Assert.Equal(Format(6.0, Calculator.NumberFormat), g(1, 13).Value)
+    End Sub
+
+    <Fact>
+    Public Sub DistillationCountsRectifyingAndStrippingStagesWithTheirOwnVolatility()
+        Dim f As MainForm = Start()
+        f.R_flux.Text = "2" : f.tops_text.Text = "0.95" : f.f_text.Text = "0.5" : f.bots_text.Text = "0.05"
+        f.RelativeVolumeBox.Text = "2.5" : f.rel_strip.Text = "3"
+        Assert.Equal(0, Click(Sub() f.Command5.PerformClick()))
+        Assert.Equal(4.83, CDbl(f.Rect_num.Text), 2)
+        Assert.Equal(4.17, CDbl(f.strip_num.Text), 2)
+    End Sub
+
+    <Fact>
+    Public Sub FailedExportReportsAndLeavesFileOneFree()
+        Dim f As MainForm = Start()
+        f.compn.Text = "1"
+        Click(Sub() f.mol_save.PerformClick())
+        Dim path As String = System.IO.Path.GetTempFileName()
+        FileOpen(1, path, OpenMode.Output)
+        FileClose(1)
+        System.IO.File.Delete(path)
+    End Sub
+
+End Class
