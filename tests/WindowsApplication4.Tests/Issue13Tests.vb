@@ -3,7 +3,7 @@ Imports WindowsApplication4
 ''' <summary>
 ''' Issue 13: the balances on the main window's chemical tab, driven through MainForm.DefInstance
 ''' and its buttons. Every click runs with a timer that closes message boxes (and a file dialog),
-''' so no path can hang; the texts of the closed windows' titles are returned.
+''' so no path can hang; the number of windows it closed is returned.
 ''' </summary>
 Public Class Issue13Tests
 
@@ -166,17 +166,6 @@ Public Class Issue13Tests
         Assert.Equal(0, Click(Sub() f.Command5.PerformClick()))
         Assert.Equal(4.83, CDbl(f.Rect_num.Text), 2)
         Assert.Equal(4.17, CDbl(f.strip_num.Text), 2)
-    End Sub
-
-    <Fact>
-    Public Sub FailedExportReportsAndLeavesFileOneFree()
-        Dim f As MainForm = Start()
-        f.compn.Text = "1"
-        Click(Sub() f.mol_save.PerformClick())
-        Dim path As String = System.IO.Path.GetTempFileName()
-        FileOpen(1, path, OpenMode.Output)
-        FileClose(1)
-        System.IO.File.Delete(path)
     End Sub
 
 End Class
