@@ -1258,7 +1258,7 @@ Partial Public Class MainForm
         Me.bots_text = New System.Windows.Forms.TextBox()
         Me.Button01 = New System.Windows.Forms.Button()
         Me.Button02 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.SetActionButton(New System.Windows.Forms.Button())
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button20 = New System.Windows.Forms.Button()
         Me.calch = New System.Windows.Forms.Button()
@@ -1743,6 +1743,7 @@ Partial Public Class MainForm
         Me.PanelUnits.Name = "PanelUnits"
         Me.PanelUnits.Size = New System.Drawing.Size(780, 440)
         Me.PanelUnits.TabIndex = 0
+        Me.PanelUnits.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabunits.Controls.AddRange(New System.Windows.Forms.Control() {Me.PanelUnits})
         '
         'Tabequations
@@ -1758,6 +1759,7 @@ Partial Public Class MainForm
         Me.panel_equations.Name = "panel_equations"
         Me.panel_equations.Size = New System.Drawing.Size(780, 440)
         Me.panel_equations.TabIndex = 0
+        Me.panel_equations.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabequations.Controls.AddRange(New System.Windows.Forms.Control() {Me.panel_equations})
         '
         'Tabchemical
@@ -2269,6 +2271,7 @@ Partial Public Class MainForm
         Me.GroupBox01.Name = "GroupBox01"
         Me.GroupBox01.Size = New System.Drawing.Size(780, 440)
         Me.GroupBox01.TabIndex = 67
+        Me.GroupBox01.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'h_change
         '
@@ -2880,15 +2883,6 @@ Partial Public Class MainForm
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
         Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.amol, Me.bmol, Me.bots_text, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.Label11, Me.Label112, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label37, Me.Label7, Me.Label9, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights})
-        '
-        'Button1
-        '
-        Me.SetActionButton(New System.Windows.Forms.Button())
-        Me.Button1.Location = New System.Drawing.Point(434, 1560)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 24)
-        Me.Button1.TabIndex = 148
-        Me.Button1.Text = "Button1"
         Me.Tabchemical.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
@@ -2904,6 +2898,7 @@ Partial Public Class MainForm
         Me.PanelOne.Name = "PanelOne"
         Me.PanelOne.Size = New System.Drawing.Size(780, 440)
         Me.PanelOne.TabIndex = 0
+        Me.PanelOne.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabdatafiles.Controls.AddRange(New System.Windows.Forms.Control() {Me.PanelOne})
         '
         'Tabgraphs
@@ -2919,6 +2914,7 @@ Partial Public Class MainForm
         Me.LineGraph1.Name = "LineGraph1"
         Me.LineGraph1.Size = New System.Drawing.Size(780, 440)
         Me.LineGraph1.TabIndex = 0
+        Me.LineGraph1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tabgraphs.Controls.AddRange(New System.Windows.Forms.Control() {Me.LineGraph1})
         '
         'TabInfoCharts
@@ -2941,6 +2937,7 @@ Partial Public Class MainForm
         Me.LblDeflection.Name = "LblDeflection"
         Me.LblDeflection.Size = New System.Drawing.Size(780, 440)
         Me.LblDeflection.TabIndex = 0
+        Me.LblDeflection.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabExtPrograms.Controls.AddRange(New System.Windows.Forms.Control() {Me.LblDeflection})
         '
         'TabOptions
@@ -3049,6 +3046,7 @@ Partial Public Class MainForm
         Me.LblOutputs.Name = "LblOutputs"
         Me.LblOutputs.Size = New System.Drawing.Size(780, 440)
         Me.LblOutputs.TabIndex = 12
+        Me.LblOutputs.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'PanelTwo
         '
@@ -3056,6 +3054,7 @@ Partial Public Class MainForm
         Me.PanelTwo.Name = "PanelTwo"
         Me.PanelTwo.Size = New System.Drawing.Size(780, 440)
         Me.PanelTwo.TabIndex = 13
+        Me.PanelTwo.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'PictureBox1x
         '
@@ -3070,6 +3069,7 @@ Partial Public Class MainForm
         Me.PlotPanel.Name = "PlotPanel"
         Me.PlotPanel.Size = New System.Drawing.Size(780, 440)
         Me.PlotPanel.TabIndex = 15
+        Me.PlotPanel.Dock = System.Windows.Forms.DockStyle.Fill
         '
         'ResultTextBox
         '
@@ -3421,28 +3421,28 @@ Partial Public Class MainForm
         Me.TabPage1.TabIndex = 6
         Me.TabPage1.Text = "TabPage1"
         '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(360, 200)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.Text = "GroupBox1"
+        '
         'checkBox1
         '
-        Me.checkBox1.Location = New System.Drawing.Point(8, 8)
+        Me.checkBox1.Location = New System.Drawing.Point(374, 8)
         Me.checkBox1.Name = "checkBox1"
         Me.checkBox1.Size = New System.Drawing.Size(130, 20)
-        Me.checkBox1.TabIndex = 0
+        Me.checkBox1.TabIndex = 1
         Me.checkBox1.Text = "checkBox1"
         '
         'ComboBoxUnits
         '
-        Me.ComboBoxUnits.Location = New System.Drawing.Point(144, 8)
+        Me.ComboBoxUnits.Location = New System.Drawing.Point(510, 8)
         Me.ComboBoxUnits.Name = "ComboBoxUnits"
         Me.ComboBoxUnits.Size = New System.Drawing.Size(130, 21)
-        Me.ComboBoxUnits.TabIndex = 1
-        '
-        'GroupBox1
-        '
-        Me.GroupBox1.Location = New System.Drawing.Point(280, 8)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(360, 200)
-        Me.GroupBox1.TabIndex = 2
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.ComboBoxUnits.TabIndex = 2
         '
         'Label1
         '
@@ -3522,7 +3522,7 @@ Partial Public Class MainForm
         Me.TxtUnitInput.Name = "TxtUnitInput"
         Me.TxtUnitInput.Size = New System.Drawing.Size(100, 20)
         Me.TxtUnitInput.TabIndex = 12
-        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.checkBox1, Me.ComboBoxUnits, Me.GroupBox1, Me.Label1, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
+        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.checkBox1, Me.ComboBoxUnits, Me.Label1, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
         '
         'RadioButton1
         '
@@ -4361,10 +4361,10 @@ Partial Public Class MainForm
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(432, 76)
+        Me.Button1.Location = New System.Drawing.Point(434, 1560)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 24)
-        Me.Button1.TabIndex = 15
+        Me.Button1.TabIndex = 148
         Me.Button1.Text = "Button1"
         '
         'Button2
@@ -4695,7 +4695,7 @@ Partial Public Class MainForm
         Me.Y2Value.Size = New System.Drawing.Size(130, 20)
         Me.Y2Value.TabIndex = 57
         Me.Y2Value.Text = "Y2Value"
-        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.Button1, Me.Button2, Me.ComboBox1, Me.DataStatementLabel, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label12, Me.Label27, Me.Label28, Me.Label292, Me.Label312, Me.Label322, Me.Label362, Me.Label372, Me.Label8, Me.LbInstru1, Me.LbPedCap, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.TextBox01, Me.TextBox02, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
+        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.Button2, Me.ComboBox1, Me.DataStatementLabel, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label12, Me.Label27, Me.Label28, Me.Label292, Me.Label312, Me.Label322, Me.Label362, Me.Label372, Me.Label8, Me.LbInstru1, Me.LbPedCap, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.TextBox01, Me.TextBox02, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
         '
         'DataGridViewData
         '
