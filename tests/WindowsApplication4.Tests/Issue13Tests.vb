@@ -6,13 +6,26 @@ Imports WindowsApplication4
 ''' so no path can hang; the number of windows it closed is returned.
 ''' </summary>
 Public Class Issue13Tests
+    Implements IDisposable
 
-    Private Shared Function Start() As MainForm
+    Private shownHere As Boolean
+
+    ' The buttons click only while their page shows. A window shown here is disposed after the
+    ' test, so the next use of DefInstance builds a fresh one, as later tests expect. Showing it
+    ' may select a tree node, whose own message is closed.
+    Private Function Start() As MainForm
         Dim f As MainForm = MainForm.DefInstance
-        If Not f.Visible Then f.Show()
+        If Not f.Visible Then
+            Click(Sub() f.Show())
+            shownHere = True
+        End If
         f.tabmain.SelectedTab = f.Tabchemical
         Return f
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If shownHere Then MainForm.DefInstance.Dispose()
+    End Sub
 
     Private Shared Function Click(ByVal action As Action) As Integer
         Dim closed As Integer = 0
