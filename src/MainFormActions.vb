@@ -72,8 +72,9 @@ Module MainFormActions
                     End While
                     shr1.Close()
                     ' Sizes the rows before any cell is written, so Item(k, j) can address every
-                    ' row directly in the second pass.
-                    .GetGridView().RowCount = i
+                    ' row directly in the second pass. The i rows are added ahead of the grid's
+                    ' new-row placeholder, so the last data line does not land in it.
+                    .GetGridView().Rows.Add(i)
                     ' Discards the header so that j = 0 lines up with the first data line.
                     data1 = shr.ReadLine
 
@@ -361,8 +362,10 @@ Module MainFormActions
                         End If
                         str1 = String.Empty
                         ' Writes one line per grid row, using the same separator and trimming as
-                        ' the header.
+                        ' the header. The new-row placeholder at the end holds no data and is
+                        ' not written.
                         For j = 0 To .GetGridView().Rows.Count - 1
+                            If .GetGridView().Rows(j).IsNewRow Then Exit For
                             For k = 0 To .GetGridView().Columns.Count - 1
                                 ' VB's & turns a cell whose Value is Nothing into an empty field,
                                 ' so blank cells still keep their position between separators.
@@ -376,7 +379,7 @@ Module MainFormActions
                         ' Closing flushes the buffered lines to disk.
                         sw.Close()
                     End If
-                    .GetDlgfile().Dispose()
+                    .GetSaveFileDialog1().Dispose()
                 Case 4
                     ' Each call flips the grid between editable and read-only.
                     If .GetGridView().ReadOnly Then
