@@ -2,8 +2,8 @@ Imports WindowsApplication4
 
 ''' <summary>
 ''' Issue 13: the balances on the main window's chemical tab, driven through MainForm.DefInstance
-''' and its buttons. Every click runs with a timer that closes message boxes (and a file dialog),
-''' so no path can hang; the number of windows it closed is returned.
+''' and its buttons. Every click runs with a timer that closes message boxes, so no path can
+''' hang; the number of boxes it closed is returned.
 ''' </summary>
 Public Class Issue13Tests
     Implements IDisposable
@@ -34,8 +34,7 @@ Public Class Issue13Tests
         AddHandler closer.Tick, Sub()
                                     For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
                                         Dim box As Form = Application.OpenForms(i)
-                                        Dim name As String = box.GetType().FullName
-                                        If name.Contains("MessageBox") Or name.Contains("FileDialog") Then
+                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
                                             closed += 1
                                             box.Close()
                                         End If
