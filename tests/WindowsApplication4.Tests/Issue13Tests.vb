@@ -10,17 +10,27 @@ Public Class Issue13Tests
 
     Private shownHere As Boolean
 
-    ' The buttons click only while their page shows. A window shown here is disposed after the
-    ' test, so the next use of DefInstance builds a fresh one, as later tests expect. Showing it
-    ' may select a tree node, whose own message is closed.
+    ' The buttons click only while their page shows; the menu command that opens the chemical
+    ' tab brings it up (its trial notice is closed). A window shown here is disposed after the
+    ' test, so the next use of DefInstance builds a fresh one, as later tests expect.
     Private Function Start() As MainForm
         Dim f As MainForm = MainForm.DefInstance
         If Not f.Visible Then
             Click(Sub() f.Show())
             shownHere = True
         End If
-        f.tabmain.SelectedTab = f.Tabchemical
+        Click(Sub() MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133210607)).PerformClick())
+        Assert.Same(f.Tabchemical, f.tabmain.SelectedTab)
         Return f
+    End Function
+
+    Private Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
+        For Each item As MenuItem In items
+            If item.Text = caption Then Return item
+            Dim found As MenuItem = MenuLeaf(item.MenuItems, caption)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
