@@ -107,18 +107,6 @@ Partial Public Class MainForm
     Friend WithEvents Y2Caption As System.Windows.Forms.Label
     Friend WithEvents Y2Value As System.Windows.Forms.Label
 
-    Friend ReadOnly Property _r_dr_2() As System.Windows.Forms.Label
-        Get
-            Return Label28
-        End Get
-    End Property
-
-    Friend ReadOnly Property ActivityCoefficientText() As System.Windows.Forms.Label
-        Get
-            Return Label28
-        End Get
-    End Property
-
     Friend ReadOnly Property panel_units() As System.Windows.Forms.Panel
         Get
             Return PanelUnits
@@ -273,10 +261,6 @@ Partial Public Class MainForm
         Return LabGr4
     End Function
 
-    Friend Function __nf36517625d2f64cb693badb1() As System.Windows.Forms.Label
-        Return LabEqus10
-    End Function
-
     Friend Function __nf7d7036c23c62821e01d05c3() As System.Windows.Forms.Label
         Return LabStep
     End Function
@@ -370,11 +354,11 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetFirstInc() As System.Windows.Forms.NumericUpDown
-        Return FirstInc
+        Return MaxXAxis
     End Function
 
     Friend Function GetFirstValue() As System.Windows.Forms.NumericUpDown
-        Return FirstValue
+        Return MinXAxis
     End Function
 
     Friend Function GetFormulaInput() As System.Windows.Forms.Panel
@@ -903,7 +887,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetPdeTermLabel() As System.Windows.Forms.Label
-        Return LabEqus10
+        Return Label352
     End Function
 
     Friend Function GetPicture1() As System.Windows.Forms.PictureBox
@@ -958,14 +942,6 @@ Partial Public Class MainForm
         Return TabGrpControl
     End Function
 
-    Friend Function GetTb2() As System.Windows.Forms.Label
-        Return Label28
-    End Function
-
-    Friend Function GetTbDelrop() As System.Windows.Forms.Label
-        Return LabEqus10
-    End Function
-
     Friend Function GetTbox1() As System.Windows.Forms.TextBox
         Return Tbox1
     End Function
@@ -980,10 +956,6 @@ Partial Public Class MainForm
 
     Friend Function GetText16() As System.Windows.Forms.TextBox
         Return Text16
-    End Function
-
-    Friend Function GetText27() As System.Windows.Forms.Label
-        Return Label28
     End Function
 
     Friend Function GetTextBox01() As System.Windows.Forms.TextBox
@@ -1103,7 +1075,7 @@ Partial Public Class MainForm
     End Function
 
     Friend Function GetThirdInc() As System.Windows.Forms.NumericUpDown
-        Return ThirdInc
+        Return NumStep
     End Function
 
     Friend Function GetToolBar5() As System.Windows.Forms.ToolBar
@@ -1262,6 +1234,7 @@ Partial Public Class MainForm
         Me.bmol = New System.Windows.Forms.TextBox()
         Me.bots_text = New System.Windows.Forms.TextBox()
         Me.Button01 = New System.Windows.Forms.Button()
+        Me.BtnApply = New System.Windows.Forms.Button()
         Me.Button02 = New System.Windows.Forms.Button()
         Me.SetActionButton(New System.Windows.Forms.Button())
         Me.Button2 = New System.Windows.Forms.Button()
@@ -1386,6 +1359,7 @@ Partial Public Class MainForm
         Me.Label342 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label352 = New System.Windows.Forms.Label()
         Me.Label362 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label372 = New System.Windows.Forms.Label()
@@ -2905,7 +2879,7 @@ Partial Public Class MainForm
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.amol, Me.bmol, Me.bots_text, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.Label11, Me.Label112, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label37, Me.Label7, Me.Label9, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights})
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
         Me.Tabchemical.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
@@ -2927,6 +2901,8 @@ Partial Public Class MainForm
         'Tabgraphs
         '
         Me.Tabgraphs.AutoScroll = True
+        Me.Tabgraphs.Location = New System.Drawing.Point(4, 22)
+        Me.Tabgraphs.Size = New System.Drawing.Size(792, 446)
         Me.Tabgraphs.Name = ResourceStrings.cpn(133210258)
         Me.Tabgraphs.TabIndex = 4
         Me.Tabgraphs.Text = "Tabgraphs"
@@ -3109,6 +3085,7 @@ Partial Public Class MainForm
         Me.ThirdInc.TabIndex = 17
         Me.TabOptions.Controls.AddRange(New System.Windows.Forms.Control() {Me.AnswerLabel, Me.EquationLabel, Me.FirstInc, Me.FirstValue, Me.GroupBox2, Me.GroupBox3, Me.GroupBox4, Me.ImpPan, Me.LabDataNote1, Me.LabDataNote2, Me.LabDataNote3, Me.LabTreeNote, Me.LblOutputs, Me.PanelTwo, Me.PictureBox1x, Me.PlotPanel, Me.ResultTextBox, Me.ThirdInc})
         Me.TabGrpControl.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabGrGen, Me.TabTitles, Me.TabGrpOptions, Me.TabPieChart, Me.TabMoreOptions, Me.TabFurtherOptions, Me.TabPage1})
+        Me.TabGrGen.AutoScroll = True
         Me.TabGrGen.Name = "TabGrGen"
         Me.TabGrGen.TabIndex = 0
         Me.TabGrGen.Text = "TabGrGen"
@@ -3135,6 +3112,7 @@ Partial Public Class MainForm
         Me.CmbAddGraph.Name = "CmbAddGraph"
         Me.CmbAddGraph.Size = New System.Drawing.Size(130, 21)
         Me.CmbAddGraph.TabIndex = 2
+        Me.CmbAddGraph.Items.AddRange(New Object() {"Bar", "ErrorBar", "HiLowBar", "JapaneseCandleStick", "OHLCBar", "Stick", ResourceStrings.cpn(133200593)})
         '
         'CmbLineStepType
         '
@@ -3142,6 +3120,8 @@ Partial Public Class MainForm
         Me.CmbLineStepType.Name = "CmbLineStepType"
         Me.CmbLineStepType.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineStepType.TabIndex = 3
+        Me.CmbLineStepType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbLineStepType.Items.AddRange(New Object() {"ForwardSegment", "ForwardStep", "NonStep", "RearwardSegment", "RearwardStep"})
         '
         'CmbLineStyle
         '
@@ -3149,6 +3129,8 @@ Partial Public Class MainForm
         Me.CmbLineStyle.Name = "CmbLineStyle"
         Me.CmbLineStyle.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineStyle.TabIndex = 4
+        Me.CmbLineStyle.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CmbLineStyle.Items.AddRange(New Object() {"Dash", "DashDot", "DashDotDot", "Dot", "Solid"})
         '
         'CmbLineTyp
         '
@@ -3156,6 +3138,7 @@ Partial Public Class MainForm
         Me.CmbLineTyp.Name = "CmbLineTyp"
         Me.CmbLineTyp.Size = New System.Drawing.Size(130, 21)
         Me.CmbLineTyp.TabIndex = 5
+        Me.CmbLineTyp.Items.AddRange(New Object() {ResourceStrings.cpn(133337364), ResourceStrings.cpn(133337353)})
         '
         'CmbMarkers
         '
@@ -3163,10 +3146,11 @@ Partial Public Class MainForm
         Me.CmbMarkers.Name = "CmbMarkers"
         Me.CmbMarkers.Size = New System.Drawing.Size(130, 21)
         Me.CmbMarkers.TabIndex = 6
+        Me.CmbMarkers.Items.AddRange(New Object() {ResourceStrings.cpn(133200956), ResourceStrings.cpn(133201393), ResourceStrings.cpn(133200932), ResourceStrings.cpn(133201404), ResourceStrings.cpn(133201014), ResourceStrings.cpn(133200905), ResourceStrings.cpn(133200945), ResourceStrings.cpn(133200983), ResourceStrings.cpn(133337319), ResourceStrings.cpn(133200962), ResourceStrings.cpn(133337333), ResourceStrings.cpn(133200593)})
         '
         'DataGridView61
         '
-        Me.DataGridView61.Location = New System.Drawing.Point(280, 35)
+        Me.DataGridView61.Location = New System.Drawing.Point(8, 8)
         Me.DataGridView61.Name = "DataGridView61"
         Me.DataGridView61.Size = New System.Drawing.Size(420, 200)
         Me.DataGridView61.TabIndex = 7
@@ -3185,6 +3169,7 @@ Partial Public Class MainForm
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(130, 20)
         Me.Label47.TabIndex = 9
+        Me.Label47.BackColor = System.Drawing.Color.Blue
         Me.Label47.Text = "Label47"
         '
         'Label52
@@ -3193,6 +3178,7 @@ Partial Public Class MainForm
         Me.Label52.Name = "Label52"
         Me.Label52.Size = New System.Drawing.Size(130, 20)
         Me.Label52.TabIndex = 10
+        Me.Label52.BackColor = System.Drawing.Color.White
         Me.Label52.Text = "Label52"
         '
         'Label55
@@ -3201,6 +3187,7 @@ Partial Public Class MainForm
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(130, 20)
         Me.Label55.TabIndex = 11
+        Me.Label55.BackColor = System.Drawing.Color.White
         Me.Label55.Text = "Label55"
         '
         'LabGr1
@@ -3297,6 +3284,7 @@ Partial Public Class MainForm
         Me.LbSymColour.Name = "LbSymColour"
         Me.LbSymColour.Size = New System.Drawing.Size(130, 20)
         Me.LbSymColour.TabIndex = 23
+        Me.LbSymColour.BackColor = System.Drawing.Color.Blue
         Me.LbSymColour.Text = "LbSymColour"
         '
         'MaxXAxis
@@ -3305,6 +3293,10 @@ Partial Public Class MainForm
         Me.MaxXAxis.Name = "MaxXAxis"
         Me.MaxXAxis.Size = New System.Drawing.Size(80, 20)
         Me.MaxXAxis.TabIndex = 24
+        Me.MaxXAxis.DecimalPlaces = 2
+        Me.MaxXAxis.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.MaxXAxis.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
+        Me.MaxXAxis.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'MinXAxis
         '
@@ -3312,6 +3304,9 @@ Partial Public Class MainForm
         Me.MinXAxis.Name = "MinXAxis"
         Me.MinXAxis.Size = New System.Drawing.Size(80, 20)
         Me.MinXAxis.TabIndex = 25
+        Me.MinXAxis.DecimalPlaces = 2
+        Me.MinXAxis.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.MinXAxis.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum1
         '
@@ -3319,6 +3314,9 @@ Partial Public Class MainForm
         Me.NNum1.Name = "NNum1"
         Me.NNum1.Size = New System.Drawing.Size(80, 20)
         Me.NNum1.TabIndex = 26
+        Me.NNum1.DecimalPlaces = 2
+        Me.NNum1.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum1.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum2
         '
@@ -3326,6 +3324,9 @@ Partial Public Class MainForm
         Me.NNum2.Name = "NNum2"
         Me.NNum2.Size = New System.Drawing.Size(80, 20)
         Me.NNum2.TabIndex = 27
+        Me.NNum2.DecimalPlaces = 2
+        Me.NNum2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum2.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum3
         '
@@ -3333,6 +3334,9 @@ Partial Public Class MainForm
         Me.NNum3.Name = "NNum3"
         Me.NNum3.Size = New System.Drawing.Size(80, 20)
         Me.NNum3.TabIndex = 28
+        Me.NNum3.DecimalPlaces = 2
+        Me.NNum3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum3.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum4
         '
@@ -3340,6 +3344,9 @@ Partial Public Class MainForm
         Me.NNum4.Name = "NNum4"
         Me.NNum4.Size = New System.Drawing.Size(80, 20)
         Me.NNum4.TabIndex = 29
+        Me.NNum4.DecimalPlaces = 2
+        Me.NNum4.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum4.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum5
         '
@@ -3347,6 +3354,9 @@ Partial Public Class MainForm
         Me.NNum5.Name = "NNum5"
         Me.NNum5.Size = New System.Drawing.Size(80, 20)
         Me.NNum5.TabIndex = 30
+        Me.NNum5.DecimalPlaces = 2
+        Me.NNum5.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum5.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NNum6
         '
@@ -3354,6 +3364,9 @@ Partial Public Class MainForm
         Me.NNum6.Name = "NNum6"
         Me.NNum6.Size = New System.Drawing.Size(80, 20)
         Me.NNum6.TabIndex = 31
+        Me.NNum6.DecimalPlaces = 2
+        Me.NNum6.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.NNum6.Minimum = New Decimal(New Integer() {1000, 0, 0, -2147483648})
         '
         'NumLneWdh
         '
@@ -3361,6 +3374,7 @@ Partial Public Class MainForm
         Me.NumLneWdh.Name = "NumLneWdh"
         Me.NumLneWdh.Size = New System.Drawing.Size(80, 20)
         Me.NumLneWdh.TabIndex = 32
+        Me.NumLneWdh.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'NumSmoothten
         '
@@ -3368,6 +3382,10 @@ Partial Public Class MainForm
         Me.NumSmoothten.Name = "NumSmoothten"
         Me.NumSmoothten.Size = New System.Drawing.Size(80, 20)
         Me.NumSmoothten.TabIndex = 33
+        Me.NumSmoothten.DecimalPlaces = 1
+        Me.NumSmoothten.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumSmoothten.Maximum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumSmoothten.Value = New Decimal(New Integer() {5, 0, 0, 65536})
         '
         'NumStep
         '
@@ -3375,6 +3393,10 @@ Partial Public Class MainForm
         Me.NumStep.Name = "NumStep"
         Me.NumStep.Size = New System.Drawing.Size(80, 20)
         Me.NumStep.TabIndex = 34
+        Me.NumStep.DecimalPlaces = 2
+        Me.NumStep.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.NumStep.Minimum = New Decimal(New Integer() {1, 0, 0, 131072})
+        Me.NumStep.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'NumSymSize
         '
@@ -3382,10 +3404,11 @@ Partial Public Class MainForm
         Me.NumSymSize.Name = "NumSymSize"
         Me.NumSymSize.Size = New System.Drawing.Size(80, 20)
         Me.NumSymSize.TabIndex = 35
+        Me.NumSymSize.Value = New Decimal(New Integer() {7, 0, 0, 0})
         '
         'TxtGraphData
         '
-        Me.TxtGraphData.Location = New System.Drawing.Point(524, 345)
+        Me.TxtGraphData.Location = New System.Drawing.Point(434, 8)
         Me.TxtGraphData.Name = "TxtGraphData"
         Me.TxtGraphData.Size = New System.Drawing.Size(100, 20)
         Me.TxtGraphData.TabIndex = 36
@@ -3424,7 +3447,7 @@ Partial Public Class MainForm
         Me.TxtOptGrLegend.Name = "TxtOptGrLegend"
         Me.TxtOptGrLegend.Size = New System.Drawing.Size(100, 20)
         Me.TxtOptGrLegend.TabIndex = 41
-        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.ChkNoCurve, Me.ChkSmooth, Me.CmbAddGraph, Me.CmbLineStepType, Me.CmbLineStyle, Me.CmbLineTyp, Me.CmbMarkers, Me.DataGridView61, Me.Label452, Me.Label47, Me.Label52, Me.Label55, Me.LabGr1, Me.LabGr2, Me.LabGr3, Me.LabGr4, Me.LabGr5, Me.LabGr6, Me.LabMaxX, Me.LabMinX, Me.LabOptColour, Me.LabStep, Me.LbGraphEq, Me.LbSymColour, Me.MaxXAxis, Me.MinXAxis, Me.NNum1, Me.NNum2, Me.NNum3, Me.NNum4, Me.NNum5, Me.NNum6, Me.NumLneWdh, Me.NumSmoothten, Me.NumStep, Me.NumSymSize, Me.TxtGraphData, Me.TxtGrLegend, Me.TxtGrTitle, Me.TxtGrXAxis, Me.TxtGrYAxis, Me.TxtOptGrLegend})
+        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.ChkNoCurve, Me.ChkSmooth, Me.CmbAddGraph, Me.CmbLineStepType, Me.CmbLineStyle, Me.CmbLineTyp, Me.CmbMarkers, Me.Label452, Me.Label47, Me.Label52, Me.Label55, Me.LabGr1, Me.LabGr2, Me.LabGr3, Me.LabGr4, Me.LabGr5, Me.LabGr6, Me.LabMaxX, Me.LabMinX, Me.LabOptColour, Me.LabStep, Me.LbGraphEq, Me.LbSymColour, Me.MaxXAxis, Me.MinXAxis, Me.NNum1, Me.NNum2, Me.NNum3, Me.NNum4, Me.NNum5, Me.NNum6, Me.NumLneWdh, Me.NumSmoothten, Me.NumStep, Me.NumSymSize, Me.TxtGrLegend, Me.TxtGrTitle, Me.TxtGrXAxis, Me.TxtGrYAxis, Me.TxtOptGrLegend})
         Me.TabTitles.Name = "TabTitles"
         Me.TabTitles.TabIndex = 1
         Me.TabTitles.Text = "TabTitles"
@@ -3454,7 +3477,7 @@ Partial Public Class MainForm
         '
         'checkBox1
         '
-        Me.checkBox1.Location = New System.Drawing.Point(374, 8)
+        Me.checkBox1.Location = New System.Drawing.Point(8, 266)
         Me.checkBox1.Name = "checkBox1"
         Me.checkBox1.Size = New System.Drawing.Size(130, 20)
         Me.checkBox1.TabIndex = 1
@@ -3462,7 +3485,7 @@ Partial Public Class MainForm
         '
         'ComboBoxUnits
         '
-        Me.ComboBoxUnits.Location = New System.Drawing.Point(510, 8)
+        Me.ComboBoxUnits.Location = New System.Drawing.Point(144, 266)
         Me.ComboBoxUnits.Name = "ComboBoxUnits"
         Me.ComboBoxUnits.Size = New System.Drawing.Size(130, 21)
         Me.ComboBoxUnits.TabIndex = 2
@@ -4260,7 +4283,7 @@ Partial Public Class MainForm
         Me.TextBoxEqu9.Name = "TextBoxEqu9"
         Me.TextBoxEqu9.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu9.TabIndex = 72
-        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Button02, Me.Frame2_truss, Me.Label062, Me.Label192, Me.Label202, Me.Label21, Me.Label232, Me.Label262, Me.Label272, Me.Label302, Me.Label342, Me.Label38, Me.Label39, Me.Label40, Me.Label41, Me.Label42, Me.Label43, Me.Label44, Me.Label45, Me.Label46, Me.Label472, Me.Label48, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.Tbox1, Me.Tbox2, Me.Tbox3, Me.TextBox05, Me.TextBox06, Me.TextBox07, Me.TextBox08, Me.TextBox09, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
+        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Frame2_truss, Me.Label062, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
         '
         '_Label2_1
         '
@@ -4531,6 +4554,14 @@ Partial Public Class MainForm
         Me.Label322.TabIndex = 33
         Me.Label322.Text = "Label322"
         '
+        'Label352
+        '
+        Me.Label352.Location = New System.Drawing.Point(416, 185)
+        Me.Label352.Name = "Label352"
+        Me.Label352.Size = New System.Drawing.Size(130, 20)
+        Me.Label352.TabIndex = 59
+        Me.Label352.Text = "Label352"
+        '
         'Label362
         '
         Me.Label362.Location = New System.Drawing.Point(144, 185)
@@ -4695,6 +4726,14 @@ Partial Public Class MainForm
         Me.TextBox02.Size = New System.Drawing.Size(100, 20)
         Me.TextBox02.TabIndex = 54
         '
+        'BtnApply
+        '
+        Me.BtnApply.Location = New System.Drawing.Point(644, 76)
+        Me.BtnApply.Name = "BtnApply"
+        Me.BtnApply.Size = New System.Drawing.Size(100, 24)
+        Me.BtnApply.TabIndex = 58
+        Me.BtnApply.Text = "BtnApply"
+        '
         'Y1Caption
         '
         Me.Y1Caption.Location = New System.Drawing.Point(220, 495)
@@ -4718,7 +4757,7 @@ Partial Public Class MainForm
         Me.Y2Value.Size = New System.Drawing.Size(130, 20)
         Me.Y2Value.TabIndex = 57
         Me.Y2Value.Text = "Y2Value"
-        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.Button2, Me.ComboBox1, Me.DataStatementLabel, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label12, Me.Label27, Me.Label28, Me.Label292, Me.Label312, Me.Label322, Me.Label362, Me.Label372, Me.Label8, Me.LbInstru1, Me.LbPedCap, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.TextBox01, Me.TextBox02, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
+        Me.GroupBox01.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label2_1, Me._Label3_0, Me._Label3_1, Me._Label3_2, Me._Label3_3, Me._Label3_4, Me._Line1_1, Me._Line1_2, Me.Button02, Me.Button2, Me.ComboBox1, Me.Label192, Me.Label202, Me.Label21, Me.Label232, Me.Label262, Me.Label272, Me.Label302, Me.Label342, Me.Label38, Me.Label39, Me.Label40, Me.Label41, Me.Label42, Me.Label43, Me.Label44, Me.Label45, Me.Label46, Me.Label472, Me.Label48, Me.Label8, Me.Line18, Me.Line27, Me.Line28, Me.Line32, Me.Line33, Me.Line34, Me.Line35, Me.Line36, Me.Line37, Me.Line42, Me.Line43, Me.Line44, Me.OptionPanel, Me.OutputPanel, Me.Tbox1, Me.Tbox2, Me.Tbox3, Me.TextBox05, Me.TextBox06, Me.TextBox07, Me.TextBox08, Me.TextBox09, Me.TextBox10, Me.TextBox11, Me.TextBox12, Me.TextBox13, Me.TextBox14, Me.TextBox15, Me.TextBox16, Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20, Me.TextBox21, Me.TextBox22, Me.TextBox23, Me.TextBox24, Me.TextBox25, Me.TextBox26, Me.TextBox27, Me.TextBox28})
         '
         'DataGridViewData
         '
@@ -4938,6 +4977,235 @@ Partial Public Class MainForm
         Me.sqrt.Size = New System.Drawing.Size(100, 24)
         Me.sqrt.TabIndex = 17
         Me.sqrt.Text = "sqrt"
+        '
+        'Btn0
+        '
+        Me.Btn0 = New System.Windows.Forms.Button()
+        Me.Btn0.Location = New System.Drawing.Point(8, 134)
+        Me.Btn0.Name = "Btn0"
+        Me.Btn0.Size = New System.Drawing.Size(40, 24)
+        Me.Btn0.TabIndex = 18
+        Me.Btn0.Text = "0"
+        '
+        'Btn1
+        '
+        Me.Btn1 = New System.Windows.Forms.Button()
+        Me.Btn1.Location = New System.Drawing.Point(54, 134)
+        Me.Btn1.Name = "Btn1"
+        Me.Btn1.Size = New System.Drawing.Size(40, 24)
+        Me.Btn1.TabIndex = 19
+        Me.Btn1.Text = "1"
+        '
+        'Btn2
+        '
+        Me.Btn2 = New System.Windows.Forms.Button()
+        Me.Btn2.Location = New System.Drawing.Point(100, 134)
+        Me.Btn2.Name = "Btn2"
+        Me.Btn2.Size = New System.Drawing.Size(40, 24)
+        Me.Btn2.TabIndex = 20
+        Me.Btn2.Text = "2"
+        '
+        'Btn3
+        '
+        Me.Btn3 = New System.Windows.Forms.Button()
+        Me.Btn3.Location = New System.Drawing.Point(146, 134)
+        Me.Btn3.Name = "Btn3"
+        Me.Btn3.Size = New System.Drawing.Size(40, 24)
+        Me.Btn3.TabIndex = 21
+        Me.Btn3.Text = "3"
+        '
+        'Btn4
+        '
+        Me.Btn4 = New System.Windows.Forms.Button()
+        Me.Btn4.Location = New System.Drawing.Point(192, 134)
+        Me.Btn4.Name = "Btn4"
+        Me.Btn4.Size = New System.Drawing.Size(40, 24)
+        Me.Btn4.TabIndex = 22
+        Me.Btn4.Text = "4"
+        '
+        'Btn5
+        '
+        Me.Btn5 = New System.Windows.Forms.Button()
+        Me.Btn5.Location = New System.Drawing.Point(8, 164)
+        Me.Btn5.Name = "Btn5"
+        Me.Btn5.Size = New System.Drawing.Size(40, 24)
+        Me.Btn5.TabIndex = 23
+        Me.Btn5.Text = "5"
+        '
+        'Btn6
+        '
+        Me.Btn6 = New System.Windows.Forms.Button()
+        Me.Btn6.Location = New System.Drawing.Point(54, 164)
+        Me.Btn6.Name = "Btn6"
+        Me.Btn6.Size = New System.Drawing.Size(40, 24)
+        Me.Btn6.TabIndex = 24
+        Me.Btn6.Text = "6"
+        '
+        'Btn7
+        '
+        Me.Btn7 = New System.Windows.Forms.Button()
+        Me.Btn7.Location = New System.Drawing.Point(100, 164)
+        Me.Btn7.Name = "Btn7"
+        Me.Btn7.Size = New System.Drawing.Size(40, 24)
+        Me.Btn7.TabIndex = 25
+        Me.Btn7.Text = "7"
+        '
+        'Btn8
+        '
+        Me.Btn8 = New System.Windows.Forms.Button()
+        Me.Btn8.Location = New System.Drawing.Point(146, 164)
+        Me.Btn8.Name = "Btn8"
+        Me.Btn8.Size = New System.Drawing.Size(40, 24)
+        Me.Btn8.TabIndex = 26
+        Me.Btn8.Text = "8"
+        '
+        'Btn9
+        '
+        Me.Btn9 = New System.Windows.Forms.Button()
+        Me.Btn9.Location = New System.Drawing.Point(192, 164)
+        Me.Btn9.Name = "Btn9"
+        Me.Btn9.Size = New System.Drawing.Size(40, 24)
+        Me.Btn9.TabIndex = 27
+        Me.Btn9.Text = "9"
+        '
+        'BtnPlotGraph
+        '
+        Me.BtnPlotGraph = New System.Windows.Forms.Button()
+        Me.BtnPlotGraph.Location = New System.Drawing.Point(238, 134)
+        Me.BtnPlotGraph.Name = "BtnPlotGraph"
+        Me.BtnPlotGraph.Size = New System.Drawing.Size(100, 24)
+        Me.BtnPlotGraph.TabIndex = 28
+        Me.BtnPlotGraph.Text = "BtnPlotGraph"
+        Me.FormulaInput.Controls.AddRange(New System.Windows.Forms.Control() {Me.Btn0, Me.Btn1, Me.Btn2, Me.Btn3, Me.Btn4, Me.Btn5, Me.Btn6, Me.Btn7, Me.Btn8, Me.Btn9, Me.BtnPlotGraph})
+        '
+        'BtnApplyGraph
+        '
+        Me.BtnApplyGraph = New System.Windows.Forms.Button()
+        Me.BtnApplyGraph.Location = New System.Drawing.Point(8, 397)
+        Me.BtnApplyGraph.Name = "BtnApplyGraph"
+        Me.BtnApplyGraph.Size = New System.Drawing.Size(100, 24)
+        Me.BtnApplyGraph.TabIndex = 42
+        Me.BtnApplyGraph.Text = "BtnApplyGraph"
+        '
+        'BtnAplyGrp
+        '
+        Me.BtnAplyGrp = New System.Windows.Forms.Button()
+        Me.BtnAplyGrp.Location = New System.Drawing.Point(114, 397)
+        Me.BtnAplyGrp.Name = "BtnAplyGrp"
+        Me.BtnAplyGrp.Size = New System.Drawing.Size(100, 24)
+        Me.BtnAplyGrp.TabIndex = 43
+        Me.BtnAplyGrp.Text = "BtnAplyGrp"
+        '
+        'BtnDrwGraphOptions
+        '
+        Me.BtnDrwGraphOptions = New System.Windows.Forms.Button()
+        Me.BtnDrwGraphOptions.Location = New System.Drawing.Point(220, 397)
+        Me.BtnDrwGraphOptions.Name = "BtnDrwGraphOptions"
+        Me.BtnDrwGraphOptions.Size = New System.Drawing.Size(100, 24)
+        Me.BtnDrwGraphOptions.TabIndex = 44
+        Me.BtnDrwGraphOptions.Text = "BtnDrwGraphOptions"
+        '
+        'BtnColour
+        '
+        Me.BtnColour = New System.Windows.Forms.Button()
+        Me.BtnColour.Location = New System.Drawing.Point(8, 423)
+        Me.BtnColour.Name = "BtnColour"
+        Me.BtnColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnColour.TabIndex = 45
+        Me.BtnColour.Text = "BtnColour"
+        '
+        'BtnOptColour
+        '
+        Me.BtnOptColour = New System.Windows.Forms.Button()
+        Me.BtnOptColour.Location = New System.Drawing.Point(114, 423)
+        Me.BtnOptColour.Name = "BtnOptColour"
+        Me.BtnOptColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnOptColour.TabIndex = 46
+        Me.BtnOptColour.Text = "BtnOptColour"
+        '
+        'BtnChrtFill
+        '
+        Me.BtnChrtFill = New System.Windows.Forms.Button()
+        Me.BtnChrtFill.Location = New System.Drawing.Point(220, 423)
+        Me.BtnChrtFill.Name = "BtnChrtFill"
+        Me.BtnChrtFill.Size = New System.Drawing.Size(100, 24)
+        Me.BtnChrtFill.TabIndex = 47
+        Me.BtnChrtFill.Text = "BtnChrtFill"
+        '
+        'BtnBckFill
+        '
+        Me.BtnBckFill = New System.Windows.Forms.Button()
+        Me.BtnBckFill.Location = New System.Drawing.Point(326, 423)
+        Me.BtnBckFill.Name = "BtnBckFill"
+        Me.BtnBckFill.Size = New System.Drawing.Size(100, 24)
+        Me.BtnBckFill.TabIndex = 48
+        Me.BtnBckFill.Text = "BtnBckFill"
+        '
+        'BtnSymColour
+        '
+        Me.BtnSymColour = New System.Windows.Forms.Button()
+        Me.BtnSymColour.Location = New System.Drawing.Point(432, 423)
+        Me.BtnSymColour.Name = "BtnSymColour"
+        Me.BtnSymColour.Size = New System.Drawing.Size(100, 24)
+        Me.BtnSymColour.TabIndex = 49
+        Me.BtnSymColour.Text = "BtnSymColour"
+        Me.TabGrGen.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnApplyGraph, Me.BtnAplyGrp, Me.BtnDrwGraphOptions, Me.BtnColour, Me.BtnOptColour, Me.BtnChrtFill, Me.BtnBckFill, Me.BtnSymColour})
+        '
+        'Column1
+        '
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'PieColour
+        '
+        Me.PieColour = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.PieColour.HeaderText = "PieColour"
+        Me.PieColour.Name = "PieColour"
+        '
+        'PieColour2
+        '
+        Me.PieColour2 = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.PieColour2.HeaderText = "PieColour2"
+        Me.PieColour2.Name = "PieColour2"
+        '
+        'PieFillLang
+        '
+        Me.PieFillLang = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieFillLang.HeaderText = "PieFillLang"
+        Me.PieFillLang.Name = "PieFillLang"
+        '
+        'PieDisplace
+        '
+        Me.PieDisplace = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieDisplace.HeaderText = "PieDisplace"
+        Me.PieDisplace.Name = "PieDisplace"
+        '
+        'PieLabel
+        '
+        Me.PieLabel = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PieLabel.HeaderText = "PieLabel"
+        Me.PieLabel.Name = "PieLabel"
+        Me.DataGridView61.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.PieColour, Me.PieColour2, Me.PieFillLang, Me.PieDisplace, Me.PieLabel})
+        '
+        'BtnPieChart
+        '
+        Me.BtnPieChart = New System.Windows.Forms.Button()
+        Me.BtnPieChart.Location = New System.Drawing.Point(434, 34)
+        Me.BtnPieChart.Name = "BtnPieChart"
+        Me.BtnPieChart.Size = New System.Drawing.Size(100, 24)
+        Me.BtnPieChart.TabIndex = 2
+        Me.BtnPieChart.Text = "BtnPieChart"
+        '
+        'Button6
+        '
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button6.Location = New System.Drawing.Point(540, 8)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(100, 24)
+        Me.Button6.TabIndex = 3
+        Me.Button6.Text = "Button6"
+        Me.TabPieChart.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGridView61, Me.TxtGraphData, Me.BtnPieChart, Me.Button6})
         Me.FormulaInput.Controls.AddRange(New System.Windows.Forms.Control() {Me._Operator_0, Me._Operator_1, Me._Operator_2, Me._Operator_3, Me._Operator_5, Me._Operator_6, Me.Button20, Me.Cancel, Me.cccos, Me.ccsin, Me.cmd_inv_trig, Me.HypButton, Me.ModeButton, Me.PowerYxButton, Me.RichTxtReadout, Me.sqr, Me.TanButton, Me.sqrt})
         Me.ImpPan.AutoScroll = True
         '
