@@ -1102,8 +1102,6 @@ Partial Public Class MainForm
         Me.MenuItem1 = New System.Windows.Forms.MenuItem()
         Me.menureg = New System.Windows.Forms.MenuItem()
         Me.MenuItem22 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem59 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem58 = New System.Windows.Forms.MenuItem()
         Me.MenuItem23 = New System.Windows.Forms.MenuItem()
         Me.MenuItem5 = New System.Windows.Forms.MenuItem()
         Me.MenuItem8 = New System.Windows.Forms.MenuItem()
@@ -1120,13 +1118,6 @@ Partial Public Class MainForm
         Me.MenuItem36 = New System.Windows.Forms.MenuItem()
         Me.MenuItem37 = New System.Windows.Forms.MenuItem()
         Me.MenuItem38 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem39 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem40 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem41 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem42 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem43 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem45 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem47 = New System.Windows.Forms.MenuItem()
         Me.MenuItem4 = New System.Windows.Forms.MenuItem()
         Me.MenuItem10 = New System.Windows.Forms.MenuItem()
         Me.MenuItem11 = New System.Windows.Forms.MenuItem()
@@ -1141,21 +1132,11 @@ Partial Public Class MainForm
         Me.MenuItem25 = New System.Windows.Forms.MenuItem()
         Me.MenuItem32 = New System.Windows.Forms.MenuItem()
         Me.MenuItem33 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem44 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem46 = New System.Windows.Forms.MenuItem()
         Me.MenuItem48 = New System.Windows.Forms.MenuItem()
         Me.MenuItem6 = New System.Windows.Forms.MenuItem()
         Me.MenuItem7 = New System.Windows.Forms.MenuItem()
         Me.MenuItem20 = New System.Windows.Forms.MenuItem()
         Me.MenuItem21 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem49 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem50 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem51 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem52 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem54 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem53 = New System.Windows.Forms.MenuItem()
-        Me.MnuSymbols = New System.Windows.Forms.MenuItem()
-        Me.miymin = New System.Windows.Forms.MenuItem()
         Me.Tabunits = New System.Windows.Forms.TabPage()
         Me.Tabequations = New System.Windows.Forms.TabPage()
         Me.Tabchemical = New System.Windows.Forms.TabPage()
@@ -1275,7 +1256,6 @@ Partial Public Class MainForm
         Me.comp_name = New System.Windows.Forms.TextBox()
         Me.compn = New System.Windows.Forms.TextBox()
         Me.DataGrid = New System.Windows.Forms.DataGridView()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.DataGridView61 = New System.Windows.Forms.DataGridView()
         Me.DataGridViewData = New System.Windows.Forms.DataGridView()
         Me.DataStatementLabel = New System.Windows.Forms.Label()
@@ -1284,8 +1264,6 @@ Partial Public Class MainForm
         Me.en_okay = New System.Windows.Forms.Button()
         Me.EquationLabel = New System.Windows.Forms.Label()
         Me.f_text = New System.Windows.Forms.TextBox()
-        Me.FirstInc = New System.Windows.Forms.NumericUpDown()
-        Me.FirstValue = New System.Windows.Forms.NumericUpDown()
         Me.Form_Grid = New System.Windows.Forms.DataGridView()
         Me.FormulaInput = New System.Windows.Forms.Panel()
         Me.Frame2_truss = New System.Windows.Forms.GroupBox()
@@ -1308,7 +1286,6 @@ Partial Public Class MainForm
         Me.Label032 = New System.Windows.Forms.Label()
         Me.Label042 = New System.Windows.Forms.Label()
         Me.Label05 = New System.Windows.Forms.Label()
-        Me.Label062 = New System.Windows.Forms.Label()
         Me.Label07 = New System.Windows.Forms.Label()
         Me.Label08 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -1553,7 +1530,6 @@ Partial Public Class MainForm
         Me.TextBoxEqu7 = New System.Windows.Forms.TextBox()
         Me.TextBoxEqu8 = New System.Windows.Forms.TextBox()
         Me.TextBoxEqu9 = New System.Windows.Forms.TextBox()
-        Me.ThirdInc = New System.Windows.Forms.NumericUpDown()
         Me.ToolBar5 = New System.Windows.Forms.ToolBar()
         Me.tops_text = New System.Windows.Forms.TextBox()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
@@ -2199,13 +2175,6 @@ Partial Public Class MainForm
         Me.DataGrid.Name = "DataGrid"
         Me.DataGrid.Size = New System.Drawing.Size(420, 200)
         Me.DataGrid.TabIndex = 60
-        '
-        'DataGridView1
-        '
-        Me.DataGridView1.Location = New System.Drawing.Point(8, 486)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(420, 200)
-        Me.DataGridView1.TabIndex = 61
         '
         'dresults
         '
@@ -2879,7 +2848,7 @@ Partial Public Class MainForm
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataGridView1, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
         Me.Tabchemical.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
@@ -2922,6 +2891,7 @@ Partial Public Class MainForm
         Me.TabInfoCharts.Name = ResourceStrings.cpn(133212091)
         Me.TabInfoCharts.TabIndex = 5
         Me.TabInfoCharts.Text = "TabInfoCharts"
+        Me.TabInfoCharts.Controls.Add(Me.ImpPan)
         '
         'TabExtPrograms
         '
@@ -2962,20 +2932,6 @@ Partial Public Class MainForm
         Me.EquationLabel.TabIndex = 1
         Me.EquationLabel.Text = "EquationLabel"
         '
-        'FirstInc
-        '
-        Me.FirstInc.Location = New System.Drawing.Point(280, 8)
-        Me.FirstInc.Name = "FirstInc"
-        Me.FirstInc.Size = New System.Drawing.Size(80, 20)
-        Me.FirstInc.TabIndex = 2
-        '
-        'FirstValue
-        '
-        Me.FirstValue.Location = New System.Drawing.Point(366, 8)
-        Me.FirstValue.Name = "FirstValue"
-        Me.FirstValue.Size = New System.Drawing.Size(80, 20)
-        Me.FirstValue.TabIndex = 3
-        '
         'GroupBox2
         '
         Me.GroupBox2.Location = New System.Drawing.Point(8, 34)
@@ -3002,7 +2958,7 @@ Partial Public Class MainForm
         '
         'ImpPan
         '
-        Me.ImpPan.Location = New System.Drawing.Point(8, 446)
+        Me.ImpPan.Location = New System.Drawing.Point(0, 0)
         Me.ImpPan.Name = "ImpPan"
         Me.ImpPan.Size = New System.Drawing.Size(780, 440)
         Me.ImpPan.TabIndex = 7
@@ -3077,13 +3033,7 @@ Partial Public Class MainForm
         Me.ResultTextBox.Size = New System.Drawing.Size(100, 20)
         Me.ResultTextBox.TabIndex = 16
         '
-        'ThirdInc
-        '
-        Me.ThirdInc.Location = New System.Drawing.Point(114, 2422)
-        Me.ThirdInc.Name = "ThirdInc"
-        Me.ThirdInc.Size = New System.Drawing.Size(80, 20)
-        Me.ThirdInc.TabIndex = 17
-        Me.TabOptions.Controls.AddRange(New System.Windows.Forms.Control() {Me.AnswerLabel, Me.EquationLabel, Me.FirstInc, Me.FirstValue, Me.GroupBox2, Me.GroupBox3, Me.GroupBox4, Me.ImpPan, Me.LabDataNote1, Me.LabDataNote2, Me.LabDataNote3, Me.LabTreeNote, Me.LblOutputs, Me.PanelTwo, Me.PictureBox1x, Me.PlotPanel, Me.ResultTextBox, Me.ThirdInc})
+        Me.TabOptions.Controls.AddRange(New System.Windows.Forms.Control() {Me.AnswerLabel, Me.EquationLabel, Me.GroupBox2, Me.GroupBox3, Me.GroupBox4, Me.LabDataNote1, Me.LabDataNote2, Me.LabDataNote3, Me.LabTreeNote, Me.LblOutputs, Me.PanelTwo, Me.PictureBox1x, Me.PlotPanel, Me.ResultTextBox})
         Me.TabGrpControl.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabGrGen, Me.TabTitles, Me.TabGrpOptions, Me.TabPieChart, Me.TabMoreOptions, Me.TabFurtherOptions, Me.TabPage1})
         Me.TabGrGen.AutoScroll = True
         Me.TabGrGen.Name = "TabGrGen"
@@ -3763,14 +3713,6 @@ Partial Public Class MainForm
         Me.Frame2_truss.TabIndex = 2
         Me.Frame2_truss.Text = "Frame2_truss"
         '
-        'Label062
-        '
-        Me.Label062.Location = New System.Drawing.Point(586, 8)
-        Me.Label062.Name = "Label062"
-        Me.Label062.Size = New System.Drawing.Size(130, 20)
-        Me.Label062.TabIndex = 3
-        Me.Label062.Text = "Label062"
-        '
         'Label192
         '
         Me.Label192.Location = New System.Drawing.Point(8, 214)
@@ -4283,7 +4225,7 @@ Partial Public Class MainForm
         Me.TextBoxEqu9.Name = "TextBoxEqu9"
         Me.TextBoxEqu9.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu9.TabIndex = 72
-        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Frame2_truss, Me.Label062, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
+        Me.panel_equations.Controls.AddRange(New System.Windows.Forms.Control() {Me.ActionButton01, Me.Frame2_truss, Me.LabEquName, Me.LabEqus1, Me.LabEqus10, Me.LabEqus2, Me.LabEqus3, Me.LabEqus4, Me.LabEqus5, Me.LabEqus6, Me.LabEqus7, Me.LabEqus8, Me.LabEqus9, Me.Picture1, Me.PreviewPicture, Me.TextBoxEqu1, Me.TextBoxEqu10, Me.TextBoxEqu2, Me.TextBoxEqu3, Me.TextBoxEqu4, Me.TextBoxEqu5, Me.TextBoxEqu6, Me.TextBoxEqu7, Me.TextBoxEqu8, Me.TextBoxEqu9})
         '
         '_Label2_1
         '

@@ -1106,6 +1106,9 @@ ErrorHandler:
         Dim test As String
 
         With MainForm.DefInstance
+            ' Under Mono, libgdiplus cannot rotate a bitmap that has already been drawn, so the
+            ' rotations and flips turn a fresh copy of the picture.
+            If cx >= 5 AndAlso cx <= 8 Then .GetPb1().Image = CType(.GetPb1().Image.Clone(), Image)
             Select Case cx
 
                 Case 1
