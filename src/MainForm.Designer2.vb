@@ -1564,6 +1564,11 @@ Partial Public Class MainForm
         Me.Y2Caption = New System.Windows.Forms.Label()
         Me.Y2Value = New System.Windows.Forms.Label()
         Me.ZedGraphControl2 = New ZedGraph.ZedGraphControl()
+        Me.Frame8 = New System.Windows.Forms.GroupBox()
+        Me.Frame10 = New System.Windows.Forms.GroupBox()
+        Me.Frame2 = New System.Windows.Forms.GroupBox()
+        Me.Frame3 = New System.Windows.Forms.GroupBox()
+        Me.Frame1 = New System.Windows.Forms.GroupBox()
         Me.SuspendLayout()
         Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem5, Me.MenuItem7, Me.MenuItem8})
         '
@@ -1726,56 +1731,56 @@ Partial Public Class MainForm
         '
         '_aconBox
         '
-        Me._aconBox.Location = New System.Drawing.Point(8, 8)
+        Me._aconBox.Location = New System.Drawing.Point(644, 46)
         Me._aconBox.Name = "_aconBox"
         Me._aconBox.Size = New System.Drawing.Size(100, 20)
         Me._aconBox.TabIndex = 0
         '
         '_bconBox
         '
-        Me._bconBox.Location = New System.Drawing.Point(114, 8)
+        Me._bconBox.Location = New System.Drawing.Point(8, 72)
         Me._bconBox.Name = "_bconBox"
         Me._bconBox.Size = New System.Drawing.Size(100, 20)
         Me._bconBox.TabIndex = 1
         '
         '_cconBox
         '
-        Me._cconBox.Location = New System.Drawing.Point(220, 8)
+        Me._cconBox.Location = New System.Drawing.Point(114, 72)
         Me._cconBox.Name = "_cconBox"
         Me._cconBox.Size = New System.Drawing.Size(100, 20)
         Me._cconBox.TabIndex = 2
         '
         '_data_1_0
         '
-        Me._data_1_0.Location = New System.Drawing.Point(326, 8)
+        Me._data_1_0.Location = New System.Drawing.Point(538, 46)
         Me._data_1_0.Name = "_data_1_0"
         Me._data_1_0.Size = New System.Drawing.Size(100, 20)
         Me._data_1_0.TabIndex = 3
         '
         '_data_1_1
         '
-        Me._data_1_1.Location = New System.Drawing.Point(432, 8)
+        Me._data_1_1.Location = New System.Drawing.Point(644, 46)
         Me._data_1_1.Name = "_data_1_1"
         Me._data_1_1.Size = New System.Drawing.Size(100, 20)
         Me._data_1_1.TabIndex = 4
         '
         '_data_1_2
         '
-        Me._data_1_2.Location = New System.Drawing.Point(538, 8)
+        Me._data_1_2.Location = New System.Drawing.Point(8, 76)
         Me._data_1_2.Name = "_data_1_2"
         Me._data_1_2.Size = New System.Drawing.Size(100, 20)
         Me._data_1_2.TabIndex = 5
         '
         '_data_1_3
         '
-        Me._data_1_3.Location = New System.Drawing.Point(644, 8)
+        Me._data_1_3.Location = New System.Drawing.Point(114, 76)
         Me._data_1_3.Name = "_data_1_3"
         Me._data_1_3.Size = New System.Drawing.Size(100, 20)
         Me._data_1_3.TabIndex = 6
         '
         '_data_label_0
         '
-        Me._data_label_0.Location = New System.Drawing.Point(8, 34)
+        Me._data_label_0.Location = New System.Drawing.Point(326, 76)
         Me._data_label_0.Name = "_data_label_0"
         Me._data_label_0.Size = New System.Drawing.Size(130, 20)
         Me._data_label_0.TabIndex = 7
@@ -1783,7 +1788,7 @@ Partial Public Class MainForm
         '
         '_data_label_1
         '
-        Me._data_label_1.Location = New System.Drawing.Point(144, 34)
+        Me._data_label_1.Location = New System.Drawing.Point(462, 76)
         Me._data_label_1.Name = "_data_label_1"
         Me._data_label_1.Size = New System.Drawing.Size(130, 20)
         Me._data_label_1.TabIndex = 8
@@ -1791,7 +1796,7 @@ Partial Public Class MainForm
         '
         '_data_label_2
         '
-        Me._data_label_2.Location = New System.Drawing.Point(280, 34)
+        Me._data_label_2.Location = New System.Drawing.Point(598, 76)
         Me._data_label_2.Name = "_data_label_2"
         Me._data_label_2.Size = New System.Drawing.Size(130, 20)
         Me._data_label_2.TabIndex = 9
@@ -1799,7 +1804,7 @@ Partial Public Class MainForm
         '
         '_data_label_3
         '
-        Me._data_label_3.Location = New System.Drawing.Point(416, 34)
+        Me._data_label_3.Location = New System.Drawing.Point(8, 106)
         Me._data_label_3.Name = "_data_label_3"
         Me._data_label_3.Size = New System.Drawing.Size(130, 20)
         Me._data_label_3.TabIndex = 10
@@ -1807,7 +1812,7 @@ Partial Public Class MainForm
         '
         '_Label10_0
         '
-        Me._Label10_0.Location = New System.Drawing.Point(552, 34)
+        Me._Label10_0.Location = New System.Drawing.Point(280, 102)
         Me._Label10_0.Name = "_Label10_0"
         Me._Label10_0.Size = New System.Drawing.Size(130, 20)
         Me._Label10_0.TabIndex = 11
@@ -1823,7 +1828,7 @@ Partial Public Class MainForm
         '
         '_Label7_0
         '
-        Me._Label7_0.Location = New System.Drawing.Point(144, 60)
+        Me._Label7_0.Location = New System.Drawing.Point(432, 76)
         Me._Label7_0.Name = "_Label7_0"
         Me._Label7_0.Size = New System.Drawing.Size(130, 20)
         Me._Label7_0.TabIndex = 13
@@ -1831,7 +1836,7 @@ Partial Public Class MainForm
         '
         '_Label7_1
         '
-        Me._Label7_1.Location = New System.Drawing.Point(280, 60)
+        Me._Label7_1.Location = New System.Drawing.Point(416, 102)
         Me._Label7_1.Name = "_Label7_1"
         Me._Label7_1.Size = New System.Drawing.Size(130, 20)
         Me._Label7_1.TabIndex = 14
@@ -1839,7 +1844,7 @@ Partial Public Class MainForm
         '
         '_Label7_2
         '
-        Me._Label7_2.Location = New System.Drawing.Point(416, 60)
+        Me._Label7_2.Location = New System.Drawing.Point(8, 128)
         Me._Label7_2.Name = "_Label7_2"
         Me._Label7_2.Size = New System.Drawing.Size(130, 20)
         Me._Label7_2.TabIndex = 15
@@ -1847,7 +1852,7 @@ Partial Public Class MainForm
         '
         '_Label7_3
         '
-        Me._Label7_3.Location = New System.Drawing.Point(552, 60)
+        Me._Label7_3.Location = New System.Drawing.Point(280, 128)
         Me._Label7_3.Name = "_Label7_3"
         Me._Label7_3.Size = New System.Drawing.Size(130, 20)
         Me._Label7_3.TabIndex = 16
@@ -1855,7 +1860,7 @@ Partial Public Class MainForm
         '
         '_Label7_5
         '
-        Me._Label7_5.Location = New System.Drawing.Point(8, 86)
+        Me._Label7_5.Location = New System.Drawing.Point(8, 102)
         Me._Label7_5.Name = "_Label7_5"
         Me._Label7_5.Size = New System.Drawing.Size(130, 20)
         Me._Label7_5.TabIndex = 17
@@ -1863,7 +1868,7 @@ Partial Public Class MainForm
         '
         '_Label8_0
         '
-        Me._Label8_0.Location = New System.Drawing.Point(144, 86)
+        Me._Label8_0.Location = New System.Drawing.Point(568, 76)
         Me._Label8_0.Name = "_Label8_0"
         Me._Label8_0.Size = New System.Drawing.Size(130, 20)
         Me._Label8_0.TabIndex = 18
@@ -1871,7 +1876,7 @@ Partial Public Class MainForm
         '
         '_Label8_3
         '
-        Me._Label8_3.Location = New System.Drawing.Point(280, 86)
+        Me._Label8_3.Location = New System.Drawing.Point(416, 128)
         Me._Label8_3.Name = "_Label8_3"
         Me._Label8_3.Size = New System.Drawing.Size(130, 20)
         Me._Label8_3.TabIndex = 19
@@ -1879,7 +1884,7 @@ Partial Public Class MainForm
         '
         '_Label8_5
         '
-        Me._Label8_5.Location = New System.Drawing.Point(416, 86)
+        Me._Label8_5.Location = New System.Drawing.Point(144, 128)
         Me._Label8_5.Name = "_Label8_5"
         Me._Label8_5.Size = New System.Drawing.Size(130, 20)
         Me._Label8_5.TabIndex = 20
@@ -1887,7 +1892,7 @@ Partial Public Class MainForm
         '
         '_Label8_6
         '
-        Me._Label8_6.Location = New System.Drawing.Point(552, 86)
+        Me._Label8_6.Location = New System.Drawing.Point(552, 102)
         Me._Label8_6.Name = "_Label8_6"
         Me._Label8_6.Size = New System.Drawing.Size(130, 20)
         Me._Label8_6.TabIndex = 21
@@ -1895,7 +1900,7 @@ Partial Public Class MainForm
         '
         '_Label8_7
         '
-        Me._Label8_7.Location = New System.Drawing.Point(8, 112)
+        Me._Label8_7.Location = New System.Drawing.Point(144, 102)
         Me._Label8_7.Name = "_Label8_7"
         Me._Label8_7.Size = New System.Drawing.Size(130, 20)
         Me._Label8_7.TabIndex = 22
@@ -1903,7 +1908,7 @@ Partial Public Class MainForm
         '
         '_Label9_3
         '
-        Me._Label9_3.Location = New System.Drawing.Point(144, 112)
+        Me._Label9_3.Location = New System.Drawing.Point(598, 72)
         Me._Label9_3.Name = "_Label9_3"
         Me._Label9_3.Size = New System.Drawing.Size(130, 20)
         Me._Label9_3.TabIndex = 23
@@ -1911,7 +1916,7 @@ Partial Public Class MainForm
         '
         '_Label9_5
         '
-        Me._Label9_5.Location = New System.Drawing.Point(280, 112)
+        Me._Label9_5.Location = New System.Drawing.Point(462, 72)
         Me._Label9_5.Name = "_Label9_5"
         Me._Label9_5.Size = New System.Drawing.Size(130, 20)
         Me._Label9_5.TabIndex = 24
@@ -1919,98 +1924,98 @@ Partial Public Class MainForm
         '
         '_stream_info_0
         '
-        Me._stream_info_0.Location = New System.Drawing.Point(416, 112)
+        Me._stream_info_0.Location = New System.Drawing.Point(220, 20)
         Me._stream_info_0.Name = "_stream_info_0"
         Me._stream_info_0.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_0.TabIndex = 25
         '
         '_stream_info_1
         '
-        Me._stream_info_1.Location = New System.Drawing.Point(522, 112)
+        Me._stream_info_1.Location = New System.Drawing.Point(8, 20)
         Me._stream_info_1.Name = "_stream_info_1"
         Me._stream_info_1.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_1.TabIndex = 26
         '
         '_stream_info_2
         '
-        Me._stream_info_2.Location = New System.Drawing.Point(628, 112)
+        Me._stream_info_2.Location = New System.Drawing.Point(538, 20)
         Me._stream_info_2.Name = "_stream_info_2"
         Me._stream_info_2.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_2.TabIndex = 27
         '
         '_stream_info_3
         '
-        Me._stream_info_3.Location = New System.Drawing.Point(8, 138)
+        Me._stream_info_3.Location = New System.Drawing.Point(644, 20)
         Me._stream_info_3.Name = "_stream_info_3"
         Me._stream_info_3.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_3.TabIndex = 28
         '
         '_stream_info_4
         '
-        Me._stream_info_4.Location = New System.Drawing.Point(114, 138)
+        Me._stream_info_4.Location = New System.Drawing.Point(432, 20)
         Me._stream_info_4.Name = "_stream_info_4"
         Me._stream_info_4.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_4.TabIndex = 29
         '
         '_stream_info_5
         '
-        Me._stream_info_5.Location = New System.Drawing.Point(220, 138)
+        Me._stream_info_5.Location = New System.Drawing.Point(114, 20)
         Me._stream_info_5.Name = "_stream_info_5"
         Me._stream_info_5.Size = New System.Drawing.Size(100, 20)
         Me._stream_info_5.TabIndex = 30
         '
         '_Text5_1
         '
-        Me._Text5_1.Location = New System.Drawing.Point(326, 138)
+        Me._Text5_1.Location = New System.Drawing.Point(326, 20)
         Me._Text5_1.Name = "_Text5_1"
         Me._Text5_1.Size = New System.Drawing.Size(100, 20)
         Me._Text5_1.TabIndex = 31
         '
         '_Text5_2
         '
-        Me._Text5_2.Location = New System.Drawing.Point(432, 138)
+        Me._Text5_2.Location = New System.Drawing.Point(432, 20)
         Me._Text5_2.Name = "_Text5_2"
         Me._Text5_2.Size = New System.Drawing.Size(100, 20)
         Me._Text5_2.TabIndex = 32
         '
         '_Text5_5
         '
-        Me._Text5_5.Location = New System.Drawing.Point(538, 138)
+        Me._Text5_5.Location = New System.Drawing.Point(644, 20)
         Me._Text5_5.Name = "_Text5_5"
         Me._Text5_5.Size = New System.Drawing.Size(100, 20)
         Me._Text5_5.TabIndex = 33
         '
         '_Text5_6
         '
-        Me._Text5_6.Location = New System.Drawing.Point(644, 138)
+        Me._Text5_6.Location = New System.Drawing.Point(8, 46)
         Me._Text5_6.Name = "_Text5_6"
         Me._Text5_6.Size = New System.Drawing.Size(100, 20)
         Me._Text5_6.TabIndex = 34
         '
         '_Text5_7
         '
-        Me._Text5_7.Location = New System.Drawing.Point(8, 164)
+        Me._Text5_7.Location = New System.Drawing.Point(114, 46)
         Me._Text5_7.Name = "_Text5_7"
         Me._Text5_7.Size = New System.Drawing.Size(100, 20)
         Me._Text5_7.TabIndex = 35
         '
         'amol
         '
-        Me.amol.Location = New System.Drawing.Point(114, 164)
+        Me.amol.Location = New System.Drawing.Point(8, 20)
         Me.amol.Name = "amol"
         Me.amol.Size = New System.Drawing.Size(100, 20)
         Me.amol.TabIndex = 36
         '
         'bmol
         '
-        Me.bmol.Location = New System.Drawing.Point(220, 164)
+        Me.bmol.Location = New System.Drawing.Point(220, 20)
         Me.bmol.Name = "bmol"
         Me.bmol.Size = New System.Drawing.Size(100, 20)
         Me.bmol.TabIndex = 37
         '
         'bots_text
         '
-        Me.bots_text.Location = New System.Drawing.Point(326, 164)
+        Me.bots_text.Location = New System.Drawing.Point(432, 20)
         Me.bots_text.Name = "bots_text"
         Me.bots_text.Size = New System.Drawing.Size(100, 20)
         Me.bots_text.TabIndex = 38
@@ -2025,7 +2030,7 @@ Partial Public Class MainForm
         '
         'calch
         '
-        Me.calch.Location = New System.Drawing.Point(538, 164)
+        Me.calch.Location = New System.Drawing.Point(356, 72)
         Me.calch.Name = "calch"
         Me.calch.Size = New System.Drawing.Size(100, 24)
         Me.calch.TabIndex = 40
@@ -2033,84 +2038,84 @@ Partial Public Class MainForm
         '
         'Channel1MaxText
         '
-        Me.Channel1MaxText.Location = New System.Drawing.Point(644, 164)
+        Me.Channel1MaxText.Location = New System.Drawing.Point(8, 46)
         Me.Channel1MaxText.Name = "Channel1MaxText"
         Me.Channel1MaxText.Size = New System.Drawing.Size(100, 20)
         Me.Channel1MaxText.TabIndex = 41
         '
         'Channel1MaxWidthText
         '
-        Me.Channel1MaxWidthText.Location = New System.Drawing.Point(8, 194)
+        Me.Channel1MaxWidthText.Location = New System.Drawing.Point(114, 46)
         Me.Channel1MaxWidthText.Name = "Channel1MaxWidthText"
         Me.Channel1MaxWidthText.Size = New System.Drawing.Size(100, 20)
         Me.Channel1MaxWidthText.TabIndex = 42
         '
         'Channel1Text
         '
-        Me.Channel1Text.Location = New System.Drawing.Point(114, 194)
+        Me.Channel1Text.Location = New System.Drawing.Point(114, 20)
         Me.Channel1Text.Name = "Channel1Text"
         Me.Channel1Text.Size = New System.Drawing.Size(100, 20)
         Me.Channel1Text.TabIndex = 43
         '
         'Channel2MaxText
         '
-        Me.Channel2MaxText.Location = New System.Drawing.Point(220, 194)
+        Me.Channel2MaxText.Location = New System.Drawing.Point(220, 46)
         Me.Channel2MaxText.Name = "Channel2MaxText"
         Me.Channel2MaxText.Size = New System.Drawing.Size(100, 20)
         Me.Channel2MaxText.TabIndex = 44
         '
         'Channel2MaxWidthText
         '
-        Me.Channel2MaxWidthText.Location = New System.Drawing.Point(326, 194)
+        Me.Channel2MaxWidthText.Location = New System.Drawing.Point(326, 46)
         Me.Channel2MaxWidthText.Name = "Channel2MaxWidthText"
         Me.Channel2MaxWidthText.Size = New System.Drawing.Size(100, 20)
         Me.Channel2MaxWidthText.TabIndex = 45
         '
         'Channel2Text
         '
-        Me.Channel2Text.Location = New System.Drawing.Point(432, 194)
+        Me.Channel2Text.Location = New System.Drawing.Point(326, 20)
         Me.Channel2Text.Name = "Channel2Text"
         Me.Channel2Text.Size = New System.Drawing.Size(100, 20)
         Me.Channel2Text.TabIndex = 46
         '
         'Channel3MaxText
         '
-        Me.Channel3MaxText.Location = New System.Drawing.Point(538, 194)
+        Me.Channel3MaxText.Location = New System.Drawing.Point(432, 46)
         Me.Channel3MaxText.Name = "Channel3MaxText"
         Me.Channel3MaxText.Size = New System.Drawing.Size(100, 20)
         Me.Channel3MaxText.TabIndex = 47
         '
         'Channel3MaxWidthText
         '
-        Me.Channel3MaxWidthText.Location = New System.Drawing.Point(644, 194)
+        Me.Channel3MaxWidthText.Location = New System.Drawing.Point(538, 46)
         Me.Channel3MaxWidthText.Name = "Channel3MaxWidthText"
         Me.Channel3MaxWidthText.Size = New System.Drawing.Size(100, 20)
         Me.Channel3MaxWidthText.TabIndex = 48
         '
         'Channel3Text
         '
-        Me.Channel3Text.Location = New System.Drawing.Point(8, 220)
+        Me.Channel3Text.Location = New System.Drawing.Point(538, 20)
         Me.Channel3Text.Name = "Channel3Text"
         Me.Channel3Text.Size = New System.Drawing.Size(100, 20)
         Me.Channel3Text.TabIndex = 49
         '
         'Channel4Text
         '
-        Me.Channel4Text.Location = New System.Drawing.Point(114, 220)
+        Me.Channel4Text.Location = New System.Drawing.Point(644, 20)
         Me.Channel4Text.Name = "Channel4Text"
         Me.Channel4Text.Size = New System.Drawing.Size(100, 20)
         Me.Channel4Text.TabIndex = 50
         '
         'cmol
         '
-        Me.cmol.Location = New System.Drawing.Point(220, 220)
+        Me.cmol.Location = New System.Drawing.Point(432, 20)
         Me.cmol.Name = "cmol"
         Me.cmol.Size = New System.Drawing.Size(100, 20)
         Me.cmol.TabIndex = 51
         '
         'com_name
         '
-        Me.com_name.Location = New System.Drawing.Point(326, 220)
+        Me.com_name.Location = New System.Drawing.Point(326, 76)
         Me.com_name.Name = "com_name"
         Me.com_name.Size = New System.Drawing.Size(100, 20)
         Me.com_name.TabIndex = 52
@@ -2124,7 +2129,7 @@ Partial Public Class MainForm
         '
         'Command1
         '
-        Me.Command1.Location = New System.Drawing.Point(568, 220)
+        Me.Command1.Location = New System.Drawing.Point(644, 46)
         Me.Command1.Name = "Command1"
         Me.Command1.Size = New System.Drawing.Size(100, 24)
         Me.Command1.TabIndex = 54
@@ -2132,7 +2137,7 @@ Partial Public Class MainForm
         '
         'Command2
         '
-        Me.Command2.Location = New System.Drawing.Point(674, 220)
+        Me.Command2.Location = New System.Drawing.Point(220, 76)
         Me.Command2.Name = "Command2"
         Me.Command2.Size = New System.Drawing.Size(100, 24)
         Me.Command2.TabIndex = 55
@@ -2140,7 +2145,7 @@ Partial Public Class MainForm
         '
         'Command4
         '
-        Me.Command4.Location = New System.Drawing.Point(8, 250)
+        Me.Command4.Location = New System.Drawing.Point(220, 46)
         Me.Command4.Name = "Command4"
         Me.Command4.Size = New System.Drawing.Size(100, 24)
         Me.Command4.TabIndex = 56
@@ -2148,7 +2153,7 @@ Partial Public Class MainForm
         '
         'Command5
         '
-        Me.Command5.Location = New System.Drawing.Point(114, 250)
+        Me.Command5.Location = New System.Drawing.Point(220, 20)
         Me.Command5.Name = "Command5"
         Me.Command5.Size = New System.Drawing.Size(100, 24)
         Me.Command5.TabIndex = 57
@@ -2156,14 +2161,14 @@ Partial Public Class MainForm
         '
         'comp_name
         '
-        Me.comp_name.Location = New System.Drawing.Point(220, 250)
+        Me.comp_name.Location = New System.Drawing.Point(432, 46)
         Me.comp_name.Name = "comp_name"
         Me.comp_name.Size = New System.Drawing.Size(100, 20)
         Me.comp_name.TabIndex = 58
         '
         'compn
         '
-        Me.compn.Location = New System.Drawing.Point(326, 250)
+        Me.compn.Location = New System.Drawing.Point(8, 46)
         Me.compn.Name = "compn"
         Me.compn.Size = New System.Drawing.Size(100, 20)
         Me.compn.TabIndex = 59
@@ -2171,14 +2176,14 @@ Partial Public Class MainForm
         'DataGrid
         '
         Me.DataGrid.AllowUserToAddRows = False
-        Me.DataGrid.Location = New System.Drawing.Point(8, 280)
+        Me.DataGrid.Location = New System.Drawing.Point(144, 106)
         Me.DataGrid.Name = "DataGrid"
         Me.DataGrid.Size = New System.Drawing.Size(420, 200)
         Me.DataGrid.TabIndex = 60
         '
         'dresults
         '
-        Me.dresults.Location = New System.Drawing.Point(434, 486)
+        Me.dresults.Location = New System.Drawing.Point(326, 20)
         Me.dresults.Name = "dresults"
         Me.dresults.Size = New System.Drawing.Size(100, 24)
         Me.dresults.TabIndex = 62
@@ -2186,7 +2191,7 @@ Partial Public Class MainForm
         '
         'en_okay
         '
-        Me.en_okay.Location = New System.Drawing.Point(540, 486)
+        Me.en_okay.Location = New System.Drawing.Point(538, 46)
         Me.en_okay.Name = "en_okay"
         Me.en_okay.Size = New System.Drawing.Size(100, 24)
         Me.en_okay.TabIndex = 63
@@ -2194,21 +2199,21 @@ Partial Public Class MainForm
         '
         'f_text
         '
-        Me.f_text.Location = New System.Drawing.Point(646, 486)
+        Me.f_text.Location = New System.Drawing.Point(8, 20)
         Me.f_text.Name = "f_text"
         Me.f_text.Size = New System.Drawing.Size(100, 20)
         Me.f_text.TabIndex = 64
         '
         'Form_Grid
         '
-        Me.Form_Grid.Location = New System.Drawing.Point(8, 692)
+        Me.Form_Grid.Location = New System.Drawing.Point(144, 106)
         Me.Form_Grid.Name = "Form_Grid"
         Me.Form_Grid.Size = New System.Drawing.Size(420, 200)
         Me.Form_Grid.TabIndex = 65
         '
         'fstreams
         '
-        Me.fstreams.Location = New System.Drawing.Point(434, 692)
+        Me.fstreams.Location = New System.Drawing.Point(8, 20)
         Me.fstreams.Name = "fstreams"
         Me.fstreams.Size = New System.Drawing.Size(100, 20)
         Me.fstreams.TabIndex = 66
@@ -2223,7 +2228,7 @@ Partial Public Class MainForm
         '
         'h_change
         '
-        Me.h_change.Location = New System.Drawing.Point(8, 1344)
+        Me.h_change.Location = New System.Drawing.Point(432, 46)
         Me.h_change.Name = "h_change"
         Me.h_change.Size = New System.Drawing.Size(100, 24)
         Me.h_change.TabIndex = 68
@@ -2514,14 +2519,14 @@ Partial Public Class MainForm
         'm_dgv_MB
         '
         Me.m_dgv_MB.ColumnCount = 3
-        Me.m_dgv_MB.Location = New System.Drawing.Point(8, 1530)
+        Me.m_dgv_MB.Location = New System.Drawing.Point(114, 50)
         Me.m_dgv_MB.Name = "m_dgv_MB"
         Me.m_dgv_MB.Size = New System.Drawing.Size(420, 200)
         Me.m_dgv_MB.TabIndex = 102
         '
         'massmol
         '
-        Me.massmol.Location = New System.Drawing.Point(434, 1530)
+        Me.massmol.Location = New System.Drawing.Point(536, 20)
         Me.massmol.Name = "massmol"
         Me.massmol.Size = New System.Drawing.Size(170, 20)
         Me.massmol.TabIndex = 103
@@ -2529,7 +2534,7 @@ Partial Public Class MainForm
         '
         'massv
         '
-        Me.massv.Location = New System.Drawing.Point(610, 1530)
+        Me.massv.Location = New System.Drawing.Point(360, 20)
         Me.massv.Name = "massv"
         Me.massv.Size = New System.Drawing.Size(170, 20)
         Me.massv.TabIndex = 104
@@ -2537,7 +2542,7 @@ Partial Public Class MainForm
         '
         'mmswap
         '
-        Me.mmswap.Location = New System.Drawing.Point(8, 1736)
+        Me.mmswap.Location = New System.Drawing.Point(220, 72)
         Me.mmswap.Name = "mmswap"
         Me.mmswap.Size = New System.Drawing.Size(130, 20)
         Me.mmswap.TabIndex = 105
@@ -2545,7 +2550,7 @@ Partial Public Class MainForm
         '
         'mol_clear
         '
-        Me.mol_clear.Location = New System.Drawing.Point(144, 1736)
+        Me.mol_clear.Location = New System.Drawing.Point(326, 46)
         Me.mol_clear.Name = "mol_clear"
         Me.mol_clear.Size = New System.Drawing.Size(100, 24)
         Me.mol_clear.TabIndex = 106
@@ -2553,7 +2558,7 @@ Partial Public Class MainForm
         '
         'mol_okay
         '
-        Me.mol_okay.Location = New System.Drawing.Point(250, 1736)
+        Me.mol_okay.Location = New System.Drawing.Point(114, 46)
         Me.mol_okay.Name = "mol_okay"
         Me.mol_okay.Size = New System.Drawing.Size(100, 24)
         Me.mol_okay.TabIndex = 107
@@ -2561,7 +2566,7 @@ Partial Public Class MainForm
         '
         'mol_save
         '
-        Me.mol_save.Location = New System.Drawing.Point(356, 1736)
+        Me.mol_save.Location = New System.Drawing.Point(220, 76)
         Me.mol_save.Name = "mol_save"
         Me.mol_save.Size = New System.Drawing.Size(100, 24)
         Me.mol_save.TabIndex = 108
@@ -2577,14 +2582,14 @@ Partial Public Class MainForm
         '
         'ncomp
         '
-        Me.ncomp.Location = New System.Drawing.Point(598, 1736)
+        Me.ncomp.Location = New System.Drawing.Point(538, 20)
         Me.ncomp.Name = "ncomp"
         Me.ncomp.Size = New System.Drawing.Size(100, 20)
         Me.ncomp.TabIndex = 110
         '
         'next_comp
         '
-        Me.next_comp.Location = New System.Drawing.Point(8, 1766)
+        Me.next_comp.Location = New System.Drawing.Point(220, 46)
         Me.next_comp.Name = "next_comp"
         Me.next_comp.Size = New System.Drawing.Size(100, 24)
         Me.next_comp.TabIndex = 111
@@ -2592,7 +2597,7 @@ Partial Public Class MainForm
         '
         'nstream
         '
-        Me.nstream.Location = New System.Drawing.Point(114, 1766)
+        Me.nstream.Location = New System.Drawing.Point(8, 106)
         Me.nstream.Name = "nstream"
         Me.nstream.Size = New System.Drawing.Size(130, 20)
         Me.nstream.TabIndex = 112
@@ -2600,21 +2605,21 @@ Partial Public Class MainForm
         '
         'pchange
         '
-        Me.pchange.Location = New System.Drawing.Point(250, 1766)
+        Me.pchange.Location = New System.Drawing.Point(114, 20)
         Me.pchange.Name = "pchange"
         Me.pchange.Size = New System.Drawing.Size(100, 20)
         Me.pchange.TabIndex = 113
         '
         'per_sub_2_str1
         '
-        Me.per_sub_2_str1.Location = New System.Drawing.Point(356, 1766)
+        Me.per_sub_2_str1.Location = New System.Drawing.Point(8, 50)
         Me.per_sub_2_str1.Name = "per_sub_2_str1"
         Me.per_sub_2_str1.Size = New System.Drawing.Size(100, 20)
         Me.per_sub_2_str1.TabIndex = 114
         '
         'prod_comp
         '
-        Me.prod_comp.Location = New System.Drawing.Point(462, 1766)
+        Me.prod_comp.Location = New System.Drawing.Point(326, 46)
         Me.prod_comp.Name = "prod_comp"
         Me.prod_comp.Size = New System.Drawing.Size(100, 24)
         Me.prod_comp.TabIndex = 115
@@ -2622,21 +2627,21 @@ Partial Public Class MainForm
         '
         'pstreams
         '
-        Me.pstreams.Location = New System.Drawing.Point(568, 1766)
+        Me.pstreams.Location = New System.Drawing.Point(114, 76)
         Me.pstreams.Name = "pstreams"
         Me.pstreams.Size = New System.Drawing.Size(100, 20)
         Me.pstreams.TabIndex = 116
         '
         'R_flux
         '
-        Me.R_flux.Location = New System.Drawing.Point(674, 1766)
+        Me.R_flux.Location = New System.Drawing.Point(326, 20)
         Me.R_flux.Name = "R_flux"
         Me.R_flux.Size = New System.Drawing.Size(100, 20)
         Me.R_flux.TabIndex = 117
         '
         'Rect_num
         '
-        Me.Rect_num.Location = New System.Drawing.Point(8, 1796)
+        Me.Rect_num.Location = New System.Drawing.Point(8, 50)
         Me.Rect_num.Name = "Rect_num"
         Me.Rect_num.Size = New System.Drawing.Size(130, 20)
         Me.Rect_num.TabIndex = 118
@@ -2644,21 +2649,21 @@ Partial Public Class MainForm
         '
         'rel_strip
         '
-        Me.rel_strip.Location = New System.Drawing.Point(144, 1796)
+        Me.rel_strip.Location = New System.Drawing.Point(644, 20)
         Me.rel_strip.Name = "rel_strip"
         Me.rel_strip.Size = New System.Drawing.Size(100, 20)
         Me.rel_strip.TabIndex = 119
         '
         'RelativeVolumeBox
         '
-        Me.RelativeVolumeBox.Location = New System.Drawing.Point(250, 1796)
+        Me.RelativeVolumeBox.Location = New System.Drawing.Point(538, 20)
         Me.RelativeVolumeBox.Name = "RelativeVolumeBox"
         Me.RelativeVolumeBox.Size = New System.Drawing.Size(100, 20)
         Me.RelativeVolumeBox.TabIndex = 120
         '
         'strip_num
         '
-        Me.strip_num.Location = New System.Drawing.Point(356, 1796)
+        Me.strip_num.Location = New System.Drawing.Point(144, 50)
         Me.strip_num.Name = "strip_num"
         Me.strip_num.Size = New System.Drawing.Size(130, 20)
         Me.strip_num.TabIndex = 121
@@ -2674,7 +2679,7 @@ Partial Public Class MainForm
         '
         'Temp_change
         '
-        Me.Temp_change.Location = New System.Drawing.Point(598, 1796)
+        Me.Temp_change.Location = New System.Drawing.Point(8, 76)
         Me.Temp_change.Name = "Temp_change"
         Me.Temp_change.Size = New System.Drawing.Size(100, 20)
         Me.Temp_change.TabIndex = 123
@@ -2688,7 +2693,7 @@ Partial Public Class MainForm
         '
         'Text4
         '
-        Me.Text4.Location = New System.Drawing.Point(114, 1826)
+        Me.Text4.Location = New System.Drawing.Point(220, 20)
         Me.Text4.Name = "Text4"
         Me.Text4.Size = New System.Drawing.Size(100, 20)
         Me.Text4.TabIndex = 125
@@ -2702,7 +2707,7 @@ Partial Public Class MainForm
         '
         'tops_text
         '
-        Me.tops_text.Location = New System.Drawing.Point(326, 1826)
+        Me.tops_text.Location = New System.Drawing.Point(114, 20)
         Me.tops_text.Name = "tops_text"
         Me.tops_text.Size = New System.Drawing.Size(100, 20)
         Me.tops_text.TabIndex = 127
@@ -2835,7 +2840,7 @@ Partial Public Class MainForm
         '
         'volume
         '
-        Me.volume.Location = New System.Drawing.Point(114, 1904)
+        Me.volume.Location = New System.Drawing.Point(184, 20)
         Me.volume.Name = "volume"
         Me.volume.Size = New System.Drawing.Size(170, 20)
         Me.volume.TabIndex = 146
@@ -2843,13 +2848,13 @@ Partial Public Class MainForm
         '
         'weights
         '
-        Me.weights.Location = New System.Drawing.Point(290, 1904)
+        Me.weights.Location = New System.Drawing.Point(8, 20)
         Me.weights.Name = "weights"
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._aconBox, Me._bconBox, Me._cconBox, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me._Label10_0, Me._Label10_1, Me._Label7_0, Me._Label7_1, Me._Label7_2, Me._Label7_3, Me._Label7_5, Me._Label8_0, Me._Label8_3, Me._Label8_5, Me._Label8_6, Me._Label8_7, Me._Label9_3, Me._Label9_5, Me._stream_info_0, Me._stream_info_1, Me._stream_info_2, Me._stream_info_3, Me._stream_info_4, Me._stream_info_5, Me._Text5_1, Me._Text5_2, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.amol, Me.bmol, Me.bots_text, Me.BtnApply, Me.Button01, Me.calch, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel1Text, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel2Text, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me.Channel3Text, Me.Channel4Text, Me.cmol, Me.com_name, Me.Combox_dataload, Me.Command1, Me.Command2, Me.Command4, Me.Command5, Me.comp_name, Me.compn, Me.DataGrid, Me.DataStatementLabel, Me.dresults, Me.en_okay, Me.f_text, Me.Form_Grid, Me.fstreams, Me.GroupBox01, Me.h_change, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.m_dgv_MB, Me.massmol, Me.massv, Me.mmswap, Me.mol_clear, Me.mol_okay, Me.mol_save, Me.n_num_lab, Me.ncomp, Me.next_comp, Me.nstream, Me.pchange, Me.per_sub_2_str1, Me.prod_comp, Me.pstreams, Me.R_flux, Me.Rect_num, Me.rel_strip, Me.RelativeVolumeBox, Me.strip_num, Me.tcal, Me.Temp_change, Me.Text16, Me.Text4, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.tops_text, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.volume, Me.weights, Me.Y1Caption, Me.Y2Caption, Me.Y2Value})
-        Me.Tabchemical.Controls.Add(Me.Button1)
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label10_1, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.BtnApply, Me.Button01, Me.Combox_dataload, Me.DataStatementLabel, Me.GroupBox01, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.n_num_lab, Me.tcal, Me.Text16, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.Y1Caption, Me.Y2Caption, Me.Y2Value, Me.Frame8, Me.Frame10, Me.Frame2, Me.Frame3, Me.Frame1})
+        Me.Frame3.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
         '
@@ -4349,7 +4354,7 @@ Partial Public Class MainForm
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(434, 1560)
+        Me.Button1.Location = New System.Drawing.Point(540, 50)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 24)
         Me.Button1.TabIndex = 148
@@ -5149,6 +5154,46 @@ Partial Public Class MainForm
         Me.Button6.Text = "Button6"
         Me.TabPieChart.Controls.AddRange(New System.Windows.Forms.Control() {Me.DataGridView61, Me.TxtGraphData, Me.BtnPieChart, Me.Button6})
         Me.FormulaInput.Controls.AddRange(New System.Windows.Forms.Control() {Me._Operator_0, Me._Operator_1, Me._Operator_2, Me._Operator_3, Me._Operator_5, Me._Operator_6, Me.Button20, Me.Cancel, Me.cccos, Me.ccsin, Me.cmd_inv_trig, Me.HypButton, Me.ModeButton, Me.PowerYxButton, Me.RichTxtReadout, Me.sqr, Me.TanButton, Me.sqrt})
+        '
+        'Frame8
+        '
+        Me.Frame8.Controls.AddRange(New System.Windows.Forms.Control() {Me.f_text, Me.tops_text, Me.Command5, Me.R_flux, Me.bots_text, Me.RelativeVolumeBox, Me.rel_strip, Me.Rect_num, Me.strip_num})
+        Me.Frame8.Location = New System.Drawing.Point(8, 1936)
+        Me.Frame8.Name = "Frame8"
+        Me.Frame8.Size = New System.Drawing.Size(760, 80)
+        Me.Frame8.Text = "Frame8"
+        '
+        'Frame10
+        '
+        Me.Frame10.Controls.AddRange(New System.Windows.Forms.Control() {Me.amol, Me.Channel1Text, Me.bmol, Me.Channel2Text, Me.cmol, Me.Channel3Text, Me.Channel4Text, Me.Channel1MaxText, Me.Channel1MaxWidthText, Me.Channel2MaxText, Me.Channel2MaxWidthText, Me.Channel3MaxText, Me.Channel3MaxWidthText, Me._aconBox, Me._bconBox, Me._cconBox, Me.mmswap, Me.calch, Me._Label9_5, Me._Label9_3, Me._Label7_5, Me._Label8_7, Me._Label10_0, Me._Label7_1, Me._Label8_6, Me._Label7_2, Me._Label8_5, Me._Label7_3, Me._Label8_3})
+        Me.Frame10.Location = New System.Drawing.Point(8, 2026)
+        Me.Frame10.Name = "Frame10"
+        Me.Frame10.Size = New System.Drawing.Size(760, 158)
+        Me.Frame10.Text = "Frame10"
+        '
+        'Frame2
+        '
+        Me.Frame2.Controls.AddRange(New System.Windows.Forms.Control() {Me.weights, Me.volume, Me.massv, Me.massmol, Me.compn, Me.mol_okay, Me.Command4, Me.mol_clear, Me.comp_name, Me._data_1_0, Me._data_1_1, Me._data_1_2, Me._data_1_3, Me.mol_save, Me._data_label_0, Me._data_label_1, Me._data_label_2, Me._data_label_3, Me.DataGrid})
+        Me.Frame2.Location = New System.Drawing.Point(8, 2194)
+        Me.Frame2.Name = "Frame2"
+        Me.Frame2.Size = New System.Drawing.Size(760, 316)
+        Me.Frame2.Text = "Frame2"
+        '
+        'Frame3
+        '
+        Me.Frame3.Controls.AddRange(New System.Windows.Forms.Control() {Me._stream_info_1, Me._stream_info_5, Me._stream_info_0, Me.dresults, Me._stream_info_4, Me._stream_info_2, Me._stream_info_3, Me.per_sub_2_str1, Me.m_dgv_MB})
+        Me.Frame3.Location = New System.Drawing.Point(8, 2520)
+        Me.Frame3.Name = "Frame3"
+        Me.Frame3.Size = New System.Drawing.Size(760, 260)
+        Me.Frame3.Text = "Frame3"
+        '
+        'Frame1
+        '
+        Me.Frame1.Controls.AddRange(New System.Windows.Forms.Control() {Me.fstreams, Me.pchange, Me.Text4, Me._Text5_1, Me._Text5_2, Me.ncomp, Me._Text5_5, Me._Text5_6, Me._Text5_7, Me.next_comp, Me.prod_comp, Me.h_change, Me.en_okay, Me.Command1, Me.Temp_change, Me.pstreams, Me.Command2, Me.com_name, Me._Label7_0, Me._Label8_0, Me.nstream, Me.Form_Grid})
+        Me.Frame1.Location = New System.Drawing.Point(8, 2790)
+        Me.Frame1.Name = "Frame1"
+        Me.Frame1.Size = New System.Drawing.Size(760, 316)
+        Me.Frame1.Text = "Frame1"
         Me.ImpPan.AutoScroll = True
         '
         'MainForm
