@@ -4749,21 +4749,21 @@ Partial Public Class MainForm
         '
         Me.FormulaInput.Location = New System.Drawing.Point(8, 8)
         Me.FormulaInput.Name = "FormulaInput"
-        Me.FormulaInput.Size = New System.Drawing.Size(360, 200)
+        Me.FormulaInput.Size = New System.Drawing.Size(770, 190)
         Me.FormulaInput.TabIndex = 0
         '
         'PanelGraphs
         '
-        Me.PanelGraphs.Location = New System.Drawing.Point(374, 8)
+        Me.PanelGraphs.Location = New System.Drawing.Point(8, 760)
         Me.PanelGraphs.Name = "PanelGraphs"
-        Me.PanelGraphs.Size = New System.Drawing.Size(360, 200)
+        Me.PanelGraphs.Size = New System.Drawing.Size(770, 10)
         Me.PanelGraphs.TabIndex = 1
         '
         'TabGrpControl
         '
-        Me.TabGrpControl.Location = New System.Drawing.Point(8, 214)
+        Me.TabGrpControl.Location = New System.Drawing.Point(8, 520)
         Me.TabGrpControl.Name = "TabGrpControl"
-        Me.TabGrpControl.Size = New System.Drawing.Size(740, 220)
+        Me.TabGrpControl.Size = New System.Drawing.Size(770, 230)
         Me.TabGrpControl.TabIndex = 2
         '
         'ToolBar5
@@ -4772,15 +4772,15 @@ Partial Public Class MainForm
         Me.ToolBar5.Name = "ToolBar5"
         Me.ToolBar5.Size = New System.Drawing.Size(300, 28)
         Me.ToolBar5.TabIndex = 3
-        Me.LineGraph1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FormulaInput, Me.PanelGraphs, Me.TabGrpControl, Me.ToolBar5})
+        Me.LineGraph1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FormulaInput, Me.ZedGraphControl2, Me.PanelGraphs, Me.TabGrpControl, Me.ToolBar5})
+        Me.LineGraph1.AutoScroll = True
         '
         'ZedGraphControl2
         '
-        Me.ZedGraphControl2.Location = New System.Drawing.Point(8, 8)
+        Me.ZedGraphControl2.Location = New System.Drawing.Point(0, 200)
         Me.ZedGraphControl2.Name = "ZedGraphControl2"
         Me.ZedGraphControl2.Size = New System.Drawing.Size(560, 300)
         Me.ZedGraphControl2.TabIndex = 0
-        Me.PanelGraphs.Controls.AddRange(New System.Windows.Forms.Control() {Me.ZedGraphControl2})
         '
         '_Operator_0
         '
@@ -5198,7 +5198,7 @@ Partial Public Class MainForm
         '
         'MainForm
         '
-        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.ClientSize = New System.Drawing.Size(960, 720)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TreeView1, Me.RtxtInstr, Me.tabmain})
         Me.Menu = Me.MainMenu1
         Me.Name = "MainForm"
