@@ -19,7 +19,7 @@ Public Class Issue11Tests
 
     Private Function OpenGraphs() As MainForm
         Dim f As MainForm = MainForm.DefInstance
-        Dim graphs = MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133175727))
+        Dim graphs = Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(133175727))
         ' The graph command runs before the window is first shown, so the tree selection that
         ' showing it replays is a graph-tree one.
         graphs.PerformClick()
@@ -30,38 +30,6 @@ Public Class Issue11Tests
         graphs.PerformClick()
         f.Cancel.PerformClick()
         Return f
-    End Function
-
-    Private Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
-        For Each item As MenuItem In items
-            If item.Text = caption Then Return item
-            Dim found = MenuLeaf(item.MenuItems, caption)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
-
-    ''' <summary>Runs the action while a timer closes any message box; returns their titles.</summary>
-    Private Shared Function Boxes(ByVal action As Action) As List(Of String)
-        Dim titles As New List(Of String)
-        Dim closer As New Timer()
-        closer.Interval = 100
-        AddHandler closer.Tick, Sub()
-                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                        Dim box As Form = Application.OpenForms(i)
-                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
-                                            titles.Add(box.Text)
-                                            box.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            action()
-        Finally
-            closer.Stop()
-        End Try
-        Return titles
     End Function
 
     Private Shared Function LastCurve(ByVal f As MainForm) As CurveItem
@@ -83,7 +51,7 @@ Public Class Issue11Tests
             f.RichTxtReadout.SelectionStart = 4
             f.Btn3.PerformClick()
             Assert.Equal("X^2+3", f.RichTxtReadout.Text)
-            Assert.Empty(Boxes(Sub() f.BtnPlotGraph.PerformClick()))
+            Assert.Empty(MessageBoxes.Closed(Sub() f.BtnPlotGraph.PerformClick()))
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = saved
         End Try
@@ -104,7 +72,7 @@ Public Class Issue11Tests
     Public Sub FunctionTokenAfterAnOperatorIsAccepted()
         Dim total As Double
         Dim ok As Boolean
-        Assert.Empty(Boxes(Sub() ok = Calculator.Evaluate("X+COS(X)", total, 0, Nothing, Nothing, 2)))
+        Assert.Empty(MessageBoxes.Closed(Sub() ok = Calculator.Evaluate("X+COS(X)", total, 0, Nothing, Nothing, 2)))
         Assert.True(ok)
     End Sub
 
@@ -121,7 +89,7 @@ Public Class Issue11Tests
         f.MinXAxis.Value = 0D : f.MaxXAxis.Value = 2D : f.NumStep.Value = 1D
         f.TxtGrTitle.Text = "T"
         f.CmbMarkers.SelectedIndex = 0
-        Assert.Empty(Boxes(Sub()
+        Assert.Empty(MessageBoxes.Closed(Sub()
                                f.BtnApplyGraph.PerformClick()
                                f.TabGrpControl.SelectTab(0)
                                f.BtnApplyGraph.PerformClick()
@@ -144,7 +112,7 @@ Public Class Issue11Tests
         f.treeView1.SelectedNode = f.treeView1.Nodes(1).Nodes(2)
         Dim mark = ResourceStrings.cpn(133209072)
         f.TxtGraphData.Text = "1,2," & mark & "^3,4," & mark
-        Assert.Empty(Boxes(Sub() f.Button6.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.Button6.PerformClick()))
 
         Dim pts = LastCurve(f).Points
         Assert.Equal(2, pts.Count)
@@ -158,7 +126,7 @@ Public Class Issue11Tests
         f.DataGridView61.Rows.Clear()
         f.DataGridView61.Rows.Add(30.0, Drawing.Color.Red, Drawing.Color.White, 0.0F, 0.0, "a")
         f.DataGridView61.Rows.Add(70.0, Drawing.Color.Blue, Drawing.Color.White, 0.0F, 0.1, "b")
-        Assert.Empty(Boxes(Sub() f.BtnPieChart.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.BtnPieChart.PerformClick()))
 
         Dim slices = f.ZedGraphControl2.GraphPane.CurveList.Where(Function(c) c.IsPie).Cast(Of PieItem)().ToList()
         Assert.Equal(2, slices.Count)

@@ -16,49 +16,17 @@ Public Class Issue13Tests
     Private Function Start() As MainForm
         Dim f As MainForm = MainForm.DefInstance
         If Not f.Visible Then
-            Click(Sub() f.Show())
+            MessageBoxes.Closed(Sub() f.Show())
             shownHere = True
         End If
-        Click(Sub() MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133210607)).PerformClick())
+        MessageBoxes.Closed(Sub() Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(133210607)).PerformClick())
         Assert.Same(f.Tabchemical, f.tabmain.SelectedTab)
         Return f
-    End Function
-
-    Private Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
-        For Each item As MenuItem In items
-            If item.Text = caption Then Return item
-            Dim found As MenuItem = MenuLeaf(item.MenuItems, caption)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If shownHere Then MainForm.DefInstance.Dispose()
     End Sub
-
-    Private Shared Function Click(ByVal action As Action) As Integer
-        Dim closed As Integer = 0
-        Dim closer As New System.Windows.Forms.Timer()
-        closer.Interval = 100
-        AddHandler closer.Tick, Sub()
-                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                        Dim box As Form = Application.OpenForms(i)
-                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
-                                            closed += 1
-                                            box.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            action()
-        Finally
-            closer.Stop()
-            closer.Dispose()
-        End Try
-        Return closed
-    End Function
 
     Private Shared Sub SetStreams(ByVal f As MainForm, ByVal ParamArray texts() As String)
         f._stream_info_0.Text = texts(0)
@@ -76,7 +44,7 @@ Public Class Issue13Tests
         ' A value left from an earlier run must not leak into stream 2's block.
         SplitSolver.Split3Percent = 99
         SetStreams(f, "40", "40", "60", "20", "100", marker)
-        Assert.Equal(0, Click(Sub() f.dresults.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.dresults.PerformClick()))
 
         Dim g As DataGridView = f.m_dgv_MB
         Assert.Equal(28.0, SplitSolver.Split5Percent, 6)
@@ -98,7 +66,7 @@ Public Class Issue13Tests
             f.m_dgv_MB(1, r).Value = Nothing
         Next
         SetStreams(f, "40", marker, "60", marker, "100", "30")
-        Click(Sub() f.dresults.PerformClick())
+        MessageBoxes.Closed(Sub() f.dresults.PerformClick())
         For r As Integer = 0 To f.m_dgv_MB.RowCount - 1
             Assert.Null(f.m_dgv_MB(1, r).Value)
         Next
@@ -111,7 +79,7 @@ Public Class Issue13Tests
         f.Channel1MaxText.Text = "100" : f.Channel1MaxWidthText.Text = "2" : f._aconBox.Text = "50"
         f.Channel2MaxText.Text = "60" : f.Channel2MaxWidthText.Text = "1" : f._bconBox.Text = "50"
         f.Channel3MaxText.Text = ""
-        Assert.Equal(0, Click(Sub() f.calch.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.calch.PerformClick()))
         Assert.Equal(25.0, CDbl(f._Label7_1.Text), 2)
         Assert.Equal(15.0, CDbl(f._Label7_2.Text), 2)
         Assert.Equal(15.0, CDbl(f._Label9_3.Text), 2)
@@ -121,7 +89,7 @@ Public Class Issue13Tests
         ' Reverse: only the product stream is given.
         f.Channel1MaxText.Text = ""
         f.Channel3MaxText.Text = "40" : f.Channel3MaxWidthText.Text = "4" : f._cconBox.Text = "50"
-        Assert.Equal(0, Click(Sub() f.calch.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.calch.PerformClick()))
         Assert.Equal(5.0, CDbl(f._Label9_3.Text), 2)
         Assert.Equal(20.0, CDbl(f._Label8_5.Text), 2)
     End Sub
@@ -129,7 +97,7 @@ Public Class Issue13Tests
     <Fact>
     Public Sub CompositionSheetRecordsEachComponentAndTotalsAtTheLast()
         Dim f As MainForm = Start()
-        Click(Sub() f.mol_clear.PerformClick())
+        MessageBoxes.Closed(Sub() f.mol_clear.PerformClick())
         f.compn.Text = "2"
         f.weights.Checked = True
         Dim rows() As String = {"A", "30", "60", "B", "20", "40"}
@@ -138,7 +106,7 @@ Public Class Issue13Tests
             f.comp_name.Text = rows(i)
             f._data_1_1.Text = rows(i + 1)
             f._data_1_2.Text = rows(i + 2)
-            Assert.Equal(0, Click(Sub() f.Command4.PerformClick()))
+            Assert.Empty(MessageBoxes.Closed(Sub() f.Command4.PerformClick()))
         Next
 
         Dim g As DataGridView = f.DataGrid
@@ -156,21 +124,21 @@ Public Class Issue13Tests
     <Fact>
     Public Sub StreamHeatSheetWritesEachStreamAndTheBalance()
         Dim f As MainForm = Start()
-        Click(Sub() f.Command1.PerformClick())
+        MessageBoxes.Closed(Sub() f.Command1.PerformClick())
         f.fstreams.Text = "1" : f.pstreams.Text = "1" : f.pchange.Text = "0"
-        Assert.Equal(0, Click(Sub() f.en_okay.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
 
         f.ncomp.Text = "1"
         f.com_name.Text = "feed" : f._Text5_1.Text = "2" : f._Text5_2.Text = "3" : f.Temp_change.Text = "4"
-        Click(Sub() f.next_comp.PerformClick())
+        MessageBoxes.Closed(Sub() f.next_comp.PerformClick())
         ' The closing click of the last feed stream tells the user so and hands over to prod_comp.
-        Assert.Equal(1, Click(Sub() f.next_comp.PerformClick()))
+        Assert.Equal(1, MessageBoxes.Closed(Sub() f.next_comp.PerformClick()).Count)
         Assert.True(f.prod_comp.Enabled)
 
         f.ncomp.Text = "1"
         f.com_name.Text = "product" : f._Text5_1.Text = "5" : f._Text5_2.Text = "6" : f.Temp_change.Text = "1"
-        Click(Sub() f.prod_comp.PerformClick())
-        Click(Sub() f.prod_comp.PerformClick())
+        MessageBoxes.Closed(Sub() f.prod_comp.PerformClick())
+        MessageBoxes.Closed(Sub() f.prod_comp.PerformClick())
 
         Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
         Assert.Equal("feed", g(0, 2).Value)
@@ -185,7 +153,7 @@ Public Class Issue13Tests
         Dim f As MainForm = Start()
         f.R_flux.Text = "2" : f.tops_text.Text = "0.95" : f.f_text.Text = "0.5" : f.bots_text.Text = "0.05"
         f.RelativeVolumeBox.Text = "2.5" : f.rel_strip.Text = "3"
-        Assert.Equal(0, Click(Sub() f.Command5.PerformClick()))
+        Assert.Empty(MessageBoxes.Closed(Sub() f.Command5.PerformClick()))
         Assert.Equal(4.83, CDbl(f.Rect_num.Text), 2)
         Assert.Equal(4.17, CDbl(f.strip_num.Text), 2)
     End Sub

@@ -7,15 +7,6 @@ Imports WindowsApplication4
 
 Public Class Issue14Tests
 
-    Friend Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
-        For Each item As MenuItem In items
-            If item.Text = caption Then Return item
-            Dim found = MenuLeaf(item.MenuItems, caption)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
-
     ' Clicks a menu leaf while a timer answers the modal windows it opens (the trial nag first).
     Friend Shared Sub Click(ByVal id As Integer, ByVal answer As Action(Of Form))
         Dim f = MainForm.DefInstance
@@ -27,7 +18,7 @@ Public Class Issue14Tests
                                         If top IsNot Nothing AndAlso top.Visible Then answer(top)
                                     End Sub
             closer.Start()
-            MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(id)).PerformClick()
+            Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(id)).PerformClick()
         End Using
     End Sub
 

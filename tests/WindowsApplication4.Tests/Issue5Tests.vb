@@ -58,25 +58,10 @@ Public Class Issue5Tests
     Public Sub NonNumericEntryGivesTheMessageAndResetsTheBox()
         Dim f As MainForm = StartConverter()
         f.treeView1.SelectedNode = f.treeView1.Nodes(0).Nodes(7)
-        Dim titles As New System.Collections.Generic.List(Of String)
-        Dim closer As New System.Windows.Forms.Timer()
-        closer.Interval = 100
-        AddHandler closer.Tick, Sub()
-                                    For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                                        Dim box As Form = Application.OpenForms(i)
-                                        If box.GetType().FullName.StartsWith("System.Windows.Forms.MessageBox") Then
-                                            titles.Add(box.Text)
-                                            box.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            f.txtunitinput.Text = "abc"
-            f.radioButton14.PerformClick()
-        Finally
-            closer.Stop()
-        End Try
+        Dim titles = MessageBoxes.Closed(Sub()
+                                             f.txtunitinput.Text = "abc"
+                                             f.radioButton14.PerformClick()
+                                         End Sub)
         Assert.Contains(ResourceStrings.cpn(133250040), titles)
         Assert.Equal("1", f.txtunitinput.Text)
         Assert.Equal(Format(100.0, Calculator.NumberFormat), f.label3.Text)

@@ -4,15 +4,6 @@ Imports WindowsApplication4
 
 Public Class MainWindowTests
 
-    Private Shared Function MenuLeaf(ByVal items As Menu.MenuItemCollection, ByVal caption As String) As MenuItem
-        For Each item As MenuItem In items
-            If item.Text = caption Then Return item
-            Dim found = MenuLeaf(item.MenuItems, caption)
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
-
     <Fact>
     Public Sub EachNamedTabIsFoundAndTheMenuReachesItsCase()
         Dim f = MainForm.DefInstance
@@ -29,7 +20,7 @@ Public Class MainWindowTests
         Using closer As New Timer With {.Interval = 50}
             AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList().ForEach(Sub(o) o.Close())
             closer.Start()
-            MenuLeaf(f.Menu.MenuItems, ResourceStrings.cpn(133210566)).PerformClick()
+            Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(133210566)).PerformClick()
         End Using
         Assert.Equal(1, f.tabmain.SelectedIndex)
         Assert.Equal(6, f.treeView1.Nodes.Count)

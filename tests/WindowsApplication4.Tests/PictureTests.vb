@@ -29,11 +29,7 @@ Public Class PictureTests
             b.Save(picture, Drawing.Imaging.ImageFormat.Bmp)
         End Using
 
-        For Each item As MenuItem In f.Menu.MenuItems
-            For Each leaf As MenuItem In item.MenuItems
-                If leaf.Text = ResourceStrings.cpn(133175590) Then leaf.PerformClick()
-            Next
-        Next
+        Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(133175590)).PerformClick()
         Assert.Equal(5, f.tabmain.SelectedIndex)
         closer.Start()
         f.Show()
