@@ -61,15 +61,15 @@ Partial Module Calculator
     Public ShortValue4 As Short
     Public FirstTableColumns As Short
     Public FirstTableRows As Short
-    Public RecordIndex As Short
-    Public CurrentColumnIndex As Short
-    Public ShortValue9 As Short
-    Public ShortValue10 As Short
+    Public RecordIndex As Short = 2
+    Public CurrentColumnIndex As Short = 2
+    Public ShortValue9 As Short = 1
+    Public ShortValue10 As Short = 1
     Public ShortValue11 As Short
     Public NameColumn As Short
     Public EntryCount As Short
     Public ShortValue14 As Short
-    Public ShortValue15 As Short
+    Public ShortValue15 As Short = 1
     Public ShortValue16 As Short
     Public ShortValue17 As Short
     Public ShortValue18 As Short

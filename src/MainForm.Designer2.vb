@@ -1982,6 +1982,7 @@ Partial Public Class MainForm
         '
         Me._Text5_5.Location = New System.Drawing.Point(644, 20)
         Me._Text5_5.Name = "_Text5_5"
+        Me._Text5_5.Text = "0"
         Me._Text5_5.Size = New System.Drawing.Size(100, 20)
         Me._Text5_5.TabIndex = 33
         '
@@ -1989,6 +1990,7 @@ Partial Public Class MainForm
         '
         Me._Text5_6.Location = New System.Drawing.Point(8, 46)
         Me._Text5_6.Name = "_Text5_6"
+        Me._Text5_6.Text = "0"
         Me._Text5_6.Size = New System.Drawing.Size(100, 20)
         Me._Text5_6.TabIndex = 34
         '
@@ -1996,6 +1998,7 @@ Partial Public Class MainForm
         '
         Me._Text5_7.Location = New System.Drawing.Point(114, 46)
         Me._Text5_7.Name = "_Text5_7"
+        Me._Text5_7.Text = "0"
         Me._Text5_7.Size = New System.Drawing.Size(100, 20)
         Me._Text5_7.TabIndex = 35
         '
@@ -2176,6 +2179,8 @@ Partial Public Class MainForm
         'DataGrid
         '
         Me.DataGrid.AllowUserToAddRows = False
+        Me.DataGrid.ColumnCount = 9
+        Me.DataGrid.RowCount = 1
         Me.DataGrid.Location = New System.Drawing.Point(144, 106)
         Me.DataGrid.Name = "DataGrid"
         Me.DataGrid.Size = New System.Drawing.Size(420, 200)
@@ -2215,6 +2220,7 @@ Partial Public Class MainForm
         '
         Me.fstreams.Location = New System.Drawing.Point(8, 20)
         Me.fstreams.Name = "fstreams"
+        Me.fstreams.Text = "1"
         Me.fstreams.Size = New System.Drawing.Size(100, 20)
         Me.fstreams.TabIndex = 66
         '
@@ -2236,7 +2242,7 @@ Partial Public Class MainForm
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(114, 1344)
+        Me.Label11.Location = New System.Drawing.Point(114, 246)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(130, 20)
         Me.Label11.TabIndex = 69
@@ -2244,7 +2250,7 @@ Partial Public Class MainForm
         '
         'Label112
         '
-        Me.Label112.Location = New System.Drawing.Point(250, 1344)
+        Me.Label112.Location = New System.Drawing.Point(250, 246)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(130, 20)
         Me.Label112.TabIndex = 70
@@ -2252,7 +2258,7 @@ Partial Public Class MainForm
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(386, 1344)
+        Me.Label122.Location = New System.Drawing.Point(386, 246)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(130, 20)
         Me.Label122.TabIndex = 71
@@ -2260,7 +2266,7 @@ Partial Public Class MainForm
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(522, 1344)
+        Me.Label13.Location = New System.Drawing.Point(522, 246)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(130, 20)
         Me.Label13.TabIndex = 72
@@ -2268,7 +2274,7 @@ Partial Public Class MainForm
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(658, 1344)
+        Me.Label14.Location = New System.Drawing.Point(658, 246)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(130, 20)
         Me.Label14.TabIndex = 73
@@ -2276,7 +2282,7 @@ Partial Public Class MainForm
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(8, 1374)
+        Me.Label15.Location = New System.Drawing.Point(8, 276)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(130, 20)
         Me.Label15.TabIndex = 74
@@ -2284,7 +2290,7 @@ Partial Public Class MainForm
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(144, 1374)
+        Me.Label16.Location = New System.Drawing.Point(144, 276)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(130, 20)
         Me.Label16.TabIndex = 75
@@ -2292,7 +2298,7 @@ Partial Public Class MainForm
         '
         'Label162
         '
-        Me.Label162.Location = New System.Drawing.Point(280, 1374)
+        Me.Label162.Location = New System.Drawing.Point(280, 276)
         Me.Label162.Name = "Label162"
         Me.Label162.Size = New System.Drawing.Size(130, 20)
         Me.Label162.TabIndex = 76
@@ -2300,7 +2306,7 @@ Partial Public Class MainForm
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(416, 1374)
+        Me.Label17.Location = New System.Drawing.Point(416, 276)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(130, 20)
         Me.Label17.TabIndex = 77
@@ -2308,7 +2314,7 @@ Partial Public Class MainForm
         '
         'Label172
         '
-        Me.Label172.Location = New System.Drawing.Point(552, 1374)
+        Me.Label172.Location = New System.Drawing.Point(552, 276)
         Me.Label172.Name = "Label172"
         Me.Label172.Size = New System.Drawing.Size(130, 20)
         Me.Label172.TabIndex = 78
@@ -2316,7 +2322,7 @@ Partial Public Class MainForm
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(8, 1400)
+        Me.Label18.Location = New System.Drawing.Point(8, 302)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(130, 20)
         Me.Label18.TabIndex = 79
@@ -2324,7 +2330,7 @@ Partial Public Class MainForm
         '
         'Label182
         '
-        Me.Label182.Location = New System.Drawing.Point(144, 1400)
+        Me.Label182.Location = New System.Drawing.Point(144, 302)
         Me.Label182.Name = "Label182"
         Me.Label182.Size = New System.Drawing.Size(130, 20)
         Me.Label182.TabIndex = 80
@@ -2332,7 +2338,7 @@ Partial Public Class MainForm
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(280, 1400)
+        Me.Label19.Location = New System.Drawing.Point(280, 302)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(130, 20)
         Me.Label19.TabIndex = 81
@@ -2340,7 +2346,7 @@ Partial Public Class MainForm
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(416, 1400)
+        Me.Label20.Location = New System.Drawing.Point(416, 302)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(130, 20)
         Me.Label20.TabIndex = 82
@@ -2348,7 +2354,7 @@ Partial Public Class MainForm
         '
         'Label212
         '
-        Me.Label212.Location = New System.Drawing.Point(552, 1400)
+        Me.Label212.Location = New System.Drawing.Point(552, 302)
         Me.Label212.Name = "Label212"
         Me.Label212.Size = New System.Drawing.Size(130, 20)
         Me.Label212.TabIndex = 83
@@ -2356,7 +2362,7 @@ Partial Public Class MainForm
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(8, 1426)
+        Me.Label22.Location = New System.Drawing.Point(8, 328)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(130, 20)
         Me.Label22.TabIndex = 84
@@ -2364,7 +2370,7 @@ Partial Public Class MainForm
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(144, 1426)
+        Me.Label23.Location = New System.Drawing.Point(144, 328)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(130, 20)
         Me.Label23.TabIndex = 85
@@ -2372,7 +2378,7 @@ Partial Public Class MainForm
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(280, 1426)
+        Me.Label24.Location = New System.Drawing.Point(280, 328)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(130, 20)
         Me.Label24.TabIndex = 86
@@ -2380,7 +2386,7 @@ Partial Public Class MainForm
         '
         'Label242
         '
-        Me.Label242.Location = New System.Drawing.Point(416, 1426)
+        Me.Label242.Location = New System.Drawing.Point(416, 328)
         Me.Label242.Name = "Label242"
         Me.Label242.Size = New System.Drawing.Size(130, 20)
         Me.Label242.TabIndex = 87
@@ -2388,7 +2394,7 @@ Partial Public Class MainForm
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(552, 1426)
+        Me.Label25.Location = New System.Drawing.Point(552, 328)
         Me.Label25.Name = "Label25"
         Me.Label25.Size = New System.Drawing.Size(130, 20)
         Me.Label25.TabIndex = 88
@@ -2396,7 +2402,7 @@ Partial Public Class MainForm
         '
         'Label252
         '
-        Me.Label252.Location = New System.Drawing.Point(8, 1452)
+        Me.Label252.Location = New System.Drawing.Point(8, 354)
         Me.Label252.Name = "Label252"
         Me.Label252.Size = New System.Drawing.Size(130, 20)
         Me.Label252.TabIndex = 89
@@ -2404,7 +2410,7 @@ Partial Public Class MainForm
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(144, 1452)
+        Me.Label26.Location = New System.Drawing.Point(144, 354)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(130, 20)
         Me.Label26.TabIndex = 90
@@ -2412,7 +2418,7 @@ Partial Public Class MainForm
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(280, 1452)
+        Me.Label29.Location = New System.Drawing.Point(280, 354)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(130, 20)
         Me.Label29.TabIndex = 91
@@ -2420,7 +2426,7 @@ Partial Public Class MainForm
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(416, 1452)
+        Me.Label30.Location = New System.Drawing.Point(416, 354)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(130, 20)
         Me.Label30.TabIndex = 92
@@ -2428,7 +2434,7 @@ Partial Public Class MainForm
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(552, 1452)
+        Me.Label31.Location = New System.Drawing.Point(552, 354)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(130, 20)
         Me.Label31.TabIndex = 93
@@ -2436,7 +2442,7 @@ Partial Public Class MainForm
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(8, 1478)
+        Me.Label32.Location = New System.Drawing.Point(8, 380)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(130, 20)
         Me.Label32.TabIndex = 94
@@ -2444,7 +2450,7 @@ Partial Public Class MainForm
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(144, 1478)
+        Me.Label33.Location = New System.Drawing.Point(144, 380)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(130, 20)
         Me.Label33.TabIndex = 95
@@ -2452,7 +2458,7 @@ Partial Public Class MainForm
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(280, 1478)
+        Me.Label34.Location = New System.Drawing.Point(280, 380)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(130, 20)
         Me.Label34.TabIndex = 96
@@ -2460,7 +2466,7 @@ Partial Public Class MainForm
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(416, 1478)
+        Me.Label35.Location = New System.Drawing.Point(416, 380)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(130, 20)
         Me.Label35.TabIndex = 97
@@ -2468,7 +2474,7 @@ Partial Public Class MainForm
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(552, 1478)
+        Me.Label36.Location = New System.Drawing.Point(552, 380)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(130, 20)
         Me.Label36.TabIndex = 98
@@ -2476,7 +2482,7 @@ Partial Public Class MainForm
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(8, 1504)
+        Me.Label37.Location = New System.Drawing.Point(8, 406)
         Me.Label37.Name = "Label37"
         Me.Label37.Size = New System.Drawing.Size(130, 20)
         Me.Label37.TabIndex = 99
@@ -2484,7 +2490,7 @@ Partial Public Class MainForm
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(144, 1504)
+        Me.Label7.Location = New System.Drawing.Point(144, 406)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(130, 20)
         Me.Label7.TabIndex = 100
@@ -2492,7 +2498,7 @@ Partial Public Class MainForm
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(280, 1504)
+        Me.Label9.Location = New System.Drawing.Point(280, 406)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(130, 20)
         Me.Label9.TabIndex = 101
@@ -2501,7 +2507,7 @@ Partial Public Class MainForm
         'LabelHeading23
         '
         Me.LabelHeading23 = New System.Windows.Forms.Label()
-        Me.LabelHeading23.Location = New System.Drawing.Point(416, 1504)
+        Me.LabelHeading23.Location = New System.Drawing.Point(416, 406)
         Me.LabelHeading23.Name = "LabelHeading23"
         Me.LabelHeading23.Size = New System.Drawing.Size(130, 20)
         Me.LabelHeading23.TabIndex = 101
@@ -2510,7 +2516,7 @@ Partial Public Class MainForm
         'LabelHeading26
         '
         Me.LabelHeading26 = New System.Windows.Forms.Label()
-        Me.LabelHeading26.Location = New System.Drawing.Point(552, 1504)
+        Me.LabelHeading26.Location = New System.Drawing.Point(552, 406)
         Me.LabelHeading26.Name = "LabelHeading26"
         Me.LabelHeading26.Size = New System.Drawing.Size(130, 20)
         Me.LabelHeading26.TabIndex = 101
@@ -2584,6 +2590,7 @@ Partial Public Class MainForm
         '
         Me.ncomp.Location = New System.Drawing.Point(538, 20)
         Me.ncomp.Name = "ncomp"
+        Me.ncomp.Text = "0"
         Me.ncomp.Size = New System.Drawing.Size(100, 20)
         Me.ncomp.TabIndex = 110
         '
@@ -2601,12 +2608,13 @@ Partial Public Class MainForm
         Me.nstream.Name = "nstream"
         Me.nstream.Size = New System.Drawing.Size(130, 20)
         Me.nstream.TabIndex = 112
-        Me.nstream.Text = "nstream"
+        Me.nstream.Text = "1"
         '
         'pchange
         '
         Me.pchange.Location = New System.Drawing.Point(114, 20)
         Me.pchange.Name = "pchange"
+        Me.pchange.Text = "1"
         Me.pchange.Size = New System.Drawing.Size(100, 20)
         Me.pchange.TabIndex = 113
         '
@@ -2629,6 +2637,7 @@ Partial Public Class MainForm
         '
         Me.pstreams.Location = New System.Drawing.Point(114, 76)
         Me.pstreams.Name = "pstreams"
+        Me.pstreams.Text = "1"
         Me.pstreams.Size = New System.Drawing.Size(100, 20)
         Me.pstreams.TabIndex = 116
         '
@@ -2681,6 +2690,7 @@ Partial Public Class MainForm
         '
         Me.Temp_change.Location = New System.Drawing.Point(8, 76)
         Me.Temp_change.Name = "Temp_change"
+        Me.Temp_change.Text = "1"
         Me.Temp_change.Size = New System.Drawing.Size(100, 20)
         Me.Temp_change.TabIndex = 123
         '
@@ -2695,6 +2705,7 @@ Partial Public Class MainForm
         '
         Me.Text4.Location = New System.Drawing.Point(220, 20)
         Me.Text4.Name = "Text4"
+        Me.Text4.Text = "0"
         Me.Text4.Size = New System.Drawing.Size(100, 20)
         Me.Text4.TabIndex = 125
         '
@@ -2853,7 +2864,7 @@ Partial Public Class MainForm
         Me.weights.Size = New System.Drawing.Size(170, 20)
         Me.weights.TabIndex = 147
         Me.weights.Text = "weights"
-        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label10_1, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.BtnApply, Me.Button01, Me.Combox_dataload, Me.DataStatementLabel, Me.GroupBox01, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.n_num_lab, Me.tcal, Me.Text16, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.Y1Caption, Me.Y2Caption, Me.Y2Value, Me.Frame8, Me.Frame10, Me.Frame2, Me.Frame3, Me.Frame1})
+        Me.Tabchemical.Controls.AddRange(New System.Windows.Forms.Control() {Me._Label10_1, Me.Label1, Me.ActionButton03, Me.ActionButton04, Me.ActionButton05, Me.ActionButton06, Me.ActionButton07, Me.ActionButton08, Me.ActionButton09, Me.BtnApply, Me.Button01, Me.Combox_dataload, Me.DataStatementLabel, Me.GroupBox01, Me.InputBox11, Me.InputBox12, Me.Label022, Me.Label032, Me.Label042, Me.Label05, Me.Label07, Me.Label08, Me.Label10, Me.Label11, Me.Label112, Me.Label12, Me.Label122, Me.Label13, Me.Label14, Me.Label15, Me.Label16, Me.Label162, Me.Label17, Me.Label172, Me.Label18, Me.Label182, Me.Label19, Me.Label20, Me.Label212, Me.Label22, Me.Label23, Me.Label24, Me.Label242, Me.Label25, Me.Label252, Me.Label26, Me.Label27, Me.Label28, Me.Label29, Me.Label292, Me.Label30, Me.Label31, Me.Label312, Me.Label32, Me.Label322, Me.Label33, Me.Label34, Me.Label35, Me.Label352, Me.Label36, Me.Label362, Me.Label37, Me.Label372, Me.Label7, Me.Label9, Me.LbInstru1, Me.LbPedCap, Me.n_num_lab, Me.tcal, Me.Text16, Me.TextBox01, Me.TextBox02, Me.TextBox03, Me.txt_a1, Me.txt_a2, Me.txt_a3, Me.txt_a4, Me.txt_a5, Me.txt_a6, Me.txt_f1, Me.txt_f2, Me.txt_f3, Me.txt_f4, Me.txt_f5, Me.txt_f6, Me.txt_x1, Me.txt_x2, Me.txt_x3, Me.txt_x4, Me.txt_x5, Me.txt_x6, Me.Y1Caption, Me.Y2Caption, Me.Y2Value, Me.Frame8, Me.Frame10, Me.Frame2, Me.Frame3, Me.Frame1})
         Me.Frame3.Controls.Add(Me.Button1)
         '
         'Tabdatafiles
@@ -3447,7 +3458,7 @@ Partial Public Class MainForm
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(8, 214)
+        Me.Label1.Location = New System.Drawing.Point(296, 222)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(130, 20)
         Me.Label1.TabIndex = 3
@@ -3523,7 +3534,7 @@ Partial Public Class MainForm
         Me.TxtUnitInput.Name = "TxtUnitInput"
         Me.TxtUnitInput.Size = New System.Drawing.Size(100, 20)
         Me.TxtUnitInput.TabIndex = 12
-        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.checkBox1, Me.ComboBoxUnits, Me.Label1, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
+        Me.PanelUnits.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.checkBox1, Me.ComboBoxUnits, Me.label2, Me.label3, Me.Label4, Me.Label5, Me.Label6, Me.LabelEleven, Me.LabTimeTemp, Me.labunitresult, Me.TxtUnitInput})
         '
         'RadioButton1
         '
@@ -3920,7 +3931,7 @@ Partial Public Class MainForm
         '
         'LabEqus5
         '
-        Me.LabEqus5.Location = New System.Drawing.Point(8, 344)
+        Me.LabEqus5.Location = New System.Drawing.Point(8, 366)
         Me.LabEqus5.Name = "LabEqus5"
         Me.LabEqus5.Size = New System.Drawing.Size(130, 20)
         Me.LabEqus5.TabIndex = 29
@@ -3928,7 +3939,7 @@ Partial Public Class MainForm
         '
         'LabEqus6
         '
-        Me.LabEqus6.Location = New System.Drawing.Point(144, 344)
+        Me.LabEqus6.Location = New System.Drawing.Point(144, 366)
         Me.LabEqus6.Name = "LabEqus6"
         Me.LabEqus6.Size = New System.Drawing.Size(130, 20)
         Me.LabEqus6.TabIndex = 30
@@ -3936,7 +3947,7 @@ Partial Public Class MainForm
         '
         'LabEqus7
         '
-        Me.LabEqus7.Location = New System.Drawing.Point(280, 344)
+        Me.LabEqus7.Location = New System.Drawing.Point(280, 366)
         Me.LabEqus7.Name = "LabEqus7"
         Me.LabEqus7.Size = New System.Drawing.Size(130, 20)
         Me.LabEqus7.TabIndex = 31
@@ -3944,7 +3955,7 @@ Partial Public Class MainForm
         '
         'LabEqus8
         '
-        Me.LabEqus8.Location = New System.Drawing.Point(416, 344)
+        Me.LabEqus8.Location = New System.Drawing.Point(416, 366)
         Me.LabEqus8.Name = "LabEqus8"
         Me.LabEqus8.Size = New System.Drawing.Size(130, 20)
         Me.LabEqus8.TabIndex = 32
@@ -3952,7 +3963,7 @@ Partial Public Class MainForm
         '
         'LabEqus9
         '
-        Me.LabEqus9.Location = New System.Drawing.Point(552, 344)
+        Me.LabEqus9.Location = New System.Drawing.Point(552, 366)
         Me.LabEqus9.Name = "LabEqus9"
         Me.LabEqus9.Size = New System.Drawing.Size(130, 20)
         Me.LabEqus9.TabIndex = 33
@@ -3960,14 +3971,14 @@ Partial Public Class MainForm
         '
         'Picture1
         '
-        Me.Picture1.Location = New System.Drawing.Point(8, 370)
+        Me.Picture1.Location = New System.Drawing.Point(8, 414)
         Me.Picture1.Name = "Picture1"
         Me.Picture1.Size = New System.Drawing.Size(220, 160)
         Me.Picture1.TabIndex = 34
         '
         'PreviewPicture
         '
-        Me.PreviewPicture.Location = New System.Drawing.Point(234, 370)
+        Me.PreviewPicture.Location = New System.Drawing.Point(234, 414)
         Me.PreviewPicture.Name = "PreviewPicture"
         Me.PreviewPicture.Size = New System.Drawing.Size(220, 160)
         Me.PreviewPicture.TabIndex = 35
@@ -4163,70 +4174,70 @@ Partial Public Class MainForm
         '
         'TextBoxEqu1
         '
-        Me.TextBoxEqu1.Location = New System.Drawing.Point(432, 614)
+        Me.TextBoxEqu1.Location = New System.Drawing.Point(8, 340)
         Me.TextBoxEqu1.Name = "TextBoxEqu1"
         Me.TextBoxEqu1.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu1.TabIndex = 63
         '
         'TextBoxEqu10
         '
-        Me.TextBoxEqu10.Location = New System.Drawing.Point(538, 614)
+        Me.TextBoxEqu10.Location = New System.Drawing.Point(144, 340)
         Me.TextBoxEqu10.Name = "TextBoxEqu10"
         Me.TextBoxEqu10.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu10.TabIndex = 64
         '
         'TextBoxEqu2
         '
-        Me.TextBoxEqu2.Location = New System.Drawing.Point(644, 614)
+        Me.TextBoxEqu2.Location = New System.Drawing.Point(280, 340)
         Me.TextBoxEqu2.Name = "TextBoxEqu2"
         Me.TextBoxEqu2.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu2.TabIndex = 65
         '
         'TextBoxEqu3
         '
-        Me.TextBoxEqu3.Location = New System.Drawing.Point(8, 640)
+        Me.TextBoxEqu3.Location = New System.Drawing.Point(416, 340)
         Me.TextBoxEqu3.Name = "TextBoxEqu3"
         Me.TextBoxEqu3.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu3.TabIndex = 66
         '
         'TextBoxEqu4
         '
-        Me.TextBoxEqu4.Location = New System.Drawing.Point(114, 640)
+        Me.TextBoxEqu4.Location = New System.Drawing.Point(552, 340)
         Me.TextBoxEqu4.Name = "TextBoxEqu4"
         Me.TextBoxEqu4.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu4.TabIndex = 67
         '
         'TextBoxEqu5
         '
-        Me.TextBoxEqu5.Location = New System.Drawing.Point(220, 640)
+        Me.TextBoxEqu5.Location = New System.Drawing.Point(8, 388)
         Me.TextBoxEqu5.Name = "TextBoxEqu5"
         Me.TextBoxEqu5.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu5.TabIndex = 68
         '
         'TextBoxEqu6
         '
-        Me.TextBoxEqu6.Location = New System.Drawing.Point(326, 640)
+        Me.TextBoxEqu6.Location = New System.Drawing.Point(144, 388)
         Me.TextBoxEqu6.Name = "TextBoxEqu6"
         Me.TextBoxEqu6.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu6.TabIndex = 69
         '
         'TextBoxEqu7
         '
-        Me.TextBoxEqu7.Location = New System.Drawing.Point(432, 640)
+        Me.TextBoxEqu7.Location = New System.Drawing.Point(280, 388)
         Me.TextBoxEqu7.Name = "TextBoxEqu7"
         Me.TextBoxEqu7.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu7.TabIndex = 70
         '
         'TextBoxEqu8
         '
-        Me.TextBoxEqu8.Location = New System.Drawing.Point(538, 640)
+        Me.TextBoxEqu8.Location = New System.Drawing.Point(416, 388)
         Me.TextBoxEqu8.Name = "TextBoxEqu8"
         Me.TextBoxEqu8.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu8.TabIndex = 71
         '
         'TextBoxEqu9
         '
-        Me.TextBoxEqu9.Location = New System.Drawing.Point(644, 640)
+        Me.TextBoxEqu9.Location = New System.Drawing.Point(552, 388)
         Me.TextBoxEqu9.Name = "TextBoxEqu9"
         Me.TextBoxEqu9.Size = New System.Drawing.Size(100, 20)
         Me.TextBoxEqu9.TabIndex = 72
@@ -4754,9 +4765,9 @@ Partial Public Class MainForm
         '
         'PanelGraphs
         '
-        Me.PanelGraphs.Location = New System.Drawing.Point(8, 760)
+        Me.PanelGraphs.Location = New System.Drawing.Point(0, 0)
         Me.PanelGraphs.Name = "PanelGraphs"
-        Me.PanelGraphs.Size = New System.Drawing.Size(770, 10)
+        Me.PanelGraphs.Size = New System.Drawing.Size(930, 516)
         Me.PanelGraphs.TabIndex = 1
         '
         'TabGrpControl
@@ -4772,7 +4783,8 @@ Partial Public Class MainForm
         Me.ToolBar5.Name = "ToolBar5"
         Me.ToolBar5.Size = New System.Drawing.Size(300, 28)
         Me.ToolBar5.TabIndex = 3
-        Me.LineGraph1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FormulaInput, Me.ZedGraphControl2, Me.PanelGraphs, Me.TabGrpControl, Me.ToolBar5})
+        Me.LineGraph1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FormulaInput, Me.PanelGraphs, Me.TabGrpControl, Me.ToolBar5})
+        Me.PanelGraphs.Controls.Add(Me.ZedGraphControl2)
         Me.LineGraph1.AutoScroll = True
         '
         'ZedGraphControl2

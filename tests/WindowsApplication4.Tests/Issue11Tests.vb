@@ -62,6 +62,9 @@ Public Class Issue11Tests
             Assert.Equal(pts(i).X * pts(i).X + 3, pts(i).Y, 9)
         Next
         Assert.Equal(3.0, pts(10).Y, 9)
+        ' The graph lies in the panel that the plot refreshes, so the curve shows at once.
+        Assert.Same(f.PanelGraphs, f.ZedGraphControl2.Parent)
+        Assert.True(f.PanelGraphs.ClientRectangle.Contains(f.ZedGraphControl2.Bounds))
 
         f.Cancel.PerformClick()
         Assert.Equal(0, f.ZedGraphControl2.GraphPane.CurveList.Count)

@@ -96,9 +96,12 @@ Public Class Issue13Tests
 
     <Fact>
     Public Sub CompositionSheetRecordsEachComponentAndTotalsAtTheLast()
+        ' A fresh window, whose OK button is not yet locked by an earlier count.
+        MainForm.DefInstance.Dispose()
         Dim f As MainForm = Start()
-        MessageBoxes.Closed(Sub() f.mol_clear.PerformClick())
         f.compn.Text = "2"
+        ' The natural order: the count's OK lays the grid out before a mode is picked.
+        Assert.Empty(MessageBoxes.Closed(Sub() f.mol_okay.PerformClick()))
         f.weights.Checked = True
         Dim rows() As String = {"A", "30", "60", "B", "20", "40"}
         For i As Integer = 0 To 3 Step 3
@@ -146,6 +149,20 @@ Public Class Issue13Tests
         Assert.Equal("product", g(0, 5).Value)
         Assert.Equal(30.0, CDbl(g(2, 5).Value), 6)
         Assert.Equal(Format(6.0, Calculator.NumberFormat), g(1, 13).Value)
+    End Sub
+
+    <Fact>
+    Public Sub StreamHeatSheetTakesItsFirstEntryOnAFreshWindow()
+        ' No reset first: the boxes start with the counts and totals that the reset restores.
+        MainForm.DefInstance.Dispose()
+        Dim f As MainForm = Start()
+        Assert.Empty(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
+        f.ncomp.Text = "1"
+        f.com_name.Text = "feed" : f._Text5_1.Text = "2" : f._Text5_2.Text = "3" : f.Temp_change.Text = "4"
+        Assert.Empty(MessageBoxes.Closed(Sub() f.next_comp.PerformClick()))
+        Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
+        Assert.Equal("feed", g(0, Calculator.RecordIndex - 1).Value)
+        Assert.Equal(24.0, CDbl(g(1, Calculator.RecordIndex - 1).Value), 6)
     End Sub
 
     <Fact>

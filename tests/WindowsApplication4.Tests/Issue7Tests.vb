@@ -71,6 +71,11 @@ Public Class Issue7Tests
         Assert.Equal(ResourceStrings.cpn(captionId), MainForm.DefInstance.GetLabel102().Text)
         Assert.Equal(answer, r(0))
         Assert.Equal(ResourceStrings.cpn(captionId), r(1))
+        ' Every box the labeler shows lies inside the equations panel, where it can be typed in.
+        Dim panel As Panel = MainForm.DefInstance.panel_equations
+        For Each box As TextBox In panel.Controls.OfType(Of TextBox)().Where(Function(b) b.Visible)
+            Assert.True(panel.ClientRectangle.Contains(box.Bounds), box.Name)
+        Next
     End Sub
 
     <Fact>
