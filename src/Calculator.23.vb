@@ -323,15 +323,13 @@ L0:
     ''' </summary>
     Public Sub WriteSummaryRows()
         Dim summaryWritten As Boolean
-        Dim fTotal, streamIndex, pTotal, columnIndex, rowIndex As Integer
+        Dim fTotal, pTotal As Double
+        Dim streamIndex, columnIndex, rowIndex As Integer
         With WindowsApplication4.MainForm.DefInstance
             rowIndex = ShortValue9 + 3
             .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307059)
             For streamIndex = 1 To CInt(CDbl(.fstreams.Text))
-                ' fTotal is an Integer and CInt rounds after each addition. Two entries of 1.4
-                ' give CInt(1.4) = 1, then CInt(2.4) = 2, so the total row can differ from the sum
-                ' of the values shown.
-                fTotal = CInt(FStreamValues(1, streamIndex) + fTotal)
+                fTotal = FStreamValues(1, streamIndex) + fTotal
                 .__n4a3cff3f3ede2ec546e84a9d().Item(streamIndex, rowIndex).Value = Format(FStreamValues(1, streamIndex), NumberFormat)
             Next
             rowIndex = ShortValue9 + 4
@@ -340,9 +338,8 @@ L0:
             rowIndex = ShortValue9 + 5
             .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307086)
             For streamIndex = 1 To CInt(.pstreams.Text)
-                ' pTotal is rounded the same way, and its values go in the P columns starting
-                ' after the F columns.
-                pTotal = CInt(PStreamValues(1, streamIndex) + pTotal)
+                ' pTotal's values go in the P columns starting after the F columns.
+                pTotal = PStreamValues(1, streamIndex) + pTotal
                 columnIndex = CInt(.fstreams.Text) + streamIndex
                 .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, rowIndex).Value = Format(PStreamValues(1, streamIndex), NumberFormat)
             Next

@@ -11,7 +11,7 @@ Partial Public Class MainForm
     Private Sub CalculateResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles calch.Click
 
         Dim ff As Double
-        Dim ll As Boolean
+        Dim ll As Boolean = mmswap.Checked
         ' Any runtime error, such as a box whose text cannot be converted to a number, jumps to
         ' L0. Normal completion also ends at L0, so ApplicationHelper.wj() runs on every path
         ' except the early Exit Sub returns.
@@ -73,9 +73,8 @@ Partial Public Class MainForm
                 Dim lf As Double
                 lf = Format(_Label7_1.Text - df, Calculator.NumberFormat)
                 _Label7_3.Text = Format(lf, Calculator.NumberFormat)
-                ' Stream 2's entry is its available amount minus xf, which gives 30 − 50 = −20
-                ' with the example numbers.
-                _Label8_3.Text = Format(_Label8_6.Text - xf, Calculator.NumberFormat)
+                ' Stream 2 limits, so none of it is left.
+                _Label8_3.Text = 0
             ElseIf pf >= 0 And nf < 0 Then
                 _Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * _Label7_1.Text, Calculator.NumberFormat)
                 Dim kf As Double
@@ -101,11 +100,11 @@ Partial Public Class MainForm
             End If
         ElseIf Channel1MaxText.Text = ("") Or Channel2MaxText.Text = ("") And Not Channel3MaxText.Text = ("") Then
             ' Takes stream 3's per-width amount, then derives streams 2 and 1 from it as that
-            ' amount × (own mol × cmol) divided by the stream's concentration fraction. Example:
+            ' amount × (own mol / cmol) divided by the stream's concentration fraction. Example:
             ' 40 / 4 × 0.5 = 5, and with bmol 2, cmol 1 and bcon 50, stream 2 = 5 × 2 / 0.5 = 20.
             _Label9_3.Text = Format(Channel3MaxText.Text / (1 * Channel3MaxWidthText.Text) * (_cconBox.Text / 100), Calculator.NumberFormat)
-            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text * 1 * cmol.Text) / (_bconBox.Text / 100), Calculator.NumberFormat)
-            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text * 1 * cmol.Text) / (_aconBox.Text / 100), Calculator.NumberFormat)
+            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text / (1 * cmol.Text)) / (_bconBox.Text / 100), Calculator.NumberFormat)
+            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text / (1 * cmol.Text)) / (_aconBox.Text / 100), Calculator.NumberFormat)
         End If
         '-----------------------------------------------------------------------
         If ll = True Then

@@ -77,21 +77,34 @@ Public Class Issue13Tests
         Dim f As MainForm = Start()
         f.amol.Text = "1" : f.bmol.Text = "2" : f.cmol.Text = "1"
         f.Channel1MaxText.Text = "100" : f.Channel1MaxWidthText.Text = "2" : f._aconBox.Text = "50"
-        f.Channel2MaxText.Text = "60" : f.Channel2MaxWidthText.Text = "1" : f._bconBox.Text = "50"
-        f.Channel3MaxText.Text = ""
+        f.Channel2MaxText.Text = "120" : f.Channel2MaxWidthText.Text = "4" : f._bconBox.Text = "100"
+        f.Channel3MaxText.Text = "" : f.Channel3MaxWidthText.Text = "2"
+        f.mmswap.Checked = False
         Assert.Empty(MessageBoxes.Closed(Sub() f.calch.PerformClick()))
         Assert.Equal(25.0, CDbl(f._Label7_1.Text), 2)
         Assert.Equal(15.0, CDbl(f._Label7_2.Text), 2)
         Assert.Equal(15.0, CDbl(f._Label9_3.Text), 2)
         Assert.Equal(10.0, CDbl(f._Label7_3.Text), 2)
-        Assert.Equal(-20.0, CDbl(f._Label8_3.Text), 2)
+        ' B limits, so none of it is left.
+        Assert.Equal(0.0, CDbl(f._Label8_3.Text), 2)
 
-        ' Reverse: only the product stream is given.
-        f.Channel1MaxText.Text = ""
+        ' The ticked swap box scales the per-width results back by the widths, then unticks.
+        f.mmswap.Checked = True
+        Assert.Empty(MessageBoxes.Closed(Sub() f.calch.PerformClick()))
+        Assert.Equal(50.0, CDbl(f._Label7_1.Text), 2)
+        Assert.Equal(120.0, CDbl(f._Label8_6.Text), 2)
+        Assert.Equal(20.0, CDbl(f._Label7_3.Text), 2)
+        Assert.Equal(30.0, CDbl(f._Label9_3.Text), 2)
+        Assert.False(f.mmswap.Checked)
+
+        ' Reverse: only the product stream is given; A and B are C·amol/cmol and C·bmol/cmol.
+        f.cmol.Text = "2"
+        f.Channel1MaxText.Text = "" : f._aconBox.Text = "50" : f._bconBox.Text = "50"
         f.Channel3MaxText.Text = "40" : f.Channel3MaxWidthText.Text = "4" : f._cconBox.Text = "50"
         Assert.Empty(MessageBoxes.Closed(Sub() f.calch.PerformClick()))
         Assert.Equal(5.0, CDbl(f._Label9_3.Text), 2)
-        Assert.Equal(20.0, CDbl(f._Label8_5.Text), 2)
+        Assert.Equal(5.0, CDbl(f._Label7_2.Text), 2)
+        Assert.Equal(10.0, CDbl(f._Label8_5.Text), 2)
     End Sub
 
     <Fact>
@@ -131,24 +144,32 @@ Public Class Issue13Tests
         f.fstreams.Text = "1" : f.pstreams.Text = "1" : f.pchange.Text = "0"
         Assert.Empty(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
 
-        f.ncomp.Text = "1"
-        f.com_name.Text = "feed" : f._Text5_1.Text = "2" : f._Text5_2.Text = "3" : f.Temp_change.Text = "4"
-        MessageBoxes.Closed(Sub() f.next_comp.PerformClick())
+        ' Two components a side, whose products carry decimals into the totals.
+        EnterComponents(f, f.next_comp, "feed", "2.5", "1.2", "3", "feed2", "1.5", "0.9", "3")
         ' The closing click of the last feed stream tells the user so and hands over to prod_comp.
         Assert.Equal(1, MessageBoxes.Closed(Sub() f.next_comp.PerformClick()).Count)
         Assert.True(f.prod_comp.Enabled)
 
-        f.ncomp.Text = "1"
-        f.com_name.Text = "product" : f._Text5_1.Text = "5" : f._Text5_2.Text = "6" : f.Temp_change.Text = "1"
-        MessageBoxes.Closed(Sub() f.prod_comp.PerformClick())
+        EnterComponents(f, f.prod_comp, "product", "4", "1.1", "2.5", "product2", "0.35", "2", "3")
         MessageBoxes.Closed(Sub() f.prod_comp.PerformClick())
 
         Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
         Assert.Equal("feed", g(0, 2).Value)
-        Assert.Equal(24.0, CDbl(g(1, 2).Value), 6)
-        Assert.Equal("product", g(0, 5).Value)
-        Assert.Equal(30.0, CDbl(g(2, 5).Value), 6)
-        Assert.Equal(Format(6.0, Calculator.NumberFormat), g(1, 13).Value)
+        Assert.Equal(9.0, CDbl(g(1, 2).Value), 6)
+        Assert.Equal("product2", g(0, 7).Value)
+        Assert.Equal(2.1, CDbl(g(2, 7).Value), 6)
+        Assert.Equal(13.05, CDbl(g(1, 11).Value), 6)
+        Assert.Equal(13.1, CDbl(g(1, 13).Value), 6)
+        Assert.Equal(0.05, CDbl(g(1, 15).Value), 6)
+    End Sub
+
+    ' Types each component's name and three factors into the stream sheet and clicks its button.
+    Private Shared Sub EnterComponents(ByVal f As MainForm, ByVal button As Button, ByVal ParamArray texts() As String)
+        f.ncomp.Text = CStr(texts.Length \ 4)
+        For i As Integer = 0 To texts.Length - 1 Step 4
+            f.com_name.Text = texts(i) : f._Text5_1.Text = texts(i + 1) : f._Text5_2.Text = texts(i + 2) : f.Temp_change.Text = texts(i + 3)
+            Assert.Empty(MessageBoxes.Closed(Sub() button.PerformClick()))
+        Next
     End Sub
 
     <Fact>
