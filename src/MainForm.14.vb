@@ -220,7 +220,7 @@ Partial Public Class MainForm
     ''' Exactly one of Label5 and Label6 ever receives the text of label eleven, and the other is
     ''' cleared. Checked puts the text in Label5; unchecked puts it in Label6.
     ''' </summary>
-    Private Sub UpdateLabelsFromCheckBox(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLabelsFromCheckBox(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBox1.CheckedChanged
         If checkBox1.Checked Then
             Label5.Text = GetLabelEleven().Text
             Label6.Text = String.Empty

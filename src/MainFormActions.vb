@@ -25,12 +25,12 @@ Module MainFormActions
     Public Sub LoadCsvIntoGrid(ByVal filename1 As String)
         Dim filename As String = String.Empty
         Dim data1 As String = String.Empty
-        ' Both readers are constructed before the Try, so a path that cannot be opened throws to
-        ' the caller instead of reaching the message box below.
-        Dim shr1 As StreamReader = New StreamReader(filename1)
-        ' Opens a second reader on the same file, starting again at the beginning, for the data
+        ' Both readers are made inside the Try, so a path that cannot be opened reaches the
+        ' message box below.
+        Dim shr1 As StreamReader = Nothing
+        ' A second reader on the same file, starting again at the beginning, serves the data
         ' pass after shr1 has been consumed and closed.
-        Dim shr As New StreamReader(filename1)
+        Dim shr As StreamReader = Nothing
 
         Dim str1 As String
         Dim st1() As String
@@ -43,6 +43,8 @@ Module MainFormActions
         'Open a csv file and will show every line of its data
         'Open the file to read from.
         Try
+            shr1 = New StreamReader(filename1)
+            shr = New StreamReader(filename1)
             With MainForm.DefInstance
                 ' On an empty file nothing is read and the grid keeps whatever shape it already
                 ' had.
@@ -98,11 +100,11 @@ Module MainFormActions
                 shr.Close()
             End With
         Catch ex As Exception
-            ' Reports the error as a critical message box without rethrowing, then closes both
-            ' readers. Closing a reader that is already closed has no further effect.
+            ' Reports the error as a critical message box without rethrowing, then closes the
+            ' readers that were made. Closing a reader that is already closed has no further effect.
             MsgBox("Error see: " + ex.Message, vbCritical)
-            shr1.Close()
-            shr.Close()
+            If shr1 IsNot Nothing Then shr1.Close()
+            If shr IsNot Nothing Then shr.Close()
         End Try
 
         '========================================================

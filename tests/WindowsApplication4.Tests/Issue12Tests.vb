@@ -6,11 +6,7 @@ Public Class Issue12Tests
     ' the test host Application.StartupPath is the host's folder, so the CSV files the build puts
     ' next to the program are copied there first.
     Private Function ClickLeaf(ByVal root As Integer, ByVal leaf As Integer) As MainForm
-        Dim target As String = IO.Path.Combine(Application.StartupPath, "file")
-        IO.Directory.CreateDirectory(target)
-        For Each src As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "file"))
-            IO.File.Copy(src, IO.Path.Combine(target, IO.Path.GetFileName(src)), True)
-        Next
+        CopyFiles()
         Dim f As MainForm = MainForm.DefInstance
         Calculator.LabelText1 = UCase(ResourceStrings.cpn(133210242))
         MainFormActions.PopulateTree()
@@ -19,6 +15,26 @@ Public Class Issue12Tests
         f.treeView1.SelectedNode = f.treeView1.Nodes(root).Nodes(leaf)
         Return f
     End Function
+
+    Private Shared Sub CopyFiles()
+        Dim target As String = IO.Path.Combine(Application.StartupPath, "file")
+        IO.Directory.CreateDirectory(target)
+        For Each src As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "file"))
+            IO.File.Copy(src, IO.Path.Combine(target, IO.Path.GetFileName(src)), True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MenuCommandReportsTheMissingFileAndKeepsTheTabForTheShippedLeaves()
+        CopyFiles()
+        Dim f As MainForm = MainForm.DefInstance
+        f.treeView1.Handle.ToInt64()
+        ' The first leaf's file name is a hidden text: the loader's own message reports it.
+        Assert.NotEmpty(MessageBoxes.Closed(Sub() Menus.Leaf(f.Menu.MenuItems, ResourceStrings.cpn(133210242)).PerformClick()))
+        f.treeView1.SelectedNode = f.treeView1.Nodes(1).Nodes(22)
+        Assert.Equal("x", f.GetGridView().Columns(0).HeaderText)
+        Assert.Equal("2.5", f.GetGridView().Item(1, 0).Value)
+    End Sub
 
     <Fact>
     Public Sub DatasetLeafLoadsItsCsvFileIntoTheGrid()

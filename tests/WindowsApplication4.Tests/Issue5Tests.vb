@@ -32,9 +32,15 @@ Public Class Issue5Tests
         Assert.Equal(Format(200.0, Calculator.NumberFormat), f.label3.Text)
         Assert.Equal(CStr(100), f.Label4.Text)
 
+        ' Ticking the direction box moves the unit text from Label6 to Label5 at once, and back.
         f.checkBox1.Checked = True
+        Assert.Equal(f.GetLabelEleven().Text, f.Label5.Text)
+        Assert.Equal(String.Empty, f.Label6.Text)
         f.radioButton14.PerformClick()
         Assert.Equal(Format(0.02, Calculator.NumberFormat), f.label3.Text)
+        f.checkBox1.Checked = False
+        Assert.Equal(String.Empty, f.Label5.Text)
+        Assert.Equal(f.GetLabelEleven().Text, f.Label6.Text)
     End Sub
 
     <Fact>
