@@ -10,7 +10,9 @@ Public Class Issue14Tests
     ' Clicks a menu leaf while a timer answers the modal windows it opens (the trial nag first).
     Friend Shared Sub Click(ByVal id As Integer, ByVal answer As Action(Of Form))
         Dim f = MainForm.DefInstance
-        f.Show()
+        ' Showing the window replays the tree selection an earlier test left, whose message boxes
+        ' are closed here.
+        MessageBoxes.Closed(Sub() f.Show())
         Using closer As New System.Windows.Forms.Timer With {.Interval = 50}
             ' Only the newest modal window is answered, once it shows.
             AddHandler closer.Tick, Sub()
