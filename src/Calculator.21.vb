@@ -255,7 +255,7 @@ Partial Module Calculator
                         ' in both the vertical sum and the horizontal sum. Equal x3 and x2 give a
                         ' zero denominator.
                         Case ResourceStrings.cpn(133305088)
-                            aux = (-x3 * f1 + (x5 - x1) * f3 * sin_a3) / -(x3 - x2)
+                            aux = (-x3 * f1 + (x3 - x1) * f3 * sin_a3) / -(x3 - x2)
                             _lastResult = aux
                             SecondResult = -f1 + f3 * sin_a3 + aux * sin_a4
                             _calcValue14 = -aux * cos_a4 - f3 * cos_a3 + f2
@@ -273,7 +273,7 @@ Partial Module Calculator
                         ' zero gives Infinity or NaN. The vertical sum then gives the f1 slot from
                         ' aux.
                         Case ResourceStrings.cpn(133204593)
-                            aux = (-f4 * x2 * sin_a4 - x1 * f3 * sin_a3) / x3
+                            aux = -(-f4 * x2 * sin_a4 - x1 * f3 * sin_a3) / x3
                             _lastResult = aux
                             SecondResult = -aux + f3 * sin_a3 + f4 * sin_a4
                             ResultLabel = ResourceStrings.cpn(133305590)
