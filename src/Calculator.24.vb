@@ -84,9 +84,9 @@ Partial Module Calculator
             rx.Item(k, n).Value = SumColumnFive
             k = 6
             n = i
-            ' Column 6 divides column 4 by the mass total RunningTotal, whereas column 5 divides
-            ' by GrandAmount.
-            rx.Item(k, n).Value = ItemAmount / RunningTotal ' доли по молям
+            ' Column 6 divides column 4 by GrandAmount, as column 5 does, but without the
+            ' factor 100.
+            rx.Item(k, n).Value = ItemAmount / GrandAmount ' доли по молям
             SumColumnSix = SumColumnSix + rx.Item(k, n).Value
             ' сумма долей т.е. чтобы проверить должна быть 1
 

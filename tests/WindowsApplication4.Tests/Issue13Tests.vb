@@ -138,6 +138,24 @@ Public Class Issue13Tests
     End Sub
 
     <Fact>
+    Public Sub CompositionSheetByVolumeGivesMoleFractionsOfTheColumnFourTotal()
+        MainForm.DefInstance.Dispose()
+        Dim f As MainForm = Start()
+        f.compn.Text = "2"
+        Assert.Empty(MessageBoxes.Closed(Sub() f.mol_okay.PerformClick()))
+        f.volume.Checked = True
+        Dim rows() As String = {"A", "2", "50", "3", "B", "4", "50", "1"}
+        For i As Integer = 0 To 4 Step 4
+            f._data_1_0.Text = "100"
+            f.comp_name.Text = rows(i) : f._data_1_1.Text = rows(i + 1) : f._data_1_2.Text = rows(i + 2) : f._data_1_3.Text = rows(i + 3)
+            Assert.Empty(MessageBoxes.Closed(Sub() f.Command4.PerformClick()))
+        Next
+        ' Column 6 is column 4 over its own total: 3 of 4 and 1 of 4.
+        Assert.Equal(0.75, CDbl(f.DataGrid(6, 1).Value), 6)
+        Assert.Equal(0.25, CDbl(f.DataGrid(6, 2).Value), 6)
+    End Sub
+
+    <Fact>
     Public Sub StreamHeatSheetWritesEachStreamAndTheBalance()
         Dim f As MainForm = Start()
         MessageBoxes.Closed(Sub() f.Command1.PerformClick())
