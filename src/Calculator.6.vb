@@ -130,8 +130,12 @@ Partial Module Calculator
 	''' is disposed.
 	''' </summary>
 	Public Sub SetPictureImages(ByVal fileName As String)
+		Dim oldPreview As System.Drawing.Image = WindowsApplication4.MainForm.DefInstance.GetPreviewPicture().Image
 		WindowsApplication4.MainForm.DefInstance.GetPreviewPicture().Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & ResourceStrings.cpn(133249634) & _currentStatus)
+		If oldPreview IsNot Nothing Then oldPreview.Dispose()
+		Dim oldPicture As System.Drawing.Image = WindowsApplication4.MainForm.DefInstance.GetPictureBox().Image
 		WindowsApplication4.MainForm.DefInstance.GetPictureBox().Image = System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & ResourceStrings.cpn(133249634) & _currentStatus)
+		If oldPicture IsNot Nothing Then oldPicture.Dispose()
 		
 	End Sub
 	
