@@ -20,17 +20,17 @@ Partial Public Class MainForm
         ' refresh. When two Cases carry the same label, Select Case takes the first one.
         Select Case radioButton5.Text
             Case "lbm"
-                ' Worked example: typing 3 with the label "lbm" passes factor 16.01, so the shown
-                ' result is 3 × 16.01 = 48.03.
-                Calculator.ShowConversion(txtunitinput.Text, 16.01)
+                ' Worked example: typing 3 with the label "lbm" passes factor 0.45359237, so the shown
+                ' result is 3 × 0.45359237 = 1.36077711.
+                Calculator.ShowConversion(txtunitinput.Text, 0.45359237)
             Case "kgf"
                 Calculator.ShowConversion(txtunitinput.Text, 9.8067)
             Case "gm"
-                Calculator.ShowConversion(txtunitinput.Text, 1000)
+                Calculator.ShowConversion(txtunitinput.Text, 0.001)
             Case "ft"
                 Calculator.ShowConversion(txtunitinput.Text, 0.3048)
             Case "cm"
-                Calculator.ShowConversion(txtunitinput.Text, 0.0001)
+                Calculator.ShowConversion(txtunitinput.Text, 0.01)
             Case "micron"
                 Calculator.ShowConversion(txtunitinput.Text, 0.000001)
             Case "ft-lbf"
@@ -217,10 +217,10 @@ Partial Public Class MainForm
 			
         
 			Case "kgf"
-                Calculator.ShowConversion(txtunitinput.Text, 1000)
+                Calculator.ShowConversion(txtunitinput.Text, 9.8067)
             Case "dyn"
-                ' Worked example: 0.5 with "dyn" gives 0.5 × 1000000 = 500,000.
-                Calculator.ShowConversion(txtunitinput.Text, 1000000)
+                ' Worked example: 0.5 with "dyn" gives 0.5 × 0.00001 = 0.000005.
+                Calculator.ShowConversion(txtunitinput.Text, 0.00001)
             Case "tonf"
                 Calculator.ShowConversion(txtunitinput.Text, 0.13824999999999999)
             Case "in-f"
@@ -274,12 +274,12 @@ Partial Public Class MainForm
 			Case "poundal/sqrf"
                 Calculator.ShowConversion(txtunitinput.Text, 99.778999999999996)
             Case "bar"
-                Calculator.ShowConversion(txtunitinput.Text, 3600000)
+                Calculator.ShowConversion(txtunitinput.Text, 100000)
             Case "gm-f/cm2"
                 Calculator.ShowConversion(txtunitinput.Text, 4.4481999999999999)
             Case "kg/m2"
-                ' Worked example: 0.5 with "kg/m2" gives 0.5 × 1000 = 500.
-                Calculator.ShowConversion(txtunitinput.Text, 1000)
+                ' Worked example: 0.5 with "kg/m2" gives 0.5 × 9.8067 = 4.90335.
+                Calculator.ShowConversion(txtunitinput.Text, 9.8067)
             Case "kg/cm2"
                 Calculator.ShowConversion(txtunitinput.Text, 1016)
             Case "kg/mm2"
@@ -317,10 +317,10 @@ Partial Public Class MainForm
             Case "lbm/gallon"
                 Calculator.ShowConversion(txtunitinput.Text, 105510000)
             Case "tonne/m3"
-                ' Worked example: 0.002 with "tonne/m3" gives 0.002 × 1000000 = 2000.
-                Calculator.ShowConversion(txtunitinput.Text, 1000000)
+                ' Worked example: 0.002 with "tonne/m3" gives 0.002 × 1000 = 2.
+                Calculator.ShowConversion(txtunitinput.Text, 1000)
             Case "gm/cm3"
-                Calculator.ShowConversion(txtunitinput.Text, 1609.3000000000002)
+                Calculator.ShowConversion(txtunitinput.Text, 1000)
             Case "lbm/in3"
                 Calculator.ShowConversion(txtunitinput.Text, 907.14)
             Case "lbm/ft2-in"
@@ -361,7 +361,7 @@ Partial Public Class MainForm
                 ' becomes 5.
                 Calculator.ShowConversion(txtunitinput.Text, 0.000001)
             Case "slug/ft3"
-                Calculator.ShowConversion(txtunitinput.Text, 0.83612999999999997)
+                Calculator.ShowConversion(txtunitinput.Text, 515.379)
             Case "ft3/s-1"
                 Calculator.ShowConversion(txtunitinput.Text, 0.028319999999999999)
             Case "US-gal/min"
