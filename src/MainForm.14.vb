@@ -281,6 +281,7 @@ Partial Public Class MainForm
         Dim canvas As Graphics
     drawPen = New Pen(Color.Red, 3)
     canvas = e.Graphics
+    drawPen.Dispose()
     End Sub
     ''' <summary>
     ''' Shows a message box for each page the print engine requests. HasMorePages stays at its
@@ -304,15 +305,15 @@ Partial Public Class MainForm
         ' must be positive.
         If Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
         next_comp.Enabled = True
-        ' Unlike the two stream counts, pchange is converted with CDbl and is not checked by the
-        ' guard. Its value becomes the countdown that UpdateTimerTick decrements.
-        Calculator.ShortValue14 = CShort(CDbl(pchange.Text))
+        ' Unlike the two stream counts, pchange is not checked by the guard, so text without a
+        ' leading number gives 0. Its value becomes the countdown that UpdateTimerTick decrements.
+        Calculator.ShortValue14 = CShort(Val(pchange.Text))
         ' ReDim without Preserve discards any earlier values and zero-fills. Each array gets
         ' bounds 0 to 1 by 0 to n, so fstreams "3" gives 2 by 4 elements. CInt rounds to even, so
         ' "2.5" gives 2.
-        ReDim Calculator.FStreamValues(1, CInt(CDbl(fstreams.Text)))
-        ReDim Calculator.PStreamValues(1, CInt(CDbl(pstreams.Text)))
-        ReDim Calculator._transformMatrix3(1, CInt(CDbl(pchange.Text)))
+        ReDim Calculator.FStreamValues(1, CInt(Val(fstreams.Text)))
+        ReDim Calculator.PStreamValues(1, CInt(Val(pstreams.Text)))
+        ReDim Calculator._transformMatrix3(1, CInt(Val(pchange.Text)))
         n_num_lab.Enabled = True
         Label4.Enabled = True
         _Label10_1.Enabled = True
