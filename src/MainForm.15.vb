@@ -611,7 +611,7 @@ Partial Public Class MainForm
     ''' one.
     ''' </summary>
     Private Sub PickCellColorOnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView61.CellClick
-        If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
+        If (e.ColumnIndex = 1 Or e.ColumnIndex = 2) AndAlso e.RowIndex >= 0 Then
             If DefInstance.GetColourDialog().ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Fore and back colours get the same value, so any text in the cell is drawn in
                 ' its own background colour and only the fill shows.
