@@ -342,16 +342,16 @@ careful:
     End Sub
 
     ''' <summary>
-    ''' Opens component entry only when both stream counts are positive; pchange is not checked. Its
+    ''' Opens component entry only when both stream counts are positive numbers and pchange is a number. Its
     ''' text becomes Calculator.ShortValue14, the number of phase changes still to enter, which
     ''' AccumulateWeightedSum counts down.
     ''' </summary>
     Private Sub EnableComponentInputs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles en_okay.Click
 
         ' Val reads only a leading number, while the array bounds below convert the whole text.
-        ' Text such as "3x" passes this test but fails at the ReDim, and this handler has no error
-        ' trap.
-        If Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
+        ' IsNumeric therefore requires the whole text of the counts and of pchange to be a number,
+        ' so text such as "3x" is refused here rather than failing at the ReDim.
+        If IsNumeric(pstreams.Text) And IsNumeric(fstreams.Text) And IsNumeric(pchange.Text) And Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
 
             next_comp.Enabled = True
             Calculator.ShortValue14 = pchange.Text

@@ -159,7 +159,13 @@ Public Class Issue13Tests
     Public Sub StreamHeatSheetWritesEachStreamAndTheBalance()
         Dim f As MainForm = Start()
         MessageBoxes.Closed(Sub() f.Command1.PerformClick())
-        f.fstreams.Text = "1" : f.pstreams.Text = "1" : f.pchange.Text = "0"
+        ' A count with trailing letters, or an empty phase-change count, gets the message and no entry.
+        f.fstreams.Text = "1x" : f.pstreams.Text = "1" : f.pchange.Text = "0"
+        Assert.Single(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
+        f.fstreams.Text = "1" : f.pchange.Text = ""
+        Assert.Single(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
+        Assert.False(f.next_comp.Enabled)
+        f.pchange.Text = "0"
         Assert.Empty(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
 
         ' Two components a side, whose products carry decimals into the totals.
