@@ -110,11 +110,11 @@ Partial Public Class MainForm
                 SplitSolver.ReferenceFactorP = (_stream_info_3.Text / 100) - (_stream_info_1.Text / 100)
 
 
-                ' When N equals O, the else branch would divide a zero difference, so N is taken
-                ' as the result instead.
+                ' When N equals O, percentages 5 and 1 match, so no amount 2 is needed and it
+                ' is taken as zero.
                 If SplitSolver.ReferenceFactorN = SplitSolver.ReferenceFactorO Then
-                    SplitSolver.Split2Percent = SplitSolver.ReferenceFactorN
-                Else : SplitSolver.Split2Percent = ((Math.Abs(SplitSolver.ReferenceFactorN - SplitSolver.ReferenceFactorO)) / SplitSolver.ReferenceFactorP)
+                    SplitSolver.Split2Percent = 0
+                Else : SplitSolver.Split2Percent = Math.Abs((SplitSolver.ReferenceFactorN - SplitSolver.ReferenceFactorO) / SplitSolver.ReferenceFactorP)
                 End If
                 SplitSolver.Split6Percent = Math.Abs(_stream_info_4.Text - SplitSolver.Split2Percent)
 
@@ -138,7 +138,7 @@ Partial Public Class MainForm
                 SplitSolver.ReferenceFactorO = (_stream_info_2.Text * _stream_info_1.Text)
                 SplitSolver.ReferenceFactorP = Math.Abs(_stream_info_5.Text - _stream_info_1.Text)
 
-                ' Same equal-products rule as the case above: equal N and O take N directly.
+                ' Equal-products rule: equal N and O take N directly.
                 If SplitSolver.ReferenceFactorN = SplitSolver.ReferenceFactorO Then
                     SplitSolver.Split4Percent = SplitSolver.ReferenceFactorN
                 Else : SplitSolver.Split4Percent = ((Math.Abs(SplitSolver.ReferenceFactorN - SplitSolver.ReferenceFactorO)) / SplitSolver.ReferenceFactorP)
@@ -166,7 +166,7 @@ Partial Public Class MainForm
                 SplitSolver.ReferenceFactorP = Math.Abs(_stream_info_3.Text - _stream_info_5.Text)
 
                 If SplitSolver.ReferenceFactorN = SplitSolver.ReferenceFactorO Then
-                    SplitSolver.Split2Percent = SplitSolver.ReferenceFactorN
+                    SplitSolver.Split2Percent = 0
                 Else : SplitSolver.Split2Percent = ((Math.Abs(SplitSolver.ReferenceFactorN - SplitSolver.ReferenceFactorO)) / SplitSolver.ReferenceFactorP)
                 End If
                 SplitSolver.Split4Percent = CDbl(_stream_info_0.Text) + SplitSolver.Split2Percent
