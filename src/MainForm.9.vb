@@ -16,7 +16,7 @@ Partial Public Class MainForm
     ''' text, and the chosen routine receives the node's text and indices.
     ''' </summary>
     Private Sub TreeViewNodeSelected(ByVal e As Object, ByVal [as] As System.Windows.Forms.TreeViewEventArgs) Handles treeView1.AfterSelect
-		Dim tmpsz As String 
+		Static tmpsz As String 
         ' Calculator.LabelText1 must not be Nothing here, since ToUpper is called on it. Only the
         ' first three cases wrap their CPN values in UCase. The later cases compare the uppercased
         ' label with the CPN result unchanged, so they match only when that result is already all
@@ -160,8 +160,8 @@ Partial Public Class MainForm
             ' Only child nodes reach the image actions below. Each entry calls ApplyImageAction
             ' with a mode number and a CPN value as its second argument.
             Case CPN(133175590)
-                tmpsz = CPN(133184044)
                 If Not IsNothing([as].Node.Parent) Then
+                    tmpsz = CPN(133184044)
                     ' Most entries use mode 1 and differ only in the second argument; modes 2 to 8
                     ' each appear once.
                     Select Case [as].Node.Text.ToUpper
@@ -375,6 +375,7 @@ Partial Public Class MainForm
                         ' the root stays selected.
                         MsgBox(CPN(133217549), MsgBoxStyle.Information)
                     End If
+                    tmpsz = CPN(133184044)
                 End If
 
 

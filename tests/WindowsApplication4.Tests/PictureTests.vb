@@ -2,8 +2,7 @@ Imports WindowsApplication4
 
 Public Class PictureTests
 
-    ' Answers the open-bitmap dialog with the test's picture, and closes the information box
-    ' that follows each zoom, rotate or flip.
+    ' Answers the open-bitmap dialog with the test's picture, and closes any other modal window.
     Private WithEvents closer As New Timer With {.Interval = 100}
     Private picture As String
 
@@ -36,9 +35,12 @@ Public Class PictureTests
         f.treeView1.SelectedNode = f.treeView1.Nodes(2).Nodes(0)
         Assert.Equal(400, f.Pb1.Image.Width)
         f.GetDlgfile().Dispose()
-        ' Zooming in keeps the centre: the box moves up and left by 2.5 % of its size.
+        closer.Stop()
+        ' Zooming in keeps the centre: the box moves up and left by 2.5 % of its size. Going back
+        ' to the root afterwards does not raise the root's information box.
         Dim top = f.Pb1.Top, height = f.Pb1.Height
-        f.treeView1.SelectedNode = f.treeView1.Nodes(2).Nodes(1)
+        Assert.Empty(MessageBoxes.Closed(Sub() f.treeView1.SelectedNode = f.treeView1.Nodes(2).Nodes(1)))
+        closer.Start()
         Assert.Equal(CInt(top - height * 0.025), f.Pb1.Top)
         Assert.NotEqual(top, f.Pb1.Top)
         f.treeView1.SelectedNode = f.treeView1.Nodes(2).Nodes(3)
