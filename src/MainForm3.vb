@@ -86,12 +86,13 @@ Friend NotInheritable Class MainForm3
         ' A missing file leaves the box empty.
         ioStreamName = System.Windows.Forms.Application.StartupPath & "\DISCLAIMER.txt"
         If (IO.File.Exists(ioStreamName)) Then
-            Dim ioStream As New System.IO.StreamReader(ioStreamName)
+            Using ioStream As New System.IO.StreamReader(ioStreamName)
             ' ReadLine drops line breaks, so the file's lines are joined with no separator, and
             ' each append raises DisclaimerTextBox.TextChanged.
             While (ioStream.Peek() > 0)
                 Me.DisclaimerTextBox.Text &= (ioStream.ReadLine)
             End While
+            End Using
         End If
     End Sub
 End Class
