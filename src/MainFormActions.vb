@@ -97,6 +97,7 @@ Module MainFormActions
                         j = j + 1
                     End While
                 End If
+                shr1.Close()
                 shr.Close()
             End With
         Catch ex As Exception
