@@ -103,9 +103,9 @@ Module SplitSolver
 
                 ' If neither root was accepted, SolvedRoot still holds its value from before the
                 ' call (0 at start, or an earlier root), and that normally matches neither new
-                ' root. This comparison therefore detects the no-acceptable-root case without a
-                ' separate flag.
-                If SolvedRoot <> firstRoot And SolvedRoot <> secondRoot Then
+                ' root. This comparison, together with the same 0-to-1 window, therefore detects
+                ' the no-acceptable-root case without a separate flag.
+                If SolvedRoot <= 0 Or SolvedRoot >= 1 Or (SolvedRoot <> firstRoot And SolvedRoot <> secondRoot) Then
                     MsgBox(My.Resources._msgbox_text_0107 & UnitLabel, MsgBoxStyle.Exclamation, My.Resources._msgbox_text_0106)
                     Exit Sub
                 End If
@@ -170,7 +170,7 @@ Module SplitSolver
 
                 ' As in the first branch, this relies on SolvedRoot keeping its earlier value when
                 ' no new root was accepted.
-                If SolvedRoot <> firstRoot And SolvedRoot <> secondRoot Then
+                If SolvedRoot <= 0 Or SolvedRoot >= 1 Or (SolvedRoot <> firstRoot And SolvedRoot <> secondRoot) Then
                     MsgBox(My.Resources._msgbox_text_0107 & UnitLabel, MsgBoxStyle.Exclamation, My.Resources._msgbox_text_0106)
                     Exit Sub
                 End If
