@@ -81,10 +81,13 @@ Friend NotInheritable Class UnitSettingsForm
         'get the settings...
         Dim rk As RegistryKey = Nothing
         Dim curval As String = String.Empty
+        Dim unitIndex As Integer
         Try
 
 
-            cmbunitset.SelectedIndex = CInt(Calculator._footerText)
+            If Integer.TryParse(CStr(Calculator._footerText), unitIndex) Then
+                cmbunitset.SelectedIndex = unitIndex
+            End If
             rk = Registry.LocalMachine.OpenSubKey(Calculator.ItemText7, True)
 
             ' A missing value reads as "0", which leaves the checkbox cleared.

@@ -58,8 +58,8 @@ Public Class Issue14Tests
         Dim domain = AppDomain.CreateDomain("settings", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory})
         Try
             Dim run = CType(domain.CreateInstanceAndUnwrap(GetType(SettingsRun).Assembly.FullName, GetType(SettingsRun).FullName), SettingsRun)
-            ' The nag, then Load's error box: CInt of the stand-in's text of id 133180182 fails.
-            Assert.Equal(New String() {"message", "message", "UnitSettingsForm", "¬¬¬¬¯", "¬¬¬¬¯", "closed"}, run.Run())
+            ' The nag only: Load skips a unit index that is not a whole number.
+            Assert.Equal(New String() {"message", "UnitSettingsForm", "¬¬¬¬¯", "¬¬¬¬¯", "closed"}, run.Run())
         Finally
             AppDomain.Unload(domain)
             Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Nothing)
