@@ -263,33 +263,33 @@ L0:
             ' Column 0 holds names, so the width is fstreams + pstreams + 1. Example: 2 F streams
             ' and 3 P streams give 6 columns.
             columnIndex = CInt(.fstreams.Text) + CInt(.pstreams.Text) + 1
-            .__n4a3cff3f3ede2ec546e84a9d().ColumnCount = columnIndex
-            .__n4a3cff3f3ede2ec546e84a9d().RowCount = 1000 + RecordIndex
+            .GetForm_Grid().ColumnCount = columnIndex
+            .GetForm_Grid().RowCount = 1000 + RecordIndex
             FirstTableColumns = CShort(CInt(.fstreams.Text) + CInt(.pstreams.Text) + 1)
             If HeadersWritten = 0 Then
                 For CalcMode = 1 To CShort(CInt(.fstreams.Text))
                     ' F headers go in columns 1 through fstreams, each the resource prefix plus
                     ' the stream number, and each column is widened by 50.
-                    .__n4a3cff3f3ede2ec546e84a9d().Item(CalcMode, 0).Value = ResourceStrings.cpn(133307034) & CStr(CalcMode)
-                    .__n4a3cff3f3ede2ec546e84a9d().Columns(CalcMode).Width = .__n4a3cff3f3ede2ec546e84a9d().Columns(CalcMode).Width + 50
+                    .GetForm_Grid().Item(CalcMode, 0).Value = ResourceStrings.cpn(133307034) & CStr(CalcMode)
+                    .GetForm_Grid().Columns(CalcMode).Width = .GetForm_Grid().Columns(CalcMode).Width + 50
                 Next
                 For streamIndex = 1 To CInt(.pstreams.Text)
                     ' P headers follow the F columns. With fstreams = 2, P stream 1 lands in
                     ' column 3.
                     columnIndex = CInt(.fstreams.Text) + streamIndex
-                    .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, 0).Value = ResourceStrings.cpn(133307017) & CStr(streamIndex)
-                    .__n4a3cff3f3ede2ec546e84a9d().Columns(columnIndex).Width = .__n4a3cff3f3ede2ec546e84a9d().Columns(columnIndex).Width + 50
+                    .GetForm_Grid().Item(columnIndex, 0).Value = ResourceStrings.cpn(133307017) & CStr(streamIndex)
+                    .GetForm_Grid().Columns(columnIndex).Width = .GetForm_Grid().Columns(columnIndex).Width + 50
                 Next
                 HeadersWritten = 1
             End If
             rowIndex = RecordIndex - 1
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = .com_name.Text
+            .GetForm_Grid().Item(0, rowIndex).Value = .com_name.Text
             NameColumn = CShort(RecordIndex - 1)
             columnIndex = CInt(.nstream.Text)
-            .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, rowIndex).Value = CDbl(._Text5_1.Text) * CDbl(._Text5_2.Text) * CDbl(.Temp_change.Text)
+            .GetForm_Grid().Item(columnIndex, rowIndex).Value = CDbl(._Text5_1.Text) * CDbl(._Text5_2.Text) * CDbl(.Temp_change.Text)
             ' Subtracting the negated cell value adds the new product to the running total.
             ' Example: a total of 10 plus 2 × 3 × 4 = 24 gives 34.
-            ._Text5_5.Text = CStr(CDbl(._Text5_5.Text) - CDbl(-.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, rowIndex).Value))
+            ._Text5_5.Text = CStr(CDbl(._Text5_5.Text) - CDbl(-.GetForm_Grid().Item(columnIndex, rowIndex).Value))
             ' nstream is parsed with CDbl and then CInt, which rounds to the nearest even integer
             ' at .5, so "2.5" becomes 2.
             FStreamValues(1, CInt(CDbl(.nstream.Text))) = CDbl(._Text5_5.Text)
@@ -306,11 +306,11 @@ L0:
     Public Sub AppendPStreamColumn()
         Dim columnIndex As Integer
         With WindowsApplication4.MainForm.DefInstance
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, CurrentColumnIndex).Value = .com_name.Text
+            .GetForm_Grid().Item(0, CurrentColumnIndex).Value = .com_name.Text
             columnIndex = CInt(.fstreams.Text) + CInt(.nstream.Text)
-            .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CurrentColumnIndex).Value = CDbl(._Text5_1.Text) * CDbl(._Text5_2.Text) * CDbl(.Temp_change.Text)
+            .GetForm_Grid().Item(columnIndex, CurrentColumnIndex).Value = CDbl(._Text5_1.Text) * CDbl(._Text5_2.Text) * CDbl(.Temp_change.Text)
             ' Same add-by-double-negation as the F-stream total, applied to _Text5_6.
-            ._Text5_6.Text = CStr(CDbl(._Text5_6.Text) - CDbl(-.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CurrentColumnIndex).Value))
+            ._Text5_6.Text = CStr(CDbl(._Text5_6.Text) - CDbl(-.GetForm_Grid().Item(columnIndex, CurrentColumnIndex).Value))
             PStreamValues(1, CInt(CDbl(.nstream.Text))) = CDbl(._Text5_6.Text)
             EntryCount = CShort(EntryCount + 1)
         End With
@@ -327,32 +327,32 @@ L0:
         Dim streamIndex, columnIndex, rowIndex As Integer
         With WindowsApplication4.MainForm.DefInstance
             rowIndex = ShortValue9 + 3
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307059)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307059)
             For streamIndex = 1 To CInt(CDbl(.fstreams.Text))
                 fTotal = FStreamValues(1, streamIndex) + fTotal
-                .__n4a3cff3f3ede2ec546e84a9d().Item(streamIndex, rowIndex).Value = Format(FStreamValues(1, streamIndex), NumberFormat)
+                .GetForm_Grid().Item(streamIndex, rowIndex).Value = Format(FStreamValues(1, streamIndex), NumberFormat)
             Next
             rowIndex = ShortValue9 + 4
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307041)
-            .__n4a3cff3f3ede2ec546e84a9d().Item(1, rowIndex).Value = Format(fTotal, NumberFormat)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307041)
+            .GetForm_Grid().Item(1, rowIndex).Value = Format(fTotal, NumberFormat)
             rowIndex = ShortValue9 + 5
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307086)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307086)
             For streamIndex = 1 To CInt(.pstreams.Text)
                 ' pTotal's values go in the P columns starting after the F columns.
                 pTotal = PStreamValues(1, streamIndex) + pTotal
                 columnIndex = CInt(.fstreams.Text) + streamIndex
-                .__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, rowIndex).Value = Format(PStreamValues(1, streamIndex), NumberFormat)
+                .GetForm_Grid().Item(columnIndex, rowIndex).Value = Format(PStreamValues(1, streamIndex), NumberFormat)
             Next
             rowIndex = ShortValue9 + 6
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307133)
-            .__n4a3cff3f3ede2ec546e84a9d().Item(1, rowIndex).Value = Format(pTotal, NumberFormat)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307133)
+            .GetForm_Grid().Item(1, rowIndex).Value = Format(pTotal, NumberFormat)
             rowIndex = ShortValue9 + 7
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133307114)
-            .__n4a3cff3f3ede2ec546e84a9d().Item(1, rowIndex).Value = Format(CDbl(._Text5_7.Text), NumberFormat)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307114)
+            .GetForm_Grid().Item(1, rowIndex).Value = Format(CDbl(._Text5_7.Text), NumberFormat)
             rowIndex = ShortValue9 + 8
-            .__n4a3cff3f3ede2ec546e84a9d().Item(0, rowIndex).Value = ResourceStrings.cpn(133306649)
+            .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133306649)
             ' Balance is pTotal − fTotal − _Text5_7. Example: 100 − 60 − 15 gives 25.
-            .__n4a3cff3f3ede2ec546e84a9d().Item(1, rowIndex).Value = Format(pTotal - fTotal - CDbl(._Text5_7.Text), NumberFormat)
+            .GetForm_Grid().Item(1, rowIndex).Value = Format(pTotal - fTotal - CDbl(._Text5_7.Text), NumberFormat)
             summaryWritten = True
         End With
         ApplicationHelper.wj()
@@ -385,8 +385,8 @@ L0:
                     ' FirstTableColumns − 1.
                     For CalcMode = 0 To FirstTableRows
                         For columnIndex = 0 To FirstTableColumns - 1
-                            textLength = CShort(Len(CStr(.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value)))
-                            cellText = CStr(.__n4a3cff3f3ede2ec546e84a9d().Item(columnIndex, CalcMode).Value)
+                            textLength = CShort(Len(CStr(.GetForm_Grid().Item(columnIndex, CalcMode).Value)))
+                            cellText = CStr(.GetForm_Grid().Item(columnIndex, CalcMode).Value)
                             ' Padding only lengthens a cell; longer text is kept whole. Example:
                             ' "abc" gets 17 spaces and becomes 20 characters.
                             If textLength < 20 Then
@@ -409,8 +409,8 @@ L0:
                     ' second grid.
                     For CalcMode = 0 To SecondTableRows
                         For columnIndex = 0 To SecondTableColumns - 1
-                            textLength = CShort(Len(CStr(.__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value)))
-                            cellValue = CStr(.__n1ced707d63e7c05fa554b897().Item(columnIndex, CalcMode).Value)
+                            textLength = CShort(Len(CStr(.GetDataGrid().Item(columnIndex, CalcMode).Value)))
+                            cellValue = CStr(.GetDataGrid().Item(columnIndex, CalcMode).Value)
                             If textLength < 20 Then
                                 padCount = 20 - textLength
                                 For padIndex = 1 To CShort(padCount)
@@ -428,8 +428,8 @@ L0:
                     ' Same layout again, using ShortValue3 and ShortValue4 on the third grid.
                     For CalcMode = 0 To ShortValue3
                         For columnIndex = 0 To ShortValue4 - 1
-                            textLength = CShort(Len(CStr(.__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value)))
-                            cellValue = CStr(.__n33fde4e0598ad70a866689cf().Item(columnIndex, CalcMode).Value)
+                            textLength = CShort(Len(CStr(.Getm_dgv_MB().Item(columnIndex, CalcMode).Value)))
+                            cellValue = CStr(.Getm_dgv_MB().Item(columnIndex, CalcMode).Value)
                             If textLength < 20 Then
                                 padCount = 20 - textLength
                                 For padIndex = 1 To CShort(padCount)
@@ -478,7 +478,7 @@ L0:
         Dim rowIndex As Integer
         Dim percent As Double
         Dim totalsRow As Integer
-        With WindowsApplication4.MainForm.DefInstance.__n1ced707d63e7c05fa554b897()
+        With WindowsApplication4.MainForm.DefInstance.GetDataGrid()
             ' Example with rows (col1, col2) of (2, 4) and (4, 4). Row 1 gets ratio 2, percent 200
             ' and share 2. Row 2 gets ratio 1, cumulative ratio 3, percent about 133.3 and share
             ' about 1.33.

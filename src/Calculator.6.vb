@@ -100,12 +100,12 @@ Partial Module Calculator
 		
 		With WindowsApplication4.MainForm.DefInstance
 			.GetLabel102().Visible = False
-			.__nb84c275dcfa4364ddaf5dbef().Visible = False
+			.GetLabEqus2().Visible = False
 			.GetLabel02().Visible = False
 			.GetLabel03().Visible = False
 			.GetLabel04().Visible = False
 			.GetLabel052().Visible = False
-			.__na766a4c6290ed3decf5e0d3d().Visible = False
+			.GetLabEqus7().Visible = False
 			.GetLabel072().Visible = False
 			.GetLabel082().Visible = False
 			.GetLabel09().Visible = False
@@ -115,7 +115,7 @@ Partial Module Calculator
 			.GetInputBox03().Visible = False
 			.GetInputBox04().Visible = False
 			.GetInputBox05().Visible = False
-			.__n4a25ceac014f61560b48a5ee().Visible = False
+			.GetTextBoxEqu7().Visible = False
 			.GetInputBox07().Visible = False
 			.GetInputBox08().Visible = False
 			.GetInputBox09().Visible = False
@@ -238,7 +238,7 @@ Partial Module Calculator
 	''' visible before adding nodes. It relies on the tree already being shown.
 	''' </summary>
 	Public Sub PopulateSmallTree()
-		WindowsApplication4.MainForm.DefInstance.__na075d1aca78facaae2fcf82c().Visible = False
+		WindowsApplication4.MainForm.DefInstance.GetLabTreeNote().Visible = False
 		With WindowsApplication4.MainForm.DefInstance.treeView1
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133249223), 2, 2))
 			_lastNodeIndex = .Nodes.Add(New System.Windows.Forms.TreeNode(ResourceStrings.cpn(133175626), 1, 1))
@@ -271,14 +271,14 @@ Partial Module Calculator
 			.Label8.Visible = False
 			.GetTextBox03().Visible = False
 			.Label9.Visible = False
-			.__ncad1ffce623a6193bd05870e().Visible = False
+			.GetLabDataNote1().Visible = False
 			.GetButton01().Visible = False
 			.GetLabel17().Visible = False
 			.GetLabel212().Visible = False
 			.GetLabel20().Visible = False
 			.GetLabel18().Visible = False
 			.GetLabel19().Visible = False
-			.__neec9ea0b720ea6d3896ce9db().Visible = False
+			.GetLabDataNote3().Visible = False
 			.GetLabel15().Visible = False
 			.GetLabel16().Visible = False
 			.GetLabel172().Visible = False
@@ -307,7 +307,7 @@ Partial Module Calculator
 			.Label35.Visible = False
 			.Label36.Visible = False
 			.Label37.Visible = False
-			.__ne4dfeac824e80c886d44a228().Visible = False
+			.GetLabDataNote2().Visible = False
 			
 			' In Windows Forms, hiding a panel also hides every control inside it, whatever their
 			' own Visible settings are.

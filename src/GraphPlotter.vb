@@ -26,27 +26,27 @@ Partial Module GraphPlotter
             ' __n8b998…, __nb58d4…, __ncaab6…, __ncb19b…, __n8084c…) is one whose Value
             ' PlotFunction reads as a coefficient, while ApplyMenuSelection writes the Text of the
             ' first control in most pairs.
-            .__n8970d862381d5fda561a7d17().Visible = False
-            .__n60b25a9fe9729d6bf862b072().Visible = False
-            .__n0c77db55005cb4be2bb85d6b().Visible = False
-            .__nf191c5e17f699291a8343e64().Visible = False
-            .__n1dc74897d25cdae266584fa6().Visible = False
-            .__nd88cbe92145b3e20274353e9().Visible = False
-            .__nebe92dc6db16356c31f6ba21().Visible = False
-            .__n8b998eed416f9b81a26875f9().Visible = False
-            .__nb58d4afdffd08a4ec35d1c93().Visible = False
-            .__ncaab601ec514032c9c05ffc5().Visible = False
-            .__ncb19ba438e420567dd68c620().Visible = False
-            .__n8084cb71259f282ace091a6c().Visible = False
+            .GetLabGr1().Visible = False
+            .GetLabGr2().Visible = False
+            .GetLabGr3().Visible = False
+            .GetLabGr4().Visible = False
+            .GetLabGr5().Visible = False
+            .GetLabGr6().Visible = False
+            .GetNNum1().Visible = False
+            .GetNNum2().Visible = False
+            .GetNNum3().Visible = False
+            .GetNNum4().Visible = False
+            .GetNNum5().Visible = False
+            .GetNNum6().Visible = False
             ' __n48f5b…, __nddbef… and __ndcd54… are the start, end and step values that bound
             ' every formula loop in PlotFunction. __ne6740…, __n44d4d… and __nf7d70… are shown
             ' together with them.
-            .__n48f5b14550630c5a5b31024c().Visible = False
-            .__nddbeff14500508f476d6203e().Visible = False
-            .__ndcd540522eb575884962df78().Visible = False
-            .__ne6740d139b7fbd6bb6d014a6().Visible = False
-            .__n44d4d33cc7099b975aca6ba2().Visible = False
-            .__nf7d7036c23c62821e01d05c3().Visible = False
+            .GetMinXAxis().Visible = False
+            .GetMaxXAxis().Visible = False
+            .GetNumStep().Visible = False
+            .GetLabMinX().Visible = False
+            .GetLabMaxX().Visible = False
+            .GetLabStep().Visible = False
             .GetLabel2().Visible = False
 
             ' Mode 0, and any value outside -1 and 1–6, matches no Case. Everything then stays
@@ -56,110 +56,110 @@ Partial Module GraphPlotter
                 ' ApplyMenuSelection uses it for entries that read no coefficients from these
                 ' pairs.
                 Case -1
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 1 adds the first pair, whose __nebe92… value is the single multiplier read
                 ' by the line, exponential and logarithm formulas.
                 Case 1
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 2 adds the second pair, __n60b25…/__n8b998…, on top of mode 1.
                 Case 2
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n60b25a9fe9729d6bf862b072().Visible = True
-                    .__n8b998eed416f9b81a26875f9().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetLabGr2().Visible = True
+                    .GetNNum2().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 3 adds the third pair, __n0c77d…/__nb58d4…, on top of mode 2.
                 Case 3
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n60b25a9fe9729d6bf862b072().Visible = True
-                    .__n8b998eed416f9b81a26875f9().Visible = True
-                    .__n0c77db55005cb4be2bb85d6b().Visible = True
-                    .__nb58d4afdffd08a4ec35d1c93().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetLabGr2().Visible = True
+                    .GetNNum2().Visible = True
+                    .GetLabGr3().Visible = True
+                    .GetNNum3().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 4 adds the fourth pair, __nf191c…/__ncaab6…, on top of mode 3.
                 Case 4
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n60b25a9fe9729d6bf862b072().Visible = True
-                    .__n8b998eed416f9b81a26875f9().Visible = True
-                    .__n0c77db55005cb4be2bb85d6b().Visible = True
-                    .__nb58d4afdffd08a4ec35d1c93().Visible = True
-                    .__nf191c5e17f699291a8343e64().Visible = True
-                    .__ncaab601ec514032c9c05ffc5().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetLabGr2().Visible = True
+                    .GetNNum2().Visible = True
+                    .GetLabGr3().Visible = True
+                    .GetNNum3().Visible = True
+                    .GetLabGr4().Visible = True
+                    .GetNNum4().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 5 adds the fifth pair, __n1dc74…/__ncb19b…. That is enough for the
                 ' five-coefficient formula that reads __ncb19b… as its additive term.
                 Case 5
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n60b25a9fe9729d6bf862b072().Visible = True
-                    .__n8b998eed416f9b81a26875f9().Visible = True
-                    .__n0c77db55005cb4be2bb85d6b().Visible = True
-                    .__nb58d4afdffd08a4ec35d1c93().Visible = True
-                    .__nf191c5e17f699291a8343e64().Visible = True
-                    .__ncaab601ec514032c9c05ffc5().Visible = True
-                    .__n1dc74897d25cdae266584fa6().Visible = True
-                    .__ncb19ba438e420567dd68c620().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetLabGr2().Visible = True
+                    .GetNNum2().Visible = True
+                    .GetLabGr3().Visible = True
+                    .GetNNum3().Visible = True
+                    .GetLabGr4().Visible = True
+                    .GetNNum4().Visible = True
+                    .GetLabGr5().Visible = True
+                    .GetNNum5().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
                 ' Mode 6 shows all six pairs, adding __nd88cb…/__n8084c… on top of mode 5.
                 Case 6
-                    .__n8970d862381d5fda561a7d17().Visible = True
-                    .__nebe92dc6db16356c31f6ba21().Visible = True
-                    .__n60b25a9fe9729d6bf862b072().Visible = True
-                    .__n8b998eed416f9b81a26875f9().Visible = True
-                    .__n0c77db55005cb4be2bb85d6b().Visible = True
-                    .__nb58d4afdffd08a4ec35d1c93().Visible = True
-                    .__nf191c5e17f699291a8343e64().Visible = True
-                    .__ncaab601ec514032c9c05ffc5().Visible = True
-                    .__n1dc74897d25cdae266584fa6().Visible = True
-                    .__ncb19ba438e420567dd68c620().Visible = True
-                    .__nd88cbe92145b3e20274353e9().Visible = True
-                    .__n8084cb71259f282ace091a6c().Visible = True
-                    .__n48f5b14550630c5a5b31024c().Visible = True
-                    .__nddbeff14500508f476d6203e().Visible = True
-                    .__ndcd540522eb575884962df78().Visible = True
-                    .__ne6740d139b7fbd6bb6d014a6().Visible = True
-                    .__n44d4d33cc7099b975aca6ba2().Visible = True
-                    .__nf7d7036c23c62821e01d05c3().Visible = True
+                    .GetLabGr1().Visible = True
+                    .GetNNum1().Visible = True
+                    .GetLabGr2().Visible = True
+                    .GetNNum2().Visible = True
+                    .GetLabGr3().Visible = True
+                    .GetNNum3().Visible = True
+                    .GetLabGr4().Visible = True
+                    .GetNNum4().Visible = True
+                    .GetLabGr5().Visible = True
+                    .GetNNum5().Visible = True
+                    .GetLabGr6().Visible = True
+                    .GetNNum6().Visible = True
+                    .GetMinXAxis().Visible = True
+                    .GetMaxXAxis().Visible = True
+                    .GetNumStep().Visible = True
+                    .GetLabMinX().Visible = True
+                    .GetLabMaxX().Visible = True
+                    .GetLabStep().Visible = True
                     .GetLabel2().Visible = True
             End Select
         End With
@@ -204,9 +204,9 @@ Partial Module GraphPlotter
         Else
             With WindowsApplication4.MainForm.DefInstance
                 If isPieChart = True Then
-                    .__n0ef8ab2810dce1a98f5334b8().Checked = True
+                    .GetChkNoCurve().Checked = True
                 Else
-                    .__n0ef8ab2810dce1a98f5334b8().Checked = False
+                    .GetChkNoCurve().Checked = False
                 End If
                 If useStoredPoints = False Then Points = New ZedGraph.PointPairList
                 If useStoredPoints = True Then
@@ -216,17 +216,17 @@ Partial Module GraphPlotter
                 ElseIf isFreeFormula = False Then
                     ' The name is upper-cased, and each branch upper-cases its resource string, so
                     ' the match ignores case. A name that matches no branch adds no points.
-                    Stringe = UCase(.__n0c08201243235b21aaf53137().Text)
+                    Stringe = UCase(.GetLbGraphEq().Text)
 
                     If Stringe = UCase(ResourceStrings.cpn(133326844)) Then
                         ' Every formula branch uses this loop. X0T is a Double running from
                         ' __n48f5b… to __nddbef… by __ndcd54…. A fractional step can drift so that
                         ' the end value itself is not reached. A start beyond the end, with a
                         ' positive step, runs no iterations.
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Y = |a·x^b − c|, where a is __nebe92…, b is __n8b998… and c is
                             ' __nb58d4…. For example, a=2, b=3, c=5 and x=1 give |2−5| = 3.
-                            Y0T = Math.Abs(.__nebe92dc6db16356c31f6ba21().Value * (X0T ^ .__n8b998eed416f9b81a26875f9().Value) - .__nb58d4afdffd08a4ec35d1c93().Value)
+                            Y0T = Math.Abs(.GetNNum1().Value * (X0T ^ .GetNNum2().Value) - .GetNNum3().Value)
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -234,11 +234,11 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133337807)) Then
                         'Circles
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Upper half of a circle with radius __nb58d4… centred at (__nebe92…,
                             ' __n8b998…). With r=2, centre (0,1) and x=1, this gives √3+1 ≈ 2.732.
                             ' Where |x − centre| > r the square root is NaN.
-                            Y0T = Math.Sqrt(.__nb58d4afdffd08a4ec35d1c93().Value ^ 2 - (X0T - .__nebe92dc6db16356c31f6ba21().Value) ^ 2) + .__n8b998eed416f9b81a26875f9().Value
+                            Y0T = Math.Sqrt(.GetNNum3().Value ^ 2 - (X0T - .GetNNum1().Value) ^ 2) + .GetNNum2().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -247,10 +247,10 @@ Partial Module GraphPlotter
                         ' A second sweep over the same range adds the lower half. Points therefore
                         ' holds the upper half in X order followed by the lower half, not one list
                         ' sorted by X.
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Lower half mirrors the upper about the centre's Y: with the same
                             ' example, 1 − √3 ≈ −0.732.
-                            Y0T = .__n8b998eed416f9b81a26875f9().Value - Math.Sqrt(.__nb58d4afdffd08a4ec35d1c93().Value ^ 2 - (X0T - .__nebe92dc6db16356c31f6ba21().Value) ^ 2)
+                            Y0T = .GetNNum2().Value - Math.Sqrt(.GetNNum3().Value ^ 2 - (X0T - .GetNNum1().Value) ^ 2)
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -258,10 +258,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133337792)) Then
                         'Straight line (y=ax+b)
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = a·x + b with a = __nebe92… and b = __n8b998…. For example, a=2,
                             ' b=1 and x=3 give 7.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value * X0T + .__n8b998eed416f9b81a26875f9().Value
+                            Y0T = .GetNNum1().Value * X0T + .GetNNum2().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -269,10 +269,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326361)) Then
                         'Cubic
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Four coefficients in descending powers. For example, 1, 0, −1, 0 at
                             ' x=2 give 8 − 2 = 6.
-                            Y0T = (.__nebe92dc6db16356c31f6ba21().Value * (X0T ^ 3)) + (.__n8b998eed416f9b81a26875f9().Value * (X0T ^ 2)) + (.__nb58d4afdffd08a4ec35d1c93().Value * X0T) + .__ncaab601ec514032c9c05ffc5().Value
+                            Y0T = (.GetNNum1().Value * (X0T ^ 3)) + (.GetNNum2().Value * (X0T ^ 2)) + (.GetNNum3().Value * X0T) + .GetNNum4().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -280,12 +280,12 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326349)) Then
                         'Cosine
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Amplitude __nebe92…, period __nb58d4…, shift __ncaab6… and vertical
                             ' offset __n8b998…. Amplitude 1, period 4, shift 0 and offset 0 at x=1
                             ' give cos(π/2) = 0. A period of 0 makes the angle infinite, and the
                             ' result is NaN.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value * Math.Cos(((2 * Math.PI) / .__nb58d4afdffd08a4ec35d1c93().Value) * ((X0T - .__ncaab601ec514032c9c05ffc5().Value))) + .__n8b998eed416f9b81a26875f9().Value
+                            Y0T = .GetNNum1().Value * Math.Cos(((2 * Math.PI) / .GetNNum3().Value) * ((X0T - .GetNNum4().Value))) + .GetNNum2().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -293,10 +293,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326446)) Then
                         'Sine
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Same parameters as the cosine branch. With amplitude 1, period 4 and
                             ' x=1, this gives sin(π/2) = 1.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value * Math.Sin(((2 * Math.PI) / .__nb58d4afdffd08a4ec35d1c93().Value) * ((X0T - .__ncaab601ec514032c9c05ffc5().Value))) + .__n8b998eed416f9b81a26875f9().Value
+                            Y0T = .GetNNum1().Value * Math.Sin(((2 * Math.PI) / .GetNNum3().Value) * ((X0T - .GetNNum4().Value))) + .GetNNum2().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -304,9 +304,9 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133337847)) Then
                         'Parabolic
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = a·x² + b·x + c. For example, 1, −2, 1 at x=3 give 9 − 6 + 1 = 4.
-                            Y0T = (.__nebe92dc6db16356c31f6ba21().Value * X0T ^ 2) + (.__n8b998eed416f9b81a26875f9().Value * X0T) + .__nb58d4afdffd08a4ec35d1c93().Value
+                            Y0T = (.GetNNum1().Value * X0T ^ 2) + (.GetNNum2().Value * X0T) + .GetNNum3().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -314,10 +314,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326398)) Then
                         'Exponential
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = e^(a·x). The only coefficient used is __nebe92…; a=0 gives a
                             ' flat line at 1.
-                            Y0T = Math.Exp(.__nebe92dc6db16356c31f6ba21().Value * X0T)
+                            Y0T = Math.Exp(.GetNNum1().Value * X0T)
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -325,10 +325,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326437)) Then
                         'Hyperbolic
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = √(a + x²). A negative radicand, possible when a < 0, yields NaN
                             ' for that X.
-                            Y0T = (.__nebe92dc6db16356c31f6ba21().Value + (X0T ^ 2)) ^ 0.5
+                            Y0T = (.GetNNum1().Value + (X0T ^ 2)) ^ 0.5
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -336,10 +336,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326470)) Then
                         'Semicircle
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = √(a − x²). For a=9 and x=2 this gives √5 ≈ 2.236, and for |x| >
                             ' 3 it gives NaN.
-                            Y0T = (.__nebe92dc6db16356c31f6ba21().Value - (X0T ^ 2)) ^ 0.5
+                            Y0T = (.GetNNum1().Value - (X0T ^ 2)) ^ 0.5
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -350,10 +350,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133337830)) Then
                         'Logarithm
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Natural logarithm scaled by __nebe92…. x=0 gives negative infinity
                             ' and negative x gives NaN, so the start value should be positive.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value * Math.Log(X0T)
+                            Y0T = .GetNNum1().Value * Math.Log(X0T)
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -361,10 +361,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326421)) Then
                         'Log Base 10
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Base-10 logarithm with the same domain rule. For example, a=2 and
                             ' x=100 give 4.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value * Math.Log10(X0T)
+                            Y0T = .GetNNum1().Value * Math.Log10(X0T)
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -372,15 +372,15 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133250717)) Then
                         'Power
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = a·(b·x + c)^d + e over five coefficients. For example, 1, 2, 0,
                             ' 2, 1 at x=1 give 1·2² + 1 = 5. A negative base with a fractional
                             ' exponent gives NaN.
-                            Y0T = .__nebe92dc6db16356c31f6ba21().Value _
-                                 * ((.__n8b998eed416f9b81a26875f9().Value _
-                                 * X0T + .__nb58d4afdffd08a4ec35d1c93().Value) _
-                                 ^ .__ncaab601ec514032c9c05ffc5().Value) _
-                                 + .__ncb19ba438e420567dd68c620().Value
+                            Y0T = .GetNNum1().Value _
+                                 * ((.GetNNum2().Value _
+                                 * X0T + .GetNNum3().Value) _
+                                 ^ .GetNNum4().Value) _
+                                 + .GetNNum5().Value
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -388,10 +388,10 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326507)) Then
                         'Square root
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' y = √(a·x). For example, a=4 and x=9 give 6; a negative product
                             ' gives NaN.
-                            Y0T = (.__nebe92dc6db16356c31f6ba21().Value * X0T) ^ 0.5
+                            Y0T = (.GetNNum1().Value * X0T) ^ 0.5
                             With Points
                                 .Add(X0T, Y0T)
                             End With
@@ -399,7 +399,7 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326380)) Then
                         'Sinh
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Sinh is computed from e^x, and no coefficients are read: x=0 gives 0
                             ' and x=1 gives ≈1.175.
                             Y0T = (Math.E ^ X0T - Math.E ^ (-X0T)) / 2
@@ -410,7 +410,7 @@ Partial Module GraphPlotter
 
                     ElseIf Stringe = UCase(ResourceStrings.cpn(133326553)) Then
                         'Cosh
-                        For X0T = .__n48f5b14550630c5a5b31024c().Value To .__nddbeff14500508f476d6203e().Value Step .__ndcd540522eb575884962df78().Value
+                        For X0T = .GetMinXAxis().Value To .GetMaxXAxis().Value Step .GetNumStep().Value
                             ' Cosh uses the same form with a plus sign: x=0 gives 1.
                             Y0T = (Math.E ^ X0T + Math.E ^ (-X0T)) / 2
                             With Points
@@ -456,27 +456,27 @@ Partial Module GraphPlotter
         '*********графические настройки
         'Graph Property
         '*********
-        goh.Title.Text = WindowsApplication4.MainForm.DefInstance.__n3794363bc7a3b9f0bdea2c7b().Text
+        goh.Title.Text = WindowsApplication4.MainForm.DefInstance.GetTxtGrTitle().Text
 
         ' The curve and all of its styling are skipped when the pie checkbox is set, so pie charts
         ' get no line curve.
-        If WindowsApplication4.MainForm.DefInstance.__n0ef8ab2810dce1a98f5334b8().Checked = False Then
+        If WindowsApplication4.MainForm.DefInstance.GetChkNoCurve().Checked = False Then
             Dim sym As ZedGraph.SymbolType
             ' GetFunctionCode returns an Integer, which is implicitly converted to
             ' ZedGraph.SymbolType for the curve's marker.
             sym = GetFunctionCode(UCase(WindowsApplication4.MainForm.DefInstance.GetComboBox49().Text))
             With WindowsApplication4.MainForm.DefInstance
-                goh.XAxis.Title.Text = .__n38a1b612aa008ae9f1bc1f2f().Text
-                goh.YAxis.Title.Text = .__nbef6b648afbaa492f0b1fb5f().Text
+                goh.XAxis.Title.Text = .GetTxtGrXAxis().Text
+                goh.YAxis.Title.Text = .GetTxtGrYAxis().Text
             End With
 
             ' The curve is added over the shared Points, with its legend text from __nad491… and
             ' its line colour taken from GetLabel47's background.
-            ky = goh.AddCurve(WindowsApplication4.MainForm.DefInstance.__nad4919cafe1ee93cc0cc23d8().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabel47().BackColor, sym)
+            ky = goh.AddCurve(WindowsApplication4.MainForm.DefInstance.GetTxtGrLegend().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabel47().BackColor, sym)
 
             ' LineType belongs to the pane, so it affects every line curve on it. If neither
             ' resource matches, the pane keeps whatever line type it already had.
-            cyz = UCase(WindowsApplication4.MainForm.DefInstance.__ne256dafd4e91c80fe19ff10d().Text)
+            cyz = UCase(WindowsApplication4.MainForm.DefInstance.GetCmbLineTyp().Text)
             If cyz = ResourceStrings.cpn(133337364) Then
                 goh.LineType = ZedGraph.LineType.Normal
             ElseIf cyz = ResourceStrings.cpn(133337353) Then
@@ -590,18 +590,18 @@ Partial Module GraphPlotter
         ' GetTextBox4 and the colour of __nd5a0c…. This happens for pie plots as well.
         Select Case WindowsApplication4.MainForm.DefInstance.GetComboBox6().SelectedIndex
             Case 0
-                goh.AddBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.__nd5a0cf94e04938614a4c2115().BackColor)
+                goh.AddBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabOptColour().BackColor)
             Case 1
-                goh.AddErrorBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.__nd5a0cf94e04938614a4c2115().BackColor)
+                goh.AddErrorBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabOptColour().BackColor)
             Case 2
-                goh.AddHiLowBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.__nd5a0cf94e04938614a4c2115().BackColor)
+                goh.AddHiLowBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabOptColour().BackColor)
             Case 3
                 ' The candlestick overload takes no colour, so __nd5a0c… is not used for it.
                 goh.AddJapaneseCandleStick(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points)
             Case 4
-                goh.AddOHLCBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.__nd5a0cf94e04938614a4c2115().BackColor)
+                goh.AddOHLCBar(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabOptColour().BackColor)
             Case 5
-                goh.AddStick(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.__nd5a0cf94e04938614a4c2115().BackColor)
+                goh.AddStick(WindowsApplication4.MainForm.DefInstance.GetTextBox4().Text, Points, WindowsApplication4.MainForm.DefInstance.GetLabOptColour().BackColor)
         End Select
 
         ' Non-pie plots force both axes visible. Pie plots leave axis visibility as it was.
@@ -622,7 +622,7 @@ Partial Module GraphPlotter
         WindowsApplication4.MainForm.DefInstance.GetComboBox6().Text = ResourceStrings.cpn(133200593)
         ' __n7d444… is the control that is repainted after each plot and clear, and shown by
         ' ShowGraphPanel.
-        WindowsApplication4.MainForm.DefInstance.__n7d4448d2fa6097fd6c3782e3().Refresh()
+        WindowsApplication4.MainForm.DefInstance.GetPanelGraphs().Refresh()
     End Sub
 
     ''' <summary>
@@ -633,7 +633,7 @@ Partial Module GraphPlotter
     Public Sub ShowGraphPanel()
         With MainForm.DefInstance
             Calculator.ResetMainForm()
-            .__n7d4448d2fa6097fd6c3782e3().Visible = True
+            .GetPanelGraphs().Visible = True
             SetPanelVisibility(0)
         End With
     End Sub
@@ -671,128 +671,128 @@ Partial Module GraphPlotter
                             ' Then the needed coefficient pairs are shown, a caption is set, tab 0
                             ' is selected, and the Text of the first controls of the shown pairs
                             ' is set.
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             ' Mode 2 exposes the first two pairs. Only the Text of those two
                             ' pairs' first controls is set below.
                             SetPanelVisibility(2)
                             .GetLabel452().Text = ResourceStrings.cpn(133337403)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
                         Case 1
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(3)
                             .GetLabel452().Text = ResourceStrings.cpn(133337429)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337467)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337456)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337449)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337467)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337456)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337449)
                         Case 2
                             ' This item neither sets the function text nor changes panel
                             ' visibility; it switches to tab 3. Its caption uses the same resource
                             ' as PlotFunction's branch that adds no points.
-                            .__nc743b339bf76bb1d795ee347().SelectTab(3)
+                            .GetTabGrpControl().SelectTab(3)
                             .GetLabel452().Text = ResourceStrings.cpn(133326831)
                         Case 3
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(4)
                             .GetLabel452().Text = ResourceStrings.cpn(133337502)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337473)
-                            .__nf191c5e17f699291a8343e64().Text = ResourceStrings.cpn(133337526)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337473)
+                            .GetLabGr4().Text = ResourceStrings.cpn(133337526)
                         Case 4
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(4)
                             .GetLabel452().Text = ResourceStrings.cpn(133337519)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337473)
-                            .__nf191c5e17f699291a8343e64().Text = ResourceStrings.cpn(133337526)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337473)
+                            .GetLabGr4().Text = ResourceStrings.cpn(133337526)
                         Case 5
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337546)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 6
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             ' Mode -1 shows only the range inputs, for a function that reads no
                             ' coefficients from the pairs.
                             SetPanelVisibility(-1)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
+                            .GetTabGrpControl().SelectTab(0)
                             .GetLabel452().Text = ResourceStrings.cpn(133337592)
                         Case 7
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(2)
                             .GetLabel452().Text = ResourceStrings.cpn(133337119)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337100)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337473)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337100)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337473)
                         Case 8
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337093)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 9
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337139)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 10
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(3)
                             .GetLabel452().Text = ResourceStrings.cpn(133337122)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337473)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337473)
                         Case 11
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(5)
                             .GetLabel452().Text = ResourceStrings.cpn(133337162)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337473)
-                            .__nf191c5e17f699291a8343e64().Text = ResourceStrings.cpn(133311705)
-                            .__nf191c5e17f699291a8343e64().Text = ResourceStrings.cpn(133337526)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337473)
+                            .GetLabGr4().Text = ResourceStrings.cpn(133311705)
+                            .GetLabGr4().Text = ResourceStrings.cpn(133337526)
                         Case 12
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(4)
                             .GetLabel452().Text = ResourceStrings.cpn(133337200)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
-                            .__n60b25a9fe9729d6bf862b072().Text = ResourceStrings.cpn(133337436)
-                            .__n0c77db55005cb4be2bb85d6b().Text = ResourceStrings.cpn(133337473)
-                            .__nf191c5e17f699291a8343e64().Text = ResourceStrings.cpn(133337526)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
+                            .GetLabGr2().Text = ResourceStrings.cpn(133337436)
+                            .GetLabGr3().Text = ResourceStrings.cpn(133337473)
+                            .GetLabGr4().Text = ResourceStrings.cpn(133337526)
                         Case 13
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337231)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 14
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337273)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 15
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337251)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
-                            .__n8970d862381d5fda561a7d17().Text = ResourceStrings.cpn(133337383)
+                            .GetTabGrpControl().SelectTab(0)
+                            .GetLabGr1().Text = ResourceStrings.cpn(133337383)
                         Case 16
-                            .__n0c08201243235b21aaf53137().Text = itemText
+                            .GetLbGraphEq().Text = itemText
                             SetPanelVisibility(-1)
                             .GetLabel452().Text = ResourceStrings.cpn(133337294)
-                            .__nc743b339bf76bb1d795ee347().SelectTab(0)
+                            .GetTabGrpControl().SelectTab(0)
                     End Select
             End Select
         End With
@@ -854,7 +854,7 @@ Partial Module GraphPlotter
             ' The axes are recalculated for the now-empty pane before the repaint, so no stale
             ' scale is drawn.
             .ZedGraphControl2.GraphPane.AxisChange()
-            .__n7d4448d2fa6097fd6c3782e3().Refresh()
+            .GetPanelGraphs().Refresh()
         End With
     End Sub
 

@@ -113,155 +113,155 @@ Partial Public Class MainForm
         End Get
     End Property
 
-    Friend Function __n0c08201243235b21aaf53137() As System.Windows.Forms.Label
+    Friend Function GetLbGraphEq() As System.Windows.Forms.Label
         Return LbGraphEq
     End Function
 
-    Friend Function __n0c77db55005cb4be2bb85d6b() As System.Windows.Forms.Label
+    Friend Function GetLabGr3() As System.Windows.Forms.Label
         Return LabGr3
     End Function
 
-    Friend Function __n0ef8ab2810dce1a98f5334b8() As System.Windows.Forms.CheckBox
+    Friend Function GetChkNoCurve() As System.Windows.Forms.CheckBox
         Return ChkNoCurve
     End Function
 
-    Friend Function __n1ced707d63e7c05fa554b897() As System.Windows.Forms.DataGridView
+    Friend Function GetDataGrid() As System.Windows.Forms.DataGridView
         Return DataGrid
     End Function
 
-    Friend Function __n1dc74897d25cdae266584fa6() As System.Windows.Forms.Label
+    Friend Function GetLabGr5() As System.Windows.Forms.Label
         Return LabGr5
     End Function
 
-    Friend Function __n33fde4e0598ad70a866689cf() As System.Windows.Forms.DataGridView
+    Friend Function Getm_dgv_MB() As System.Windows.Forms.DataGridView
         Return m_dgv_MB
     End Function
 
-    Friend Function __n3794363bc7a3b9f0bdea2c7b() As System.Windows.Forms.TextBox
+    Friend Function GetTxtGrTitle() As System.Windows.Forms.TextBox
         Return TxtGrTitle
     End Function
 
-    Friend Function __n38a1b612aa008ae9f1bc1f2f() As System.Windows.Forms.TextBox
+    Friend Function GetTxtGrXAxis() As System.Windows.Forms.TextBox
         Return TxtGrXAxis
     End Function
 
-    Friend Function __n44d4d33cc7099b975aca6ba2() As System.Windows.Forms.Label
+    Friend Function GetLabMaxX() As System.Windows.Forms.Label
         Return LabMaxX
     End Function
 
-    Friend Function __n48f5b14550630c5a5b31024c() As System.Windows.Forms.NumericUpDown
+    Friend Function GetMinXAxis() As System.Windows.Forms.NumericUpDown
         Return MinXAxis
     End Function
 
-    Friend Function __n4a25ceac014f61560b48a5ee() As System.Windows.Forms.TextBox
+    Friend Function GetTextBoxEqu7() As System.Windows.Forms.TextBox
         Return TextBoxEqu7
     End Function
 
-    Friend Function __n4a3cff3f3ede2ec546e84a9d() As System.Windows.Forms.DataGridView
+    Friend Function GetForm_Grid() As System.Windows.Forms.DataGridView
         Return Form_Grid
     End Function
 
-    Friend Function __n60b25a9fe9729d6bf862b072() As System.Windows.Forms.Label
+    Friend Function GetLabGr2() As System.Windows.Forms.Label
         Return LabGr2
     End Function
 
-    Friend Function __n7d4448d2fa6097fd6c3782e3() As System.Windows.Forms.Panel
+    Friend Function GetPanelGraphs() As System.Windows.Forms.Panel
         Return PanelGraphs
     End Function
 
-    Friend Function __n8084cb71259f282ace091a6c() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum6() As System.Windows.Forms.NumericUpDown
         Return NNum6
     End Function
 
-    Friend Function __n8970d862381d5fda561a7d17() As System.Windows.Forms.Label
+    Friend Function GetLabGr1() As System.Windows.Forms.Label
         Return LabGr1
     End Function
 
-    Friend Function __n8b998eed416f9b81a26875f9() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum2() As System.Windows.Forms.NumericUpDown
         Return NNum2
     End Function
 
-    Friend Function __na075d1aca78facaae2fcf82c() As System.Windows.Forms.Label
+    Friend Function GetLabTreeNote() As System.Windows.Forms.Label
         Return LabTreeNote
     End Function
 
-    Friend Function __na766a4c6290ed3decf5e0d3d() As System.Windows.Forms.Label
+    Friend Function GetLabEqus7() As System.Windows.Forms.Label
         Return LabEqus7
     End Function
 
-    Friend Function __nad4919cafe1ee93cc0cc23d8() As System.Windows.Forms.TextBox
+    Friend Function GetTxtGrLegend() As System.Windows.Forms.TextBox
         Return TxtGrLegend
     End Function
 
-    Friend Function __nb58d4afdffd08a4ec35d1c93() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum3() As System.Windows.Forms.NumericUpDown
         Return NNum3
     End Function
 
-    Friend Function __nb84c275dcfa4364ddaf5dbef() As System.Windows.Forms.Label
+    Friend Function GetLabEqus2() As System.Windows.Forms.Label
         Return LabEqus2
     End Function
 
-    Friend Function __nbef6b648afbaa492f0b1fb5f() As System.Windows.Forms.TextBox
+    Friend Function GetTxtGrYAxis() As System.Windows.Forms.TextBox
         Return TxtGrYAxis
     End Function
 
-    Friend Function __nc743b339bf76bb1d795ee347() As System.Windows.Forms.TabControl
+    Friend Function GetTabGrpControl() As System.Windows.Forms.TabControl
         Return TabGrpControl
     End Function
 
-    Friend Function __ncaab601ec514032c9c05ffc5() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum4() As System.Windows.Forms.NumericUpDown
         Return NNum4
     End Function
 
-    Friend Function __ncad1ffce623a6193bd05870e() As System.Windows.Forms.Label
+    Friend Function GetLabDataNote1() As System.Windows.Forms.Label
         Return LabDataNote1
     End Function
 
-    Friend Function __ncb19ba438e420567dd68c620() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum5() As System.Windows.Forms.NumericUpDown
         Return NNum5
     End Function
 
-    Friend Function __nd5a0cf94e04938614a4c2115() As System.Windows.Forms.Label
+    Friend Function GetLabOptColour() As System.Windows.Forms.Label
         Return LabOptColour
     End Function
 
-    Friend Function __nd88cbe92145b3e20274353e9() As System.Windows.Forms.Label
+    Friend Function GetLabGr6() As System.Windows.Forms.Label
         Return LabGr6
     End Function
 
-    Friend Function __ndcd540522eb575884962df78() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNumStep() As System.Windows.Forms.NumericUpDown
         Return NumStep
     End Function
 
-    Friend Function __nddbeff14500508f476d6203e() As System.Windows.Forms.NumericUpDown
+    Friend Function GetMaxXAxis() As System.Windows.Forms.NumericUpDown
         Return MaxXAxis
     End Function
 
-    Friend Function __ne256dafd4e91c80fe19ff10d() As System.Windows.Forms.ComboBox
+    Friend Function GetCmbLineTyp() As System.Windows.Forms.ComboBox
         Return CmbLineTyp
     End Function
 
-    Friend Function __ne4dfeac824e80c886d44a228() As System.Windows.Forms.Label
+    Friend Function GetLabDataNote2() As System.Windows.Forms.Label
         Return LabDataNote2
     End Function
 
-    Friend Function __ne6740d139b7fbd6bb6d014a6() As System.Windows.Forms.Label
+    Friend Function GetLabMinX() As System.Windows.Forms.Label
         Return LabMinX
     End Function
 
-    Friend Function __nebe92dc6db16356c31f6ba21() As System.Windows.Forms.NumericUpDown
+    Friend Function GetNNum1() As System.Windows.Forms.NumericUpDown
         Return NNum1
     End Function
 
-    Friend Function __neec9ea0b720ea6d3896ce9db() As System.Windows.Forms.Label
+    Friend Function GetLabDataNote3() As System.Windows.Forms.Label
         Return LabDataNote3
     End Function
 
-    Friend Function __nf191c5e17f699291a8343e64() As System.Windows.Forms.Label
+    Friend Function GetLabGr4() As System.Windows.Forms.Label
         Return LabGr4
     End Function
 
-    Friend Function __nf7d7036c23c62821e01d05c3() As System.Windows.Forms.Label
+    Friend Function GetLabStep() As System.Windows.Forms.Label
         Return LabStep
     End Function
 

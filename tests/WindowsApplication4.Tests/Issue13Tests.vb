@@ -177,7 +177,7 @@ Public Class Issue13Tests
         EnterComponents(f, f.prod_comp, "product", "4", "1.1", "2.5", "product2", "0.35", "2", "3")
         MessageBoxes.Closed(Sub() f.prod_comp.PerformClick())
 
-        Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
+        Dim g As DataGridView = f.GetForm_Grid()
         Assert.Equal("feed", g(0, 2).Value)
         Assert.Equal(9.0, CDbl(g(1, 2).Value), 6)
         Assert.Equal("product2", g(0, 7).Value)
@@ -205,7 +205,7 @@ Public Class Issue13Tests
         f.ncomp.Text = "1"
         f.com_name.Text = "feed" : f._Text5_1.Text = "2" : f._Text5_2.Text = "3" : f.Temp_change.Text = "4"
         Assert.Empty(MessageBoxes.Closed(Sub() f.next_comp.PerformClick()))
-        Dim g As DataGridView = f.__n4a3cff3f3ede2ec546e84a9d()
+        Dim g As DataGridView = f.GetForm_Grid()
         Assert.Equal("feed", g(0, Calculator.RecordIndex - 1).Value)
         Assert.Equal(24.0, CDbl(g(1, Calculator.RecordIndex - 1).Value), 6)
     End Sub
