@@ -67,7 +67,7 @@ Partial Module Calculator
                         ' For this formula InputBox02's field has no branch that computes it, so a
                         ' notice is shown instead.
                         MsgBox(ResourceStrings.cpn(133291422), MsgBoxStyle.Information)
-                        ' Exit Sub leaves before ErrorBsy, so ApplicationHelper.wj is not called
+                        ' Exit Sub leaves before ErrorBsy, so ApplicationHelper.ReportError is not called
                         ' on this path and _lastResult is unchanged.
                         Exit Sub
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
@@ -82,7 +82,7 @@ Partial Module Calculator
                         _lastResult = CDbl(CStr(value1 / (1 - value3 / (1 - -value4 * value3))))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
                         ' Same notice path as in 164: InputBox02 is not computed, and exiting here
-                        ' also skips ApplicationHelper.wj.
+                        ' also skips ApplicationHelper.ReportError.
                         MsgBox(ResourceStrings.cpn(133291422), MsgBoxStyle.Information)
                         Exit Sub
                     ElseIf .GetInputBox03().Text = ResourceStrings.cpn(133194484) Then
@@ -174,6 +174,6 @@ Partial Module Calculator
 ErrorBsy:
         ' Runs after every computation and after every trapped error, whichever way the label was
         ' reached.
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 End Module

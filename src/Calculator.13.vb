@@ -256,7 +256,7 @@ Partial Module Calculator
                         ' after a warning box. Example: value2 = 2, value3 = 2, value1 = 4 gives
                         ' tmp48 = 20, x1 ≈ (−2 − 4.472)/2 = −3.236 and x2 ≈ 1.236.
                         Dim tmp48 As Double = Math.Pow(value2, 2) - 2 * value3 * -value1
-                        ' Exit Sub leaves before L0, so ApplicationHelper.wj is not reached on
+                        ' Exit Sub leaves before L0, so ApplicationHelper.ReportError is not reached on
                         ' this path.
                         If tmp48 < 0 Then MsgBox(("Ошибка! Ответ невозможен!"), MsgBoxStyle.Exclamation, ("Предупреждение")) : Exit Sub
                         Dim x1 As Double = (-value2 - Math.Sqrt(tmp48)) / (1 * value3)
@@ -613,10 +613,10 @@ Partial Module Calculator
                     End If
             End Select
         End With
-' Both normal completion and any runtime error land here, so ApplicationHelper.wj runs on every
+' Both normal completion and any runtime error land here, so ApplicationHelper.ReportError runs on every
 ' path except the Exit Sub in case 116.
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
 End Module

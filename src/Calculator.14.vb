@@ -15,7 +15,7 @@ Partial Module Calculator
     ''' </summary>
     Public Sub CalculateInverse(ByVal value1 As Double, ByVal value2 As Double, ByVal value3 As Double, ByVal value4 As Double, ByVal value5 As Double, ByVal value6 As Double)
         ' Any runtime error below, such as a failed conversion, jumps straight to Done. The store
-        ' is skipped, so _lastResult keeps its earlier value, but wj still runs.
+        ' is skipped, so _lastResult keeps its earlier value, but ReportError still runs.
         On Error GoTo Done
         ' All three box reads go through the form's default instance, and every box is compared
         ' against the same resource text.
@@ -37,10 +37,10 @@ Partial Module Calculator
                 _lastResult = CDbl(CStr(value1 / value2))
             End If
         End With
-' Both the normal path and the error path arrive here, so wj is called once on every call, after
+' Both the normal path and the error path arrive here, so ReportError is called once on every call, after
 ' any store has happened.
 Done:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -71,9 +71,9 @@ Done:
             End If
         End With
 Done:
-        ' This line is reached after a store, after no box matched, or after an error, so wj runs
+        ' This line is reached after a store, after no box matched, or after an error, so ReportError runs
         ' on every call.
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>

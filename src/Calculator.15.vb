@@ -610,9 +610,9 @@ Partial Module Calculator
         End With
 
 ' Control reaches this label both through the error jump and by falling through after End With.
-' EndOperation therefore runs on every path out of the Select, whether or not a result was stored.
+' ReportError therefore runs on every path out of the Select, whether or not a result was stored.
 err_:
-        Call ApplicationHelper.EndOperation()
+        Call ApplicationHelper.ReportError()
     End Sub
 
 End Module

@@ -776,8 +776,8 @@ Partial Module Calculator
 
         End With
 ' L0 is reached both when the Select ends normally and after any runtime error above.
-' ApplicationHelper.wj() therefore runs on both paths out of this procedure.
+' ApplicationHelper.ReportError() therefore runs on both paths out of this procedure.
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 End Module

@@ -9,7 +9,7 @@ Partial Module Calculator
 	''' in that order and the first marked one wins.
 	''' </summary>
 	Public Sub SolveDerivedValue(ByVal Spring_Constant As Double, ByVal SM As Double, ByVal RSG As Double, ByVal RB As Double, ByVal TK As Double)
-			' Any runtime error jumps to ee, so _lastResult keeps its old value and PowerCompare
+			' Any runtime error jumps to ee, so _lastResult keeps its old value and ReportError
 			' still runs. Double division by zero and Math.Sqrt of a negative number raise no
 			' error here; they give Infinity or NaN.
 			On Error GoTo ee
@@ -31,10 +31,10 @@ Partial Module Calculator
                     _lastResult = CDbl(CStr(Spring_Constant ^ 2 / (SM ^ 2 * 2 * RSG)))
                 End If
             End With
-' Reached both by falling through after a normal calculation and by an error jump, so PowerCompare
+' Reached both by falling through after a normal calculation and by an error jump, so ReportError
 ' runs after every call.
 ee:
-            ApplicationHelper.PowerCompare()
+            ApplicationHelper.ReportError()
 	End Sub
 
 	''' <summary>
@@ -60,7 +60,7 @@ ee:
                 End If
             End With
 ee:
-            ApplicationHelper.PowerCompare()
+            ApplicationHelper.ReportError()
 	End Sub
 
 	''' <summary>
@@ -172,7 +172,7 @@ ee:
                         If .GetInputBox10().Text = "√" Then
                             _lastResult = CDbl(CStr(Value2 * Value3 / (Value2 + Value4) + Value4 * Value5 / (Value2 + Value4)))
                         ElseIf .GetInputBox01().Text = "√" Then
-                            ' Exit Sub leaves before ee, so PowerCompare does not run on this
+                            ' Exit Sub leaves before ee, so ReportError does not run on this
                             ' path.
                             MsgBox(ResourceStrings.GetString(133302799), MsgBoxStyle.OkOnly)
                             Exit Sub
@@ -185,7 +185,7 @@ ee:
                             _lastResult = CDbl(CStr((Value1 - Value2 * Value3 / (Value2 + Value4)) * (Value2 + Value4) / Value4))
                         End If
                     ' Identical to the previous case, including refusing the weights and skipping
-                    ' PowerCompare on those paths.
+                    ' ReportError on those paths.
                     Case 178
                         If .GetInputBox10().Text = "√" Then
                             _lastResult = CDbl(CStr(Value2 * Value3 / (Value2 + Value4) + Value4 * Value5 / (Value2 + Value4)))
@@ -249,7 +249,7 @@ ee:
             End With
 ' Runs after every case except the Exit Sub paths, including after an error jump.
 ee:
-            ApplicationHelper.PowerCompare()
+            ApplicationHelper.ReportError()
 	End Sub
 
 End Module

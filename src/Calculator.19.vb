@@ -551,7 +551,7 @@ Partial Module Calculator
 1:
         ' Both the normal exit from the Select and any error jump from On Error GoTo 1 arrive
         ' here, so this call runs after every evaluation attempt.
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
 
 
     End Sub

@@ -275,7 +275,7 @@ Partial Module Calculator
             End Select
 
         End With
-ricalcola: ApplicationHelper.HandleCalculationError()
+ricalcola: ApplicationHelper.ReportError()
 
     End Sub
 
@@ -388,7 +388,7 @@ ricalcola: ApplicationHelper.HandleCalculationError()
             End Select
 
         End With
-ErrHandler: ApplicationHelper.HandleCalculationError()
+ErrHandler: ApplicationHelper.ReportError()
 
     End Sub
 

@@ -913,7 +913,7 @@ Partial Module Calculator
 ' Both normal completion and every trapped error reach this label, so the call below runs after a
 ' successful solve and after a failed one. Only the blank-box exits above bypass it.
 escape:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
 

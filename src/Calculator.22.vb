@@ -8,7 +8,7 @@ Partial Module Calculator
     ''' box, in the order checked, whose text equals ResourceStrings.cpn(133194484) marks that
     ''' quantity; if several boxes match, the earliest one wins. In the arithmetic cases DimensionA
     ''' is the last term or sum, B the first term, C the count and D the difference or ratio. On
-    ''' success control falls through to the hata label, so ApplicationHelper.wj runs after every
+    ''' success control falls through to the hata label, so ApplicationHelper.ReportError runs after every
     ''' call; an error jumps to the same label.
     ''' </summary>
     Public Sub ComputeSeriesFactor(ByVal e As Integer)
@@ -142,7 +142,7 @@ Partial Module Calculator
             End Select
         End With
 hata:
-        Call ApplicationHelper.wj()
+        Call ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Computes interest results with the same marked-box selection as the series method.
@@ -239,14 +239,14 @@ hata:
 
         End With
 hata:
-        Call ApplicationHelper.wj()
+        Call ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Solves triangles and areas. DimensionD, DimensionE and ThirdParameter hold the sides and
     ''' DimensionA, DimensionB and DimensionC the opposite angles in radians, since Math.Cos and
     ''' Math.Sin use radians. Angles that are zero or less count as not given when choosing which
     ''' law to apply. The branches that show a validation message end with Exit Sub, so
-    ''' ApplicationHelper.wj is skipped on those paths only.
+    ''' ApplicationHelper.ReportError is skipped on those paths only.
     ''' </summary>
     Public Sub ComputeTrigonometricValue(ByVal e As Integer)
         On Error GoTo hata
@@ -409,7 +409,7 @@ hata:
             End Select
         End With
 hata:
-        Call ApplicationHelper.wj()
+        Call ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Evaluates closed-form section formulas chosen by e from DimensionA to DimensionD and
@@ -486,9 +486,9 @@ hata:
             End Select
         End With
 hata:
-        ' Reached by falling through after every case as well as on error, so ApplicationHelper.wj
+        ' Reached by falling through after every case as well as on error, so ApplicationHelper.ReportError
         ' runs after each call.
-        Call ApplicationHelper.wj()
+        Call ApplicationHelper.ReportError()
     End Sub
 
 End Module

@@ -244,10 +244,10 @@ Partial Module Calculator
                     ResultSecondary = 20.6458 * CDbl(DimensionA) ^ 2
             End Select
         End With
-' Both normal completion and any trapped error end here, so ApplicationHelper.wj() runs after
+' Both normal completion and any trapped error end here, so ApplicationHelper.ReportError() runs after
 ' every call except the case 0 warning exit.
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -355,7 +355,7 @@ L0:
             .GetForm_Grid().Item(1, rowIndex).Value = Format(pTotal - fTotal - CDbl(._Text5_7.Text), NumberFormat)
             summaryWritten = True
         End With
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -515,16 +515,16 @@ L0:
             Next
         End With
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
-    ''' Runs only ApplicationHelper.wj(), the same call that ends CalculateSection, WriteSummaryRows
+    ''' Runs only ApplicationHelper.ReportError(), the same call that ends CalculateSection, WriteSummaryRows
     ''' and RecalculateGridTotals.
     ''' </summary>
     Public Sub ResetDisplay()
         On Error GoTo L0
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 End Module

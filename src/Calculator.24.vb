@@ -6,7 +6,7 @@ Partial Module Calculator
     ''' the first, so the two passes cannot be merged into one.
     ''' </summary>
     Public Sub RecalculateSheetFull()
-        ' Both an error and the normal end reach errr, so Cod_t runs after every call; an error
+        ' Both an error and the normal end reach errr, so ReportError runs after every call; an error
         ' stops the work midway and leaves the cells written so far in place.
         On Error GoTo errr
 
@@ -115,7 +115,7 @@ Partial Module Calculator
         Next i
         rx = Nothing
 errr:
-        ApplicationHelper.Cod_t()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -203,7 +203,7 @@ errr:
         Next i
         rx = Nothing
 errr:
-        ApplicationHelper.Cod_t()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -288,7 +288,7 @@ errr:
         Next i
         rx = Nothing
 errr:
-        ApplicationHelper.Cod_t()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>

@@ -13,7 +13,7 @@ Partial Module Calculator
         ' to the SetHelpText call after the Select.
         Dim helpText As String = String.Empty
         ' Any runtime error below, such as a failed CDbl conversion, jumps straight to L1. The
-        ' rest of the case is skipped, including the results dialog, and EndOperation reports
+        ' rest of the case is skipped, including the results dialog, and ReportError reports
         ' the error. There is no Resume, so the method ends after L1.
         On Error GoTo L1
         If TypeOf source Is TreeView Then
@@ -41,7 +41,7 @@ Partial Module Calculator
                 ' LastFilledText. When HasValue is set afterwards, LastFilledText appears in a
                 ' critical message box titled ItemText1, the flag is reset to False, and the
                 ' method returns before any input is read. This Return leaves before L1, so
-                ' EndOperation is not called on this path.
+                ' ReportError is not called on this path.
                 CaptureNonEmptyField(1)
                 If HasValue Then
                     MsgBox(ResourceStrings.GetString(133226598) & LastFilledText, MsgBoxStyle.Critical, ItemText1)
@@ -1433,10 +1433,10 @@ Partial Module Calculator
             SetPictureImages(_currentStatus)
             SetHelpText(9, helpText)
         End If
-' Reached on normal completion and after any error caught by On Error. EndOperation therefore runs
+' Reached on normal completion and after any error caught by On Error. ReportError therefore runs
 ' on every path except the early Return after the validation message.
 L1:
-        ApplicationHelper.EndOperation()
+        ApplicationHelper.ReportError()
     End Sub
 
 End Module

@@ -159,9 +159,9 @@ Partial Module Calculator
         ' Modal call, reached after any case, including the one where nothing matched. Execution
         ' waits here until the dialog closes.
         frmsolutions.DefInstance.ShowDialog()
-' Reached both by falling through after the dialog closes and by the error jump. Finish therefore
+' Reached both by falling through after the dialog closes and by the error jump. ReportError therefore
 ' runs on every exit from this sub.
 Cein:
-        ApplicationHelper.Finish()
+        ApplicationHelper.ReportError()
     End Sub
 End Module

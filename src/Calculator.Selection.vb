@@ -85,7 +85,7 @@ Partial Module Calculator
             SetPictureImages(_currentStatus)
         End If
 L1:
-        ApplicationHelper.EndOperation()
+        ApplicationHelper.ReportError()
     End Sub
 
 End Module

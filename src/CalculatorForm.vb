@@ -47,7 +47,7 @@ Friend Class CalculatorForm
 #End Region 
 	
     Private Sub CalculateButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CalculateButton.Click
-        ' If any step fails, the label writes are skipped, but the jump still reaches wj.
+        ' If any step fails, the label writes are skipped, but the jump still reaches ReportError.
         On Error GoTo L0
         Dim euro As Double
         Dim time_peak As Double
@@ -73,7 +73,7 @@ Friend Class CalculatorForm
         WindowsApplication4.MainForm.DefInstance.Label08.Text = time_peak
         WindowsApplication4.MainForm.DefInstance.Label10.Text = peak
 L0:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 	
 	Private Sub ExitButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ExitButton.Click

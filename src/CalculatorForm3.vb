@@ -132,7 +132,7 @@ Friend NotInheritable Class CalculatorForm3
 ' Runtime errors jump here before the result is written. One example is "3abc", which Val reads as
 ' 3 but CDbl cannot convert.
 L0:
-        ApplicationHelper.HandleError()
+        ApplicationHelper.ReportError()
     End Sub
 
     Private Sub CloseForm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -156,9 +156,9 @@ Partial Friend NotInheritable Class CalculatorForm4
         ' Closes the default instance, which is not necessarily the form whose button was clicked.
         GetInstance().Close()
 
-' Reached both after an error and after a normal run, so wj is called on every click.
+' Reached both after an error and after a normal run, so ReportError is called on every click.
 ErrorHandler:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -45,7 +45,7 @@ Friend NotInheritable Class CalculatorForm5
 		m_vb6FormDefInstance = Value
 	End Sub
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComputeButton.Click
-		' A failed CDbl jumps to label 100. The success path also falls through after Close, so wj
+		' A failed CDbl jumps to label 100. The success path also falls through after Close, so ReportError
 		' runs either way.
 		On Error GoTo 100 'this is asking the program if there is an error dont quit that form  Just go to wj.
 		Dim Nitrogen, Carbon, Iron As Double
@@ -97,7 +97,7 @@ Friend NotInheritable Class CalculatorForm5
 		WindowsApplication4.MainForm.DefInstance.GetLabel042().Text = CStr(Iron)
 		GetDefaultInstance().Close()
 100:
-		Call ApplicationHelper.wj()
+		Call ApplicationHelper.ReportError()
 	End Sub
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 		GetDefaultInstance().Close()

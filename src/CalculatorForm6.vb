@@ -68,6 +68,6 @@ Friend NotInheritable Class CalculatorForm6
 
 
 ErrHandler:
-        ApplicationHelper.PROC_ERR_v()
+        ApplicationHelper.ReportError()
     End Sub
 End Class

@@ -241,10 +241,10 @@ Friend Class CalculatorForm7
         ' GetInstance or is the start-up form.
         GetInstance().Close()
 
-' This line is reached both after a normal close and after an error, so ApplicationHelper.wj runs
+' This line is reached both after a normal close and after an error, so ApplicationHelper.ReportError runs
 ' on every click.
 foo1:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
 
     End Sub
 

@@ -61,6 +61,6 @@ Partial Friend NotInheritable Class ConverterForm
         GetInstance().Close()
 ' Runtime errors above, such as a failed implicit conversion, jump here.
 Err_CalculateButton_Click:
-        ApplicationHelper.HandleError()
+        ApplicationHelper.ReportError()
     End Sub
 End Class

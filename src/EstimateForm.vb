@@ -62,6 +62,6 @@ Partial Friend NotInheritable Class EstimateForm
 
         EstimateForm.DefaultInstance.Close()
 ErrorHandler:
-        ApplicationHelper.UnkError()
+        ApplicationHelper.ReportError()
     End Sub
 End Class

@@ -86,7 +86,7 @@ Partial Friend NotInheritable Class EstimateForm2
         Instance().Close()
 ' Both the success path and the error path reach this call.
 ExitLabel:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click

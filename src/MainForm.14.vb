@@ -368,7 +368,7 @@ Partial Public Class MainForm
         End If
 ' Reached both after normal completion and after an error, so the display is refreshed in either
 ' case.
-L0:     ApplicationHelper.Refresh()
+L0:     ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Restores the form and the calculator's counters to their starting state and re-enables the

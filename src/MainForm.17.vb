@@ -193,7 +193,7 @@ Partial Public Class MainForm
 
             Case ResourceStrings.cpn(133204610)
                 ' Shows resource message cpn(133204667) and returns at once, so neither
-                ' IsPendingFlagX nor ApplicationHelper.wj runs.
+                ' IsPendingFlagX nor ApplicationHelper.ReportError runs.
                 MsgBox(ResourceStrings.cpn(133204667))
                 Exit Sub
 
@@ -231,7 +231,7 @@ lbLoopError:
 
         ' Runs both after normal completion and after a trapped error, but not after the message
         ' cases that exit early.
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
 
     End Sub
 

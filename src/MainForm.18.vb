@@ -13,7 +13,7 @@ Partial Public Class MainForm
         Dim ff As Double
         Dim ll As Boolean = mmswap.Checked
         ' Any runtime error, such as a box whose text cannot be converted to a number, jumps to
-        ' L0. Normal completion also ends at L0, so ApplicationHelper.wj() runs on every path
+        ' L0. Normal completion also ends at L0, so ApplicationHelper.ReportError() runs on every path
         ' except the early Exit Sub returns.
         On Error GoTo L0
         '-----------------------------------------------------------------------
@@ -132,7 +132,7 @@ Partial Public Class MainForm
             ll = False
             mmswap.CheckState = CheckState.Unchecked
         End If
-L0:     ApplicationHelper.wj()
+L0:     ApplicationHelper.ReportError()
 
     End Sub
     ''' <summary>
@@ -205,7 +205,7 @@ L0:     ApplicationHelper.wj()
         ' on every click that gets this far.
         Calculator.CalcMode = Calculator.CalcMode + 1
         Calculator.IsSolved = True
-L0:     ApplicationHelper.wj()
+L0:     ApplicationHelper.ReportError()
 
     End Sub
     ''' <summary>
@@ -575,7 +575,7 @@ L0:     ApplicationHelper.wj()
         SplitSolver.UnitLabel = "Please assign a value to rel_strip or slope_strip ..."
         SplitSolver.SolveEquilibrium()
         strip_num.Text = Format(SplitSolver.ResultLogS, Calculator.NumberFormat)
-L0:     ApplicationHelper.wj()
+L0:     ApplicationHelper.ReportError()
 
     End Sub
 End Class

@@ -96,7 +96,7 @@ Friend NotInheritable Class RateCalculatorForm
 		WindowsApplication4.MainForm.DefInstance.GetLabel06().Text = CStr(ge_phot)
 		' Closes the shared default instance rather than Me, creating one first if none exists.
 		RateCalculatorForm.GetInstance().Close()
-khg: ApplicationHelper.RefreshResults()
+khg: ApplicationHelper.ReportError()
 
 	End Sub
 

@@ -378,9 +378,9 @@ Module RecordFileLoader
         LookupRecord(Str1, MainForm.DefInstance.Combox_dataload.Text)
 
 ' Reached both by falling through after a normal run and by a failed setup step, so
-' ApplicationHelper.ID() runs on both paths.
+' ApplicationHelper.ReportError() runs on both paths.
 ErrorHandler:
-        ApplicationHelper.ID()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Str1 picks the file and its block layout; str2 is the record name, compared

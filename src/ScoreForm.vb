@@ -125,10 +125,10 @@ Friend Class ScoreForm
         WindowsApplication4.MainForm.DefInstance.GetLabel27().Text = CStr(m)
         GetInstance().Close()
 
-' No Exit Sub comes before this label, so ApplicationHelper.wj runs after every click, whether it
+' No Exit Sub comes before this label, so ApplicationHelper.ReportError runs after every click, whether it
 ' succeeded or failed.
 Command1_Error:
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
     End Sub
 
     Private Sub ScoreForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -55,7 +55,7 @@ Module SplitSolver
     '按原始组成计算当量-气化率-转化率的关系
     Public Sub SolveEquilibrium()
 
-        ' A runtime error, such as tops_text holding non-numeric text, jumps to the progress call
+        ' A runtime error, such as tops_text holding non-numeric text, jumps to the error report
         ' at the end. Outputs already assigned keep their new values, later ones keep old values,
         ' and the request flag stays set.
         On Error GoTo out
@@ -74,7 +74,7 @@ Module SplitSolver
                 Discriminant = LinearCoefficient ^ 2 - 4 * QuadraticCoefficient * ConstantTerm
 
                 ' A negative discriminant means there are no real roots. Exit Sub leaves straight
-                ' from here, so the out label and its progress call are skipped on this path, and
+                ' from here, so the out label and its error report are skipped on this path, and
                 ' IsFirstRootRequested stays True.
                 If Discriminant < 0 Then
                     MsgBox(My.Resources._msgbox_text_0105 & UnitLabel, MsgBoxStyle.Exclamation, My.Resources._msgbox_text_0106)
@@ -197,7 +197,7 @@ Module SplitSolver
 ' Both normal completion and any runtime error trapped by On Error reach this label, while the
 ' Exit Sub warning paths above never do.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -343,10 +343,10 @@ out:
         End With
 
 
-' Reached on normal completion and after any conversion error, so the progress call runs exactly
+' Reached on normal completion and after any conversion error, so the error report runs exactly
 ' once per invocation.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' This variant follows the FillStreamTable pattern, but the first stream's percentage comes
@@ -413,7 +413,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' In this variant Split2Percent stands where the second stream's flow box would be: it is
@@ -477,7 +477,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' Here Split3Percent replaces the second stream's percentage box, while its flow still comes
@@ -539,7 +539,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -602,7 +602,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -665,7 +665,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -725,7 +725,7 @@ out:
         End With
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -787,7 +787,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -852,7 +852,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -914,7 +914,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -978,7 +978,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' In this variant Split6Percent is the first stream's flow and Split4Percent the third
@@ -1038,7 +1038,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
     ''' <summary>
     ''' In this variant Split6Percent is the first stream's flow and Split5Percent the third
@@ -1097,7 +1097,7 @@ out:
         End With
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -1159,7 +1159,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -1225,7 +1225,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -1290,7 +1290,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -1351,7 +1351,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
     ''' <summary>
@@ -1417,7 +1417,7 @@ out:
 
 ' Both completion and a trapped error lead here.
 out:
-        ApplicationHelper.prg_bar_next()
+        ApplicationHelper.ReportError()
     End Sub
 
 

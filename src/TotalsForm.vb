@@ -116,10 +116,10 @@ Partial Friend NotInheritable Class TotalsForm
 		
 		GetInstance().Close()
 		
-' The successful path falls through to this label as well, so ApplicationHelper.wj runs after
+' The successful path falls through to this label as well, so ApplicationHelper.ReportError runs after
 ' every click. On an error the label writes and the Close call are skipped.
 ErrorHandler: 
-		ApplicationHelper.wj()
+		ApplicationHelper.ReportError()
 	End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -61,8 +61,8 @@ Partial Friend NotInheritable Class WeightCalculatorForm
         WindowsApplication4.MainForm.DefInstance.GetLabel34().Text = summ
         ' Closes the shared default instance, creating one first if none exists.
         GetDefaultInstance().Close()
-' Reached after a normal run and on any error, so coment always runs.
+' Reached after a normal run and on any error, so ReportError always runs.
 ERR_Renamed:
-        coment()
+        ReportError()
     End Sub
 End Class

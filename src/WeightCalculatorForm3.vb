@@ -72,6 +72,6 @@ Friend NotInheritable Class WeightCalculatorForm3
 		
 L0: 
         ' Runs after both a normal finish and an error.
-        ApplicationHelper.wj()
+        ApplicationHelper.ReportError()
 	End Sub
 End Class
