@@ -1,6 +1,6 @@
 Imports WindowsApplication4
 
-Public Class Issue12Tests
+Public Class DataFilesTests
 
     ' Builds the data-files tree in its mode, as the menu and tab 3 do, and clicks a leaf. Under
     ' the test host Application.StartupPath is the host's folder, so the CSV files the build puts

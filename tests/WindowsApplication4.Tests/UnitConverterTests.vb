@@ -1,10 +1,10 @@
 Imports WindowsApplication4
 
 ''' <summary>
-''' Issue 5: the unit converter on main tab 0, driven through MainForm.DefInstance as the program
+''' The unit converter on main tab 0, driven through MainForm.DefInstance as the program
 ''' starts it (Calculator.ArrangeLayout builds the topics tree and selects the default topic).
 ''' </summary>
-Public Class Issue5Tests
+Public Class UnitConverterTests
     Implements IDisposable
 
     ' The converter is set up before the form is shown, and the shown form is disposed after each

@@ -4,7 +4,7 @@ Imports WindowsApplication4
 ' opens its dialog, the dialog's own button writes its total into a result slot, and the
 ' calculate button shows the answers in frmsolutions. Dialogs are modal, so a Timer drives them
 ' while ShowDialog runs.
-Public Class Issue8Tests
+Public Class PropertyEstimationTests
     Implements IDisposable
 
     Private _form As MainForm

@@ -1,6 +1,6 @@
 Imports WindowsApplication4
 
-Public Class Issue9Tests
+Public Class RecordFileTests
 
     ' Opens the records tree as the data-sets menu does, so a node is selected when the combo's
     ' SelectedIndexChanged handler runs. Under the test host Application.StartupPath is the host's

@@ -4,10 +4,10 @@ Imports WindowsApplication4
 Imports ZedGraph
 
 ''' <summary>
-''' Issue 11: keypad plotter, graph-tab function leaves, typed points, pie and presets on
+''' The keypad plotter, graph-tab function leaves, typed points, pie and presets on
 ''' ZedGraphControl2, reached through the graph menu command as a user reaches them.
 ''' </summary>
-Public Class Issue11Tests
+Public Class GraphTests
     Implements IDisposable
 
     Private shownHere As MainForm

@@ -5,7 +5,7 @@ Imports System.Threading
 Imports Microsoft.Win32
 Imports WindowsApplication4
 
-Public Class Issue14Tests
+Public Class MenuCommandTests
 
     ' Clicks a menu leaf while a timer answers the modal windows it opens (the trial nag first).
     Friend Shared Sub Click(ByVal id As Integer, ByVal answer As Action(Of Form))
@@ -79,7 +79,7 @@ Public Class SettingsRun
                 ' As Sub Main and the installer (stubs/install-registry.sh) leave it.
                 Calculator.ItemText7 = ResourceStrings.cpn(133177294)
                 Registry.LocalMachine.CreateSubKey(Calculator.ItemText7).Close()
-                Issue14Tests.Click(133210552,
+                MenuCommandTests.Click(133210552,
                     Sub(o)
                         If TypeOf o Is UnitSettingsForm Then
                             seen.Add("UnitSettingsForm")

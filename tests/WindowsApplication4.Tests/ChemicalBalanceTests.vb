@@ -1,11 +1,11 @@
 Imports WindowsApplication4
 
 ''' <summary>
-''' Issue 13: the balances on the main window's chemical tab, driven through MainForm.DefInstance
+''' The balances on the main window's chemical tab, driven through MainForm.DefInstance
 ''' and its buttons. Every click runs with a timer that closes message boxes, so no path can
 ''' hang; the number of boxes it closed is returned.
 ''' </summary>
-Public Class Issue13Tests
+Public Class ChemicalBalanceTests
     Implements IDisposable
 
     Private shownHere As Boolean

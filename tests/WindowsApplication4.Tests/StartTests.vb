@@ -5,7 +5,7 @@ Imports System.Threading
 Imports Microsoft.Win32
 Imports WindowsApplication4
 
-Public Class Issue4Tests
+Public Class StartTests
 
     ' Sub Main runs in an AppDomain of its own: Mono reads MONO_REGISTRY_PATH once per domain, the
     ' splash reads the program's app.config there, and the domain's first MainForm is DefInstance

@@ -1,6 +1,6 @@
 Imports WindowsApplication4
 
-Public Class Issue7Tests
+Public Class FormulaCatalogueTests
     Implements IDisposable
 
     ' Each test starts on a fresh main window and leaves a fresh, unshown one behind.
@@ -79,7 +79,7 @@ Public Class Issue7Tests
     End Sub
 
     <Fact>
-    Public Sub MendedInverseUndoesItsForwardProduct()
+    Public Sub InverseUndoesItsForwardProduct()
         ' ApplyLayout 66 with SolveFormula 276: box10 = box01·box02, so 3 = box01·0.5 gives 6.
         Dim r() As String = Solve(14, 56, 1, "3 0.5")
         Assert.Equal("6", r(0))

@@ -1,11 +1,11 @@
 Imports WindowsApplication4
 
 ''' <summary>
-''' Issue 6: the formula tree. Menu item, formula node, input boxes and the calculate button of
+''' The formula tree. Menu item, formula node, input boxes and the calculate button of
 ''' MainForm.DefInstance. A timer closes the modal windows that open (frmsolutions, message boxes)
 ''' and records what each showed.
 ''' </summary>
-Public Class Issue6Tests
+Public Class FormulaTreeTests
 
     ''' <summary>
     ''' One entry per modal window closed during the calculate click: "frmsolutions:N" with N the
