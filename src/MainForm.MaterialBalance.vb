@@ -11,7 +11,7 @@ Partial Public Class MainForm
     Private Sub CalculateResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles calch.Click
 
         Dim ff As Double
-        Dim ll As Boolean = mmswap.Checked
+        Dim scaleByWidths As Boolean = mmswap.Checked
         ' Any runtime error, such as a box whose text cannot be converted to a number, jumps to
         ' L0. Normal completion also ends at L0, so ApplicationHelper.ReportError() runs on every path
         ' except the early Exit Sub returns.
@@ -30,7 +30,7 @@ Partial Public Class MainForm
             Exit Sub
         End If
         '-----------------------------------------------------------------------
-        If ll = False Then
+        If scaleByWidths = False Then
             Label12.Text = ("Material balance")
             Label13.Text = ("Massive flow rate [ kg/h ] / molar ratio")
             Label14.Text = ("( Molar flow rate [ kmol/h ] / volumes as flow rate [ m3/h ] )")
@@ -107,7 +107,7 @@ Partial Public Class MainForm
             _Label7_2.Text = Format(_Label9_3.Text * (amol.Text / (1 * cmol.Text)) / (_aconBox.Text / 100), Calculator.NumberFormat)
         End If
         '-----------------------------------------------------------------------
-        If ll = True Then
+        If scaleByWidths = True Then
             Label12.Text = ("Material balance")
             Label13.Text = ("Massive flow rate [ kg/h ] / molar ratio")
             Label14.Text = ("( Molar flow rate [ kmol/h ] / volumes as flow rate [ m3/h ] )")
@@ -129,7 +129,7 @@ Partial Public Class MainForm
             End If
             '------------------------------------------------------------------------
             If Not IsNothing(CDbl(ff)) Then _Label9_3.Text = (_Label9_3.Text * 1 * Channel3MaxWidthText.Text)
-            ll = False
+            scaleByWidths = False
             mmswap.CheckState = CheckState.Unchecked
         End If
 L0:     ApplicationHelper.ReportError()

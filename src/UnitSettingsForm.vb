@@ -85,7 +85,7 @@ Friend NotInheritable Class UnitSettingsForm
         Try
 
 
-            If Integer.TryParse(CStr(Calculator._footerText), unitIndex) Then
+            If Integer.TryParse(Calculator._footerText, unitIndex) Then
                 cmbunitset.SelectedIndex = unitIndex
             End If
             rk = Registry.LocalMachine.OpenSubKey(Calculator.ItemText7, True)
