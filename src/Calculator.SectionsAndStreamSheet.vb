@@ -317,7 +317,7 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Writes six labelled rows starting at ShortValue9 + 3: the F values, the F total, the P
+    ''' Writes six labelled rows starting at EnteredRows + 3: the F values, the F total, the P
     ''' values, the P total, the value of _Text5_7, and the balance. All values go in as strings
     ''' produced by Format with NumberFormat.
     ''' </summary>
@@ -326,16 +326,16 @@ L0:
         Dim fTotal, pTotal As Double
         Dim streamIndex, columnIndex, rowIndex As Integer
         With WindowsApplication4.MainForm.DefInstance
-            rowIndex = ShortValue9 + 3
+            rowIndex = EnteredRows + 3
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307059)
             For streamIndex = 1 To CInt(CDbl(.fstreams.Text))
                 fTotal = FStreamValues(1, streamIndex) + fTotal
                 .GetForm_Grid().Item(streamIndex, rowIndex).Value = Format(FStreamValues(1, streamIndex), NumberFormat)
             Next
-            rowIndex = ShortValue9 + 4
+            rowIndex = EnteredRows + 4
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307041)
             .GetForm_Grid().Item(1, rowIndex).Value = Format(fTotal, NumberFormat)
-            rowIndex = ShortValue9 + 5
+            rowIndex = EnteredRows + 5
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307086)
             For streamIndex = 1 To CInt(.pstreams.Text)
                 ' pTotal's values go in the P columns starting after the F columns.
@@ -343,13 +343,13 @@ L0:
                 columnIndex = CInt(.fstreams.Text) + streamIndex
                 .GetForm_Grid().Item(columnIndex, rowIndex).Value = Format(PStreamValues(1, streamIndex), NumberFormat)
             Next
-            rowIndex = ShortValue9 + 6
+            rowIndex = EnteredRows + 6
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307133)
             .GetForm_Grid().Item(1, rowIndex).Value = Format(pTotal, NumberFormat)
-            rowIndex = ShortValue9 + 7
+            rowIndex = EnteredRows + 7
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133307114)
             .GetForm_Grid().Item(1, rowIndex).Value = Format(CDbl(._Text5_7.Text), NumberFormat)
-            rowIndex = ShortValue9 + 8
+            rowIndex = EnteredRows + 8
             .GetForm_Grid().Item(0, rowIndex).Value = ResourceStrings.cpn(133306649)
             ' Balance is pTotal − fTotal − _Text5_7. Example: 100 − 60 − 15 gives 25.
             .GetForm_Grid().Item(1, rowIndex).Value = Format(pTotal - fTotal - CDbl(._Text5_7.Text), NumberFormat)
@@ -425,9 +425,9 @@ L0:
                     FileClose(fileNumber)
                 Case 3
                     FileOpen(fileNumber, .GetSaveFileDialog1().FileName, OpenMode.Output)
-                    ' Same layout again, using ShortValue3 and ShortValue4 on the third grid.
-                    For CalcMode = 0 To ShortValue3
-                        For columnIndex = 0 To ShortValue4 - 1
+                    ' Same layout again, using ThirdTableRows and ThirdTableColumns on the third grid.
+                    For CalcMode = 0 To ThirdTableRows
+                        For columnIndex = 0 To ThirdTableColumns - 1
                             textLength = CShort(Len(CStr(.Getm_dgv_MB().Item(columnIndex, CalcMode).Value)))
                             cellValue = CStr(.Getm_dgv_MB().Item(columnIndex, CalcMode).Value)
                             If textLength < 20 Then

@@ -57,19 +57,19 @@ Partial Module Calculator
     ''' </summary>
     Public SecondTableRows As Short
     Public SecondTableColumns As Short
-    Public ShortValue3 As Short
-    Public ShortValue4 As Short
+    Public ThirdTableRows As Short
+    Public ThirdTableColumns As Short
     Public FirstTableColumns As Short
     Public FirstTableRows As Short
     Public RecordIndex As Short = 2
     Public CurrentColumnIndex As Short = 2
-    Public ShortValue9 As Short = 1
-    Public ShortValue10 As Short = 1
-    Public ShortValue11 As Short
+    Public EnteredRows As Short = 1
+    Public StreamNumber As Short = 1
+    Public ComponentsLeft As Short
     Public NameColumn As Short
     Public EntryCount As Short
-    Public ShortValue14 As Short
-    Public ShortValue15 As Short = 1
+    Public PhaseChangesLeft As Short
+    Public PhaseChangeCount As Short = 1
     Public ShortValue16 As Short
     Public ShortValue17 As Short
     Public ShortValue18 As Short

@@ -307,7 +307,7 @@ Partial Public Class MainForm
         next_comp.Enabled = True
         ' Unlike the two stream counts, pchange is not checked by the guard, so text without a
         ' leading number gives 0. Its value becomes the countdown that UpdateTimerTick decrements.
-        Calculator.ShortValue14 = CShort(Val(pchange.Text))
+        Calculator.PhaseChangesLeft = CShort(Val(pchange.Text))
         ' ReDim without Preserve discards any earlier values and zero-fills. Each array gets
         ' bounds 0 to 1 by 0 to n, so fstreams "3" gives 2 by 4 elements. CInt rounds to even, so
         ' "2.5" gives 2.
@@ -352,14 +352,14 @@ Partial Public Class MainForm
         ' refresh therefore always runs, whether or not the step succeeded.
         On Error GoTo L0
         _Text5_7.Text = CStr(Val(_Text5_7.Text) + Val(_Text5_2.Text) * Val(_Text5_1.Text))
-        Calculator.ShortValue15 += 1
-        Calculator.ShortValue14 -= 1
+        Calculator.PhaseChangeCount += 1
+        Calculator.PhaseChangesLeft -= 1
         ' Uses <= rather than =, so a countdown that starts at zero or below also ends at the
         ' first call.
-        If Calculator.ShortValue14 <= 0 Then
+        If Calculator.PhaseChangesLeft <= 0 Then
             h_change.Enabled = False
         Else
-            MsgBox(ResourceStrings.GetString(133205273) & Calculator.ShortValue14)
+            MsgBox(ResourceStrings.GetString(133205273) & Calculator.PhaseChangesLeft)
         End If
         ' This tests the control's state, not the counter. So if h_change was disabled earlier for
         ' any reason, including by ResetAllInputs, the summary rows are written on every call.
@@ -410,17 +410,17 @@ L0:     ApplicationHelper.ReportError()
         pchange.Text = 1
         nstream.Text = 1
         ' The row and column cursors restart at 2, while most counters restart at 0 or 1.
-        ' AdvanceStep depends on ShortValue9 being 1 after a reset.
+        ' AdvanceStep depends on EnteredRows being 1 after a reset.
         Calculator.RecordIndex = 2
         Calculator.CurrentColumnIndex = 2
         Calculator.ShortValue18 = 0
-        Calculator.ShortValue15 = 1
+        Calculator.PhaseChangeCount = 1
         Calculator.ShortValue17 = 0
         Calculator.ShortValue19 = 0
         Calculator.ShortValue16 = 0
         Calculator.ShortValue20 = 0
-        Calculator.ShortValue10 = 1
-        Calculator.ShortValue9 = 1
+        Calculator.StreamNumber = 1
+        Calculator.EnteredRows = 1
         Calculator.HeadersWritten = 0
         ' Re-enabling the okay button ends the reset. It matches the Enabled = False set at the
         ' end of EnableComputeControls.
@@ -439,12 +439,12 @@ L0:     Select Case Err.Number
         End Select
     End Sub
     ''' <summary>
-    ''' The first-table row count is ShortValue9 plus 8, and both values are assigned before
-    ''' ExportGridToFile is called. After a reset ShortValue9 is 1, so FirstTableRows is 9 and one
+    ''' The first-table row count is EnteredRows plus 8, and both values are assigned before
+    ''' ExportGridToFile is called. After a reset EnteredRows is 1, so FirstTableRows is 9 and one
     ''' decimal place is used.
     ''' </summary>
     Private Sub AdvanceStep(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Calculator.FirstTableRows = Calculator.ShortValue9 + 8
+        Calculator.FirstTableRows = Calculator.EnteredRows + 8
         Calculator.DecimalPlaces = 1
         Calculator.ExportGridToFile()
     End Sub

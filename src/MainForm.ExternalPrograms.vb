@@ -224,17 +224,17 @@ Partial Public Class MainForm
     End Sub
 #Region "Set node"
     ''' <summary>
-    ''' Runs on every keystroke, so ShortValue11 follows the box text as it is typed.
+    ''' Runs on every keystroke, so ComponentsLeft follows the box text as it is typed.
     ''' </summary>
     Private Sub OnValueChanged(ByVal e As Object, ByVal eventArgs As System.EventArgs) Handles ncomp.TextChanged
         If ncomp.Text <> String.Empty And Not IsNothing(ncomp.Text) Then
             ' CDbl accepts decimals and CShort rounds half to even: 3.6 gives 4, 2.5 gives 2. Text
             ' that is not numeric throws InvalidCastException, and values outside -32768 to 32767
             ' throw OverflowException.
-            Calculator.ShortValue11 = CShort(CDbl(ncomp.Text))
+            Calculator.ComponentsLeft = CShort(CDbl(ncomp.Text))
         Else
             ' An empty box resets the count to 0.
-            Calculator.ShortValue11 = 0
+            Calculator.ComponentsLeft = 0
         End If
     End Sub
 #End Region

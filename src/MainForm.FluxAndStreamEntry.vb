@@ -343,7 +343,7 @@ careful:
 
     ''' <summary>
     ''' Opens component entry only when both stream counts are positive numbers and pchange is a number. Its
-    ''' text becomes Calculator.ShortValue14, the number of phase changes still to enter, which
+    ''' text becomes Calculator.PhaseChangesLeft, the number of phase changes still to enter, which
     ''' AccumulateWeightedSum counts down.
     ''' </summary>
     Private Sub EnableComponentInputs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles en_okay.Click
@@ -354,7 +354,7 @@ careful:
         If IsNumeric(pstreams.Text) And IsNumeric(fstreams.Text) And IsNumeric(pchange.Text) And Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
 
             next_comp.Enabled = True
-            Calculator.ShortValue14 = pchange.Text
+            Calculator.PhaseChangesLeft = pchange.Text
             ' Each array gets two rows (0 and 1) and one column per stream plus index 0; three
             ' feed streams give FStreamValues(1, 3), eight elements. ReDim without Preserve
             ' discards any earlier contents.
@@ -403,18 +403,18 @@ careful:
             Exit Sub
         Else
 
-            ' Calculator.ShortValue11 counts down the components left in the current stream; it is
+            ' Calculator.ComponentsLeft counts down the components left in the current stream; it is
             ' displayed first, and a column is appended only while it is above zero. With a count
             ' of 2, the first two clicks show 2 and 1 and append two columns. The third shows 0,
             ' appends nothing and closes the stream.
-            n_num_lab.Text = Calculator.ShortValue11
+            n_num_lab.Text = Calculator.ComponentsLeft
 
             ' These three counters advance on every accepted click, including the closing one that
-            ' appends no column. ShortValue9 later sets the export row count in
+            ' appends no column. EnteredRows later sets the export row count in
             ' StartProductionRun.
             Calculator.RecordIndex = Calculator.RecordIndex + 1
             Calculator.CurrentColumnIndex = Calculator.CurrentColumnIndex + 1
-            Calculator.ShortValue9 = Calculator.ShortValue9 + 1
+            Calculator.EnteredRows = Calculator.EnteredRows + 1
             If CInt(n_num_lab.Text) > 0 Then
                 Call Calculator.AppendFStreamColumn()
 
@@ -423,7 +423,7 @@ careful:
             ' Closing a stream: if more feed streams remain, nstream moves on and the counts
             ' reset. After the last feed stream, nstream returns to 1 for the product streams and
             ' prod_comp takes over from next_comp.
-            If Calculator.ShortValue11 = 0 And Val(fstreams.Text) <> Val(nstream.Text) Then
+            If Calculator.ComponentsLeft = 0 And Val(fstreams.Text) <> Val(nstream.Text) Then
 
                 ' Adding 1 to the label text converts the text to a number first, so "2" becomes
                 ' 3, not "21".
@@ -431,33 +431,33 @@ careful:
 
                 ncomp.Text = 0
 
-                Calculator.ShortValue11 = ncomp.Text
+                Calculator.ComponentsLeft = ncomp.Text
                 MsgBox(ResourceStrings.GetString(133204912) & Val(nstream.Text), MsgBoxStyle.OkOnly, Nothing)
-                Calculator.ShortValue10 = Calculator.ShortValue10 + 1
+                Calculator.StreamNumber = Calculator.StreamNumber + 1
                 _Text5_5.Text = 0
 
 
-            ElseIf Calculator.ShortValue11 = 0 And Val(fstreams.Text) = Val(nstream.Text) Then
+            ElseIf Calculator.ComponentsLeft = 0 And Val(fstreams.Text) = Val(nstream.Text) Then
 
                 next_comp.Enabled = False
                 nstream.Text = 1
-                Calculator.ShortValue11 = 0
-                n_num_lab.Text = Calculator.ShortValue11
+                Calculator.ComponentsLeft = 0
+                n_num_lab.Text = Calculator.ComponentsLeft
                 MsgBox(ResourceStrings.GetString(133204939) & Val(nstream.Text), MsgBoxStyle.OkOnly, Nothing)
                 Label4.Text = ResourceStrings.GetString(133204964)
                 prod_comp.Enabled = True
-                ncomp.Text = Calculator.ShortValue11
+                ncomp.Text = Calculator.ComponentsLeft
 
 
             End If
             ' After a closing click the counter drops from 0 to −1, which is displayed as 0 rather
             ' than a negative count.
-            Calculator.ShortValue11 = Calculator.ShortValue11 - 1
+            Calculator.ComponentsLeft = Calculator.ComponentsLeft - 1
 
 
-            If Calculator.ShortValue11 <> -1 Then
+            If Calculator.ComponentsLeft <> -1 Then
 
-                n_num_lab.Text = Calculator.ShortValue11
+                n_num_lab.Text = Calculator.ComponentsLeft
             Else
                 n_num_lab.Text = 0
             End If
@@ -487,10 +487,10 @@ careful:
             Exit Sub
         Else
 
-            n_num_lab.Text = Calculator.ShortValue11 'component number label
+            n_num_lab.Text = Calculator.ComponentsLeft 'component number label
 
 
-            Calculator.ShortValue9 = Calculator.ShortValue9 + 1
+            Calculator.EnteredRows = Calculator.EnteredRows + 1
             Calculator.RecordIndex = Calculator.RecordIndex + 1
             Calculator.NameColumn = Calculator.NameColumn + 1
             Calculator.CurrentColumnIndex = Calculator.CurrentColumnIndex + 1
@@ -500,7 +500,7 @@ careful:
 
             ' Unlike the feed side, ncomp is not reset when moving to the next product stream, so
             ' the previous count stays in the box.
-            If Calculator.ShortValue11 = 0 And Val(pstreams.Text) <> Val(nstream.Text) Then
+            If Calculator.ComponentsLeft = 0 And Val(pstreams.Text) <> Val(nstream.Text) Then
 
                 nstream.Text = Val(nstream.Text) + 1
 
@@ -519,7 +519,7 @@ careful:
 
             ' The next test depends on prod_comp being disabled here: with both buttons off, every
             ' feed and product stream has been entered.
-            If Calculator.ShortValue11 = 0 And Val(pstreams.Text) = Val(nstream.Text) Then
+            If Calculator.ComponentsLeft = 0 And Val(pstreams.Text) = Val(nstream.Text) Then
                 prod_comp.Enabled = False
 
             End If
@@ -527,7 +527,7 @@ careful:
             ' h_change is enabled. With none, the summary rows are written at once. A negative
             ' pchange matches neither branch.
             If Val(pchange.Text) > 0 And next_comp.Enabled = False And prod_comp.Enabled = False Then
-                MsgBox(ResourceStrings.GetString(133205273) & Calculator.ShortValue14, MsgBoxStyle.OkOnly, Nothing)
+                MsgBox(ResourceStrings.GetString(133205273) & Calculator.PhaseChangesLeft, MsgBoxStyle.OkOnly, Nothing)
                 _Label7_0.Text = ResourceStrings.GetString(133204497)
                 _Label8_0.Text = ResourceStrings.GetString(133204535)
                 Label6.Enabled = False
@@ -547,11 +547,11 @@ careful:
 
 
             ' Same countdown as on the feed side: a closing click leaves −1, which is shown as 0.
-            Calculator.ShortValue11 = Calculator.ShortValue11 - 1
+            Calculator.ComponentsLeft = Calculator.ComponentsLeft - 1
 
-            If Calculator.ShortValue11 <> -1 Then
+            If Calculator.ComponentsLeft <> -1 Then
 
-                n_num_lab.Text = Calculator.ShortValue11
+                n_num_lab.Text = Calculator.ComponentsLeft
             Else
                 n_num_lab.Text = 0
             End If
@@ -575,16 +575,16 @@ careful:
 
 
         _Text5_7.Text = Val(_Text5_7.Text) + Val(_Text5_2.Text) * Val(_Text5_1.Text)
-        Calculator.ShortValue15 = Calculator.ShortValue15 + 1
+        Calculator.PhaseChangeCount = Calculator.PhaseChangeCount + 1
 
         ' Counts down the phase changes taken from pchange. With 2, the first click reports 1
         ' left, and the second disables h_change and writes the summary rows, so the summary is
         ' written once, after the last change.
-        Calculator.ShortValue14 = Calculator.ShortValue14 - 1
-        If Calculator.ShortValue14 <= 0 Then
+        Calculator.PhaseChangesLeft = Calculator.PhaseChangesLeft - 1
+        If Calculator.PhaseChangesLeft <= 0 Then
             h_change.Enabled = False
         Else
-            MsgBox(ResourceStrings.GetString(133205273) & Calculator.ShortValue14, MsgBoxStyle.OkOnly, Nothing)
+            MsgBox(ResourceStrings.GetString(133205273) & Calculator.PhaseChangesLeft, MsgBoxStyle.OkOnly, Nothing)
         End If
         'reset the click event to enter each individual phase change.
 
@@ -600,12 +600,12 @@ careful:
 
 
     ''' <summary>
-    ''' FirstTableRows is ShortValue9 plus 8. ShortValue9 starts at 1 after a reset and grows by one
+    ''' FirstTableRows is EnteredRows plus 8. EnteredRows starts at 1 after a reset and grows by one
     ''' per component click, so five clicks give 6 + 8 = 14. Both settings are made before
     ''' ExportGridToFile reads them.
     ''' </summary>
     Private Sub StartProductionRun(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
-        Calculator.FirstTableRows = Calculator.ShortValue9 + 8
+        Calculator.FirstTableRows = Calculator.EnteredRows + 8
         Calculator.DecimalPlaces = 1
         Calculator.ExportGridToFile()
 
@@ -652,19 +652,19 @@ careful:
         pstreams.Text = 1 'the total number of product streams
         pchange.Text = 1
         nstream.Text = 1
-        ' RecordIndex and CurrentColumnIndex restart at 2; ShortValue10, ShortValue9 and
-        ' ShortValue15 restart at 1; the rest restart at 0. The component and phase-change
+        ' RecordIndex and CurrentColumnIndex restart at 2; StreamNumber, EnteredRows and
+        ' PhaseChangeCount restart at 1; the rest restart at 0. The component and phase-change
         ' handlers count on from these values.
         Calculator.RecordIndex = 2
         Calculator.CurrentColumnIndex = 2
         Calculator.ShortValue18 = 0
-        Calculator.ShortValue15 = 1
+        Calculator.PhaseChangeCount = 1
         Calculator.ShortValue17 = 0
         Calculator.ShortValue19 = 0
         Calculator.ShortValue16 = 0
         Calculator.ShortValue20 = 0
-        Calculator.ShortValue10 = 1
-        Calculator.ShortValue9 = 1
+        Calculator.StreamNumber = 1
+        Calculator.EnteredRows = 1
         Calculator.HeadersWritten = 0
 
         en_okay.Enabled = True

@@ -241,8 +241,8 @@ lbLoopError:
     ''' </summary>
     Private Sub ResetDefaultsClick(ByVal e As System.Object, ByVal [as] As System.EventArgs)
 
-        Calculator.ShortValue3 = 14
-        Calculator.ShortValue4 = 3
+        Calculator.ThirdTableRows = 14
+        Calculator.ThirdTableColumns = 3
         Calculator.DecimalPlaces = 3
 
         Calculator.ExportGridToFile()
