@@ -16,7 +16,7 @@ Partial Public Class MainForm
     ''' text, and the chosen routine receives the node's text and indices.
     ''' </summary>
     Private Sub TreeViewNodeSelected(ByVal e As Object, ByVal [as] As System.Windows.Forms.TreeViewEventArgs) Handles treeView1.AfterSelect
-		Static tmpsz As String 
+		Static imageActionMarker As String 
         ' Calculator.LabelText1 must not be Nothing here, since ToUpper is called on it. Only the
         ' first three cases wrap their CPN values in UCase. The later cases compare the uppercased
         ' label with the CPN result unchanged, so they match only when that result is already all
@@ -161,7 +161,7 @@ Partial Public Class MainForm
             ' with a mode number and a CPN value as its second argument.
             Case CPN(133175590)
                 If Not IsNothing([as].Node.Parent) Then
-                    tmpsz = CPN(133184044)
+                    imageActionMarker = CPN(133184044)
                     ' Most entries use mode 1 and differ only in the second argument; modes 2 to 8
                     ' each appear once.
                     Select Case [as].Node.Text.ToUpper
@@ -178,12 +178,12 @@ Partial Public Class MainForm
                         Case CPN(133212949)
                             RecordFileLoader.ApplyImageAction(1, CPN(133212991))
                         Case CPN(133207804)
-                            tmpsz = CPN(133212973) 
+                            imageActionMarker = CPN(133212973) 
                             ' Mode 2 reuses the CPN argument that the first record-file entry of
                             ' the previous case passes to LoadRecordFile.
                             RecordFileLoader.ApplyImageAction(2, CPN(133214094))
                         Case CPN(133228506)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             ' Modes 3 to 8 all pass the same second argument as the first mode 1
                             ' entry above and differ only in the mode number. Unlike the mode 1
                             ' and mode 2 entries, they then move the selection to the parent.
@@ -198,7 +198,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
                         Case CPN(133228492)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(4, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
                                 treeView1.SelectedNode = [as].Node.Parent
@@ -206,7 +206,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
                         Case CPN(133228543)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(5, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
                                 treeView1.SelectedNode = [as].Node.Parent
@@ -214,7 +214,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
                         Case CPN(133228518)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(6, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
                                 treeView1.SelectedNode = [as].Node.Parent
@@ -222,7 +222,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
                         Case CPN(133228053)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(7, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
                                 treeView1.SelectedNode = [as].Node.Parent
@@ -230,7 +230,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.TopNode
                             End If
                         Case CPN(133228033)
-                            tmpsz = CPN(133211794)
+                            imageActionMarker = CPN(133211794)
                             RecordFileLoader.ApplyImageAction(8, CPN(133213261))
                             If Not IsNothing([as].Node.Parent) Then
                                 treeView1.SelectedNode = [as].Node.Parent
@@ -370,12 +370,12 @@ Partial Public Class MainForm
                             RecordFileLoader.ApplyImageAction(1, CPN(133218020))
                     End Select
                 Else
-                    If tmpsz <> CPN(133211794) Then
+                    If imageActionMarker <> CPN(133211794) Then
                         ' Shown for a root node under this key. No SelectedNode change follows, so
                         ' the root stays selected.
                         MsgBox(CPN(133217549), MsgBoxStyle.Information)
                     End If
-                    tmpsz = CPN(133184044)
+                    imageActionMarker = CPN(133184044)
                 End If
 
 
