@@ -597,13 +597,13 @@ Partial Module Calculator
                 Case 20
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then
                         ' Case 20 evaluates left to right as ((box01·box02)/3.599)·1000000. The
-                        ' inverse branches multiply box10 by 3.599·1000000 before dividing by the
+                        ' inverse branches multiply box10 by 3.599 and divide by 1000000 and by the
                         ' other factor, which reverses that scaling up to rounding.
                         _lastResult = CStr(CDbl(.GetInputBox01().Text)*CDbl(.GetInputBox02().Text)/3.599*1000000)
                     ElseIf .GetInputBox01().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(CDbl(.GetInputBox10().Text)*3.599*1000000/CDbl(.GetInputBox02().Text))
+                        _lastResult = CStr(CDbl(.GetInputBox10().Text)*3.599/1000000/CDbl(.GetInputBox02().Text))
                     ElseIf .GetInputBox02().Text = ResourceStrings.cpn(133194484) Then
-                        _lastResult = CStr(CDbl(.GetInputBox10().Text)*3.599*1000000/CDbl(.GetInputBox01().Text))
+                        _lastResult = CStr(CDbl(.GetInputBox10().Text)*3.599/1000000/CDbl(.GetInputBox01().Text))
                     End If
                 Case 21
                     If .GetInputBox10().Text = ResourceStrings.cpn(133194484) Then

@@ -230,8 +230,7 @@ Partial Module Calculator
                             .ShowDialog()
                         End With
                     End If
-                Case ResourceStrings.GetString(133228900)
-                Case ResourceStrings.GetString(133227343)
+                Case ResourceStrings.GetString(133228900), ResourceStrings.GetString(133227343)
                     If TypeOf source Is TreeView Then
                         _currentStatus = ResourceStrings.GetString(133228945)
                         ' Four inputs. Three of the captions differ from the earlier expansion
@@ -428,7 +427,7 @@ Partial Module Calculator
                             .GetAnswerPrs8Label().Text = Format(SecondResult, NumberFormat)
                             .GetAnswerPrs9Label().Text = Format(_calcValue14, NumberFormat)
                             .GetAnswerPrs10Label().Text = Format(_calcValue15, NumberFormat)
-                            .GetAnswerPrs11Label().Text = Format(_lastResult, NumberFormat)
+                            .GetAnswerPrs11Label().Text = Format(_calcValue16, NumberFormat)
                             .GetAnswerPrs12Label().Text = Format(_calcValue14, NumberFormat)
                             .GetAnswerPrs13Label().Text = Format(_calcValue15, NumberFormat)
                             .lab_solution.Text = nodeText

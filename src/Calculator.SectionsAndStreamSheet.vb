@@ -237,7 +237,7 @@ Partial Module Calculator
                 Case 42
                     ResultLabel = "Vc = L / 6 [ (d1+d2)*( h1 + h2 )  +  (2 d2 + d1)*( 2 h2 + h1 ) ]" : SymbolOne = "Pc = Π r (r - h)"
                     ResultPrimary = 0.4714 * CDbl(DimensionA) ^ 3
-                    ResultSecondary = 3.3641 * CDbl(DimensionA) ^ 2
+                    ResultSecondary = 3.4641 * CDbl(DimensionA) ^ 2
                 Case 43
                     ResultLabel = "Vc = L / 6 [ (d1+d2)*( h1 + h2 )  +  (2 d2 + d1)*( 2 h2 + h1 ) ]" : SymbolOne = "Pc = Π r (r - h)"
                     ResultPrimary = 7.6631 * CDbl(DimensionA) ^ 3

@@ -227,15 +227,18 @@ Partial Public Class MainForm
     ''' Runs on every keystroke, so ComponentsLeft follows the box text as it is typed.
     ''' </summary>
     Private Sub OnValueChanged(ByVal e As Object, ByVal eventArgs As System.EventArgs) Handles ncomp.TextChanged
+        On Error GoTo careful
         If ncomp.Text <> String.Empty And Not IsNothing(ncomp.Text) Then
             ' CDbl accepts decimals and CShort rounds half to even: 3.6 gives 4, 2.5 gives 2. Text
-            ' that is not numeric throws InvalidCastException, and values outside -32768 to 32767
-            ' throw OverflowException.
+            ' that is not numeric, or a value outside -32768 to 32767, is reported at careful and
+            ' leaves the count as it was.
             Calculator.ComponentsLeft = CShort(CDbl(ncomp.Text))
         Else
             ' An empty box resets the count to 0.
             Calculator.ComponentsLeft = 0
         End If
+careful:
+        ApplicationHelper.ReportError()
     End Sub
 #End Region
 #Region "Form Methods"

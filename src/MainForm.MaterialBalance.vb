@@ -25,7 +25,7 @@ Partial Public Class MainForm
             MsgBox(("Calculation can't be performed with insufficient data!"), MsgBoxStyle.Exclamation, "Outage")
             Exit Sub
         End If
-        If IsNothing(CDbl(amol.Text)) = True Or IsNothing(CDbl(bmol.Text)) = True Or IsNothing(CDbl(cmol.Text)) = True Then
+        If amol.Text = ("") Or bmol.Text = ("") Or cmol.Text = ("") Then
             MsgBox(("Calculation can't be performed without molar ratio of individual stream!"), MsgBoxStyle.Exclamation, "Outage")
             Exit Sub
         End If

@@ -981,18 +981,17 @@ ErrorHandler:
                             Exit Sub
                         End If
                         ' Recomputes Label28 with the same formula, this time through
-                        ' CDbl(CStr(...)); only f is checked, so a NULL M raises error 13, which
-                        ' the handler shows before resuming.
-                        If f = "NULL" Then
+                        ' CDbl(CStr(...)), skipped when f or M is NULL as in the first pass.
+                        If f = "NULL" Or M = "NULL" Then
                         Else
                             L_p = f * ((1 / frmObj.GetTextBox03().Text) - (1 / M))
                             frmObj.Label28.Text = CDbl(CStr(10 ^ L_p))
                         End If
-                        If Z = "NULL" Then
+                        If Z = "NULL" Or Ma = "NULL" Or Vap = "NULL" Or temp1 = "NULL" Then
                         Else
 
-                            ' The same cubic again, stored through CDbl; only Z is checked, so a
-                            ' NULL in Ma, Vap or temp1 raises error 13 here.
+                            ' The same cubic again, stored through CDbl, skipped when any of its
+                            ' four coefficients is NULL as in the first pass.
                             frmObj.Label25.Text = CDbl(Z + (Ma * frmObj.GetTextBox03().Text) + (Vap * (frmObj.GetTextBox03().Text ^ 2)) + (temp1 * (frmObj.GetTextBox03().Text ^ 3)))
                         End If
                         ' Same rule for the second temperature box: empty becomes 298 and the
@@ -1051,10 +1050,9 @@ ErrorHandler:
                             ' Fix drops the fractional part of b1 before a1 is subtracted: b1 =
                             ' 23.9 and a1 = 11 give 23 − 11 = 12.
                             MainForm2.GetInstance().ntrons.Text = Fix(b1) - a1
-                            ' Appends b1's text to the current result text and takes Val of the
-                            ' joined string; Val stops at the second decimal point, so "1.5"
-                            ' followed by "2.0" becomes "1.52.0" and then 1.52.
-                            DialogFactory.GetInstance().ResultLabel.Text = Val(DialogFactory.GetInstance().ResultLabel.Text & b1)
+                            ' Adds b1 to the running total in the result text, so "1.5" and then
+                            ' "2.0" give 3.5.
+                            DialogFactory.GetInstance().ResultLabel.Text = Val(DialogFactory.GetInstance().ResultLabel.Text) + Val(b1)
                             ' Closed before the modal ShowDialog, so file number 1 is not held
                             ' while the dialog is open.
                             FileClose(1)

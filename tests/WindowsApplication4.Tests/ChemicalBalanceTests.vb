@@ -105,6 +105,10 @@ Public Class ChemicalBalanceTests
         Assert.Equal(5.0, CDbl(f._Label9_3.Text), 2)
         Assert.Equal(5.0, CDbl(f._Label7_2.Text), 2)
         Assert.Equal(10.0, CDbl(f._Label8_5.Text), 2)
+
+        ' An empty molar ratio gets the balance's own warning.
+        f.amol.Text = ""
+        Assert.Equal({"Outage"}, MessageBoxes.Closed(Sub() f.calch.PerformClick()).ToArray())
     End Sub
 
     <Fact>
@@ -167,6 +171,9 @@ Public Class ChemicalBalanceTests
         Assert.False(f.next_comp.Enabled)
         f.pchange.Text = "0"
         Assert.Empty(MessageBoxes.Closed(Sub() f.en_okay.PerformClick()))
+
+        ' A minus sign typed first into the component count is reported, not thrown.
+        Assert.Single(MessageBoxes.Closed(Sub() f.ncomp.Text = "-"))
 
         ' Two components a side, whose products carry decimals into the totals.
         EnterComponents(f, f.next_comp, "feed", "2.5", "1.2", "3", "feed2", "1.5", "0.9", "3")

@@ -145,6 +145,9 @@ Public Class FormulaTreeTests
         Assert.Equal(0.15, Answer(9), 2)
         Calculate(133227317, "2", "2", "1", "1", "1", "1", "1")
         Assert.Equal({"frmsolutions:6"}, Shown.ToArray())
+        ' The fifth of seven answers is the separate product, 5 × 1 × 40 ÷ 100.
+        Calculate(133228276, "2", "20", "50", "4", "1", "3", "5", "60", "40")
+        Assert.Equal(2.0, Answer(11), 2)
     End Sub
 
 End Class

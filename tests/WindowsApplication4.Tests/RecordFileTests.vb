@@ -49,6 +49,25 @@ Public Class RecordFileTests
         Assert.Equal("337", f.Label7.Text)
         Assert.Equal(ResourceStrings.GetString(133320359), f.GetLabel23().Text)
         Assert.Equal(Math.Exp(18.5875 - 3626.55 / (298 - 34.29)), CDbl(f.Label24.Text), 6)
+
+        ' A record missing M and one coefficient of the cubic shows dashes, with no error box.
+        IO.File.AppendAllText(IO.Path.Combine(Application.StartupPath, "tools", "datafiles", "Mixture.dat"), "Null-M,Liquid,1,1,0-1,0-1,x,1,1,1,1,-2016,NULL,0.5,0.5,59.3,NULL,-0.001,0.000001,18.9,3803.98,-41.68,0,78" & vbLf)
+        Assert.Empty(MessageBoxes.Closed(Sub() RecordFileLoader.LookupRecord("Mixture.dat", "Null-M")))
+        Assert.Equal("-", f.Label28.Text)
+        Assert.Equal("-", f.Label25.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ElementLookupsAddTheirMassesToTheTotal()
+        OpenRecordsTree()
+        DialogFactory.GetInstance().ResultLabel.Text = ""
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub() If MainForm2.GetInstance().Visible Then MainForm2.GetInstance().Close()
+            closer.Start()
+            RecordFileLoader.LookupRecord("Log.dat", "Hydrogen")
+            RecordFileLoader.LookupRecord("Log.dat", "Carbon")
+        End Using
+        Assert.Equal(13.019, CDbl(DialogFactory.GetInstance().ResultLabel.Text), 6)
     End Sub
 
     <Fact>
